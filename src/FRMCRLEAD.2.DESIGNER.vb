@@ -1,0 +1,93 @@
+Imports SytaVan.CLN__STD
+Imports DevExpress.XtraEditors
+
+Partial Public Class FRMCRLEAD
+    Inherits FRM__CHIL
+
+  Public WithEvents cbLe_usaem As SytaVan.NTSComboBox
+  Public WithEvents lbLe_cell As SytaVan.NTSLabel
+  Public WithEvents edLe_faxtlx As SytaVan.NTSTextBoxStr
+  Public WithEvents lbLe_fax As SytaVan.NTSLabel
+  Public WithEvents edLe_telef As SytaVan.NTSTextBoxStr
+  Public WithEvents lbLe_telef As SytaVan.NTSLabel
+  Public WithEvents edLe_siglaric As SytaVan.NTSTextBoxStr
+  Public WithEvents lbLe_siglaric As SytaVan.NTSLabel
+  Public WithEvents fmPage1TopLeft As SytaVan.NTSPanel
+  Public WithEvents edLe_pariva As SytaVan.NTSTextBoxStr
+  Public WithEvents lbLe_pariva As SytaVan.NTSLabel
+  Public WithEvents edLe_codfis As SytaVan.NTSTextBoxStr
+  Public WithEvents lbLe_codfis As SytaVan.NTSLabel
+  Public WithEvents lbLe_codlead As SytaVan.NTSLabel
+  Public WithEvents edLe_stato As SytaVan.NTSTextBoxStr
+  Public WithEvents lbLe_descr1 As SytaVan.NTSLabel
+  Public WithEvents edLe_prov As SytaVan.NTSTextBoxStr
+  Public WithEvents edLe_codlead As SytaVan.NTSTextBoxNum
+  Public WithEvents edLe_citta As SytaVan.NTSTextBoxStr
+  Public WithEvents edLe_descr1 As SytaVan.NTSTextBoxStr
+  Public WithEvents edLe_cap As SytaVan.NTSTextBoxStr
+  Public WithEvents lbLe_titolo As SytaVan.NTSLabel
+  Public WithEvents edLe_indir As SytaVan.NTSTextBoxStr
+  Public WithEvents edLe_titolo As SytaVan.NTSTextBoxStr
+  Public WithEvents edLe_descr2 As SytaVan.NTSTextBoxStr
+  Public WithEvents lbXx_stato As SytaVan.NTSLabel
+  Public WithEvents lbLe_cap As SytaVan.NTSLabel
+  Public WithEvents lbLe_indir As SytaVan.NTSLabel
+  Public WithEvents lbLe_stato As SytaVan.NTSLabel
+  Public WithEvents TabPage2 As SytaVan.NTSTabPage
+  Public WithEvents fmSitoWeb As SytaVan.NTSGroupBox
+  Public WithEvents edLe_webpwd As SytaVan.NTSTextBoxStr
+  Public WithEvents edLe_webuid As SytaVan.NTSTextBoxStr
+  Public WithEvents edLe_website As SytaVan.NTSTextBoxStr
+  Public WithEvents lbLe_webpwd As SytaVan.NTSLabel
+  Public WithEvents lbLe_webuid As SytaVan.NTSLabel
+  Public WithEvents lbLe_website As SytaVan.NTSLabel
+  Public WithEvents fmPage2Left As SytaVan.NTSPanel
+  Public WithEvents edLe_clascon As SytaVan.NTSTextBoxNum
+  Public WithEvents lbXx_clascon As SytaVan.NTSLabel
+  Public WithEvents lbLe_clascon As SytaVan.NTSLabel
+  Public WithEvents edLe_listino As SytaVan.NTSTextBoxNum
+  Public WithEvents lbXx_listino As SytaVan.NTSLabel
+  Public WithEvents lbLe_listino As SytaVan.NTSLabel
+  Public WithEvents edLe_banc2 As SytaVan.NTSTextBoxStr
+  Public WithEvents edLe_cab As SytaVan.NTSTextBoxNum
+  Public WithEvents lbLe_cab As SytaVan.NTSLabel
+  Public WithEvents edLe_banc1 As SytaVan.NTSTextBoxStr
+  Public WithEvents edLe_abi As SytaVan.NTSTextBoxNum
+  Public WithEvents lbLe_abi As SytaVan.NTSLabel
+  Public WithEvents edLe_note As SytaVan.NTSTextBoxStr
+  Public WithEvents lbLe_note As SytaVan.NTSLabel
+  Public WithEvents edLe_codling As SytaVan.NTSTextBoxNum
+  Public WithEvents lbXx_codling As SytaVan.NTSLabel
+  Public WithEvents lbLe_codling As SytaVan.NTSLabel
+  Public WithEvents edLe_codperv As SytaVan.NTSTextBoxNum
+  Public WithEvents lbXx_codperv As SytaVan.NTSLabel
+  Public WithEvents lbLe_codperv As SytaVan.NTSLabel
+  Public WithEvents edLe_codpartn As SytaVan.NTSTextBoxNum
+  Public WithEvents lbXx_codpartn As SytaVan.NTSLabel
+  Public WithEvents lbLe_codpartn As SytaVan.NTSLabel
+  Public WithEvents edLe_codcptr As SytaVan.NTSTextBoxNum
+  Public WithEvents lbXx_codcptr As SytaVan.NTSLabel
+  Public WithEvents lbLe_codcptr As SytaVan.NTSLabel
+  Public WithEvents edLe_codcana As SytaVan.NTSTextBoxNum
+  Public WithEvents lbXx_codcana As SytaVan.NTSLabel
+  Public WithEvents lbLe_codcana As SytaVan.NTSLabel
+  Public WithEvents edLe_agente2 As SytaVan.NTSTextBoxNum
+  Public WithEvents lbXx_agente2 As SytaVan.NTSLabel
+  Public WithEvents lbLe_agente2 As SytaVan.NTSLabel
+  Public WithEvents edLe_agente As SytaVan.NTSTextBoxNum
+  Public WithEvents lbXx_agente As SytaVan.NTSLabel
+  Public WithEvents lbLe_agente As SytaVan.NTSLabel
+  Public WithEvents edLe_categ As SytaVan.NTSTextBoxNum
+  Public WithEvents lbXx_categ As SytaVan.NTSLabel
+  Public WithEvents lbLe_categ As SytaVan.NTSLabel
+  Public WithEvents edLe_zona As SytaVan.NTSTextBoxNum
+  Public WithEvents lbXx_zona As SytaVan.NTSLabel
+  Public WithEvents lbLe_zona As SytaVan.NTSLabel
+  Public WithEvents lbLe_coddest As SytaVan.NTSLabel
+  Public WithEvents edLe_coddest As SytaVan.NTSTextBoxNum
+  Public WithEvents lbXx_coddest As SytaVan.NTSLabel
+  Public WithEvents lbLe_conto As SytaVan.NTSLabel
+  Public WithEvents edLe_conto As SytaVan.NTSTextBoxNum
+  Public WithEvents lbXx_conto As SytaVan.NTSLabel
+
+End Class

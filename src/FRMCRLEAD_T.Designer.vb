@@ -1,0 +1,74 @@
+Partial Class FRMCRLEAD_T
+    Inherits SytaVan.FRM__CHIL
+
+    Public WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Public WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+
+    Public WithEvents tlbSalva As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbRipristina As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbCancella As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbZoom As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbEstensioni As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbOle As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbDatiAssistenza As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbInternet As SytaVan.NTSBarSubItem
+    Public WithEvents tlbInternetWeb As SytaVan.NTSBarMenuItem
+    Public WithEvents tlbStampa As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbStampaVideo As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbStrumenti As SytaVan.NTSBarSubItem
+    Public WithEvents tlbImpostaStampante As SytaVan.NTSBarMenuItem
+    Public WithEvents tlbGuida As SytaVan.NTSBarButtonItem
+    Public WithEvents tlbEsci As SytaVan.NTSBarButtonItem
+
+    Public WithEvents tsLead As SytaVan.NTSTabControl
+    Public WithEvents TabPage1 As SytaVan.NTSTabPage
+    Public WithEvents pnPage1 As SytaVan.NTSPanel
+    Public WithEvents grOrga As SytaVan.NTSGrid
+    Public WithEvents grvOrga As SytaVan.NTSGridView
+    Public WithEvents og_progr As SytaVan.NTSGridColumn
+    Public WithEvents og_titolo As SytaVan.NTSGridColumn
+    Public WithEvents og_descont As SytaVan.NTSGridColumn
+    Public WithEvents og_descont2 As SytaVan.NTSGridColumn
+    Public WithEvents og_telef As SytaVan.NTSGridColumn
+    Public WithEvents og_cell As SytaVan.NTSGridColumn
+    Public WithEvents og_fax As SytaVan.NTSGridColumn
+    Public WithEvents og_email As SytaVan.NTSGridColumn
+    Public WithEvents og_codruaz As SytaVan.NTSGridColumn
+    Public WithEvents xx_codruaz As SytaVan.NTSGridColumn
+    Public WithEvents og_mansioni As SytaVan.NTSGridColumn
+    Public WithEvents og_sede As SytaVan.NTSGridColumn
+    Public WithEvents og_divis As SytaVan.NTSGridColumn
+    Public WithEvents og_rep As SytaVan.NTSGridColumn
+    Public WithEvents og_coddest As SytaVan.NTSGridColumn
+    Public WithEvents xx_coddest As SytaVan.NTSGridColumn
+    Public WithEvents og_indir As SytaVan.NTSGridColumn
+    Public WithEvents og_cap As SytaVan.NTSGridColumn
+    Public WithEvents og_citta As SytaVan.NTSGridColumn
+    Public WithEvents og_prov As SytaVan.NTSGridColumn
+    Public WithEvents og_stato As SytaVan.NTSGridColumn
+    Public WithEvents xx_stato As SytaVan.NTSGridColumn
+    Public WithEvents og_datnasc As SytaVan.NTSGridColumn
+    Public WithEvents og_sesso As SytaVan.NTSGridColumn
+    Public WithEvents og_dtiniz As SytaVan.NTSGridColumn
+    Public WithEvents og_dtfine As SytaVan.NTSGridColumn
+    Public WithEvents og_codcont As SytaVan.NTSGridColumn
+    Public WithEvents og_usaem As SytaVan.NTSGridColumn
+    Public WithEvents ckLe_nonint As SytaVan.NTSCheckBox
+    Public WithEvents ckLe_contattato As SytaVan.NTSCheckBox
+    Public WithEvents lbLe_privacy As SytaVan.NTSLabel
+    Public WithEvents cbLe_privacy As SytaVan.NTSComboBox
+    Public WithEvents edLe_contatt As SytaVan.NTSTextBoxStr
+    Public WithEvents lbLe_contatt As SytaVan.NTSLabel
+    Public WithEvents lbLe_usaem As SytaVan.NTSLabel
+    Public WithEvents edLe_email As SytaVan.NTSTextBoxStr
+    Public WithEvents lbLe_email As SytaVan.NTSLabel
+    Public WithEvents edLe_cell As SytaVan.NTSTextBoxStr
+    Public WithEvents cbLe_usaem As SytaVan.NTSComboBox
+    Public WithEvents lbLe_cell As SytaVan.NTSLabel
+    Public WithEvents edLe_faxtlx As SytaVan.NTSTextBoxStr
+    Public WithEvents lbLe_fax As SytaVan.NTSLabel
+    Public WithEvents edLe_telef As SytaVan.NTSTextBoxStr
+    Public WithEvents lbLe_telef As SytaVan.NTSLabel
+    Public WithEvents edLe_siglaric As SytaVan.NTSTextBoxStr
+    Public WithEvents lbLe_siglaric As SytaVan.NTSLabel
+End Class
