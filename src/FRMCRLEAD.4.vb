@@ -20,7 +20,7 @@ Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraTab
 Imports DevExpress.XtraPrinting
-Imports SOLNONEXStampe
+Imports NTSStampe
 Imports SytaVan.CDC
 Imports SytaVan.CLN__STD
 Imports SytaVan.History
@@ -35,8 +35,8 @@ Partial Public Class FRMCRLEAD
     Private Sub InitializeComponentPart2()
 
         'xx_codruaz
-        Me.xx_codruaz.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_codruaz.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_codruaz.NTSRepositoryItemMemo = Nothing
+        Me.xx_codruaz.NTSRepositoryItemText = Nothing
         Me.xx_codruaz.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.xx_codruaz.Visible = True
         Me.xx_codruaz.VisibleIndex = 9
@@ -49,10 +49,10 @@ Partial Public Class FRMCRLEAD
         Me.og_mansioni.FieldName = "og_mansioni"
         Me.og_mansioni.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_mansioni.Name = "og_mansioni"
-        Me.og_mansioni.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_mansioni.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_mansioni.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_mansioni.SOLNONEXRepositoryItemText = Nothing
+        Me.og_mansioni.NTSRepositoryComboBox = Nothing
+        Me.og_mansioni.NTSRepositoryItemCheck = Nothing
+        Me.og_mansioni.NTSRepositoryItemMemo = Nothing
+        Me.og_mansioni.NTSRepositoryItemText = Nothing
         Me.og_mansioni.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_mansioni.Visible = True
         Me.og_mansioni.VisibleIndex = 10
@@ -65,10 +65,10 @@ Partial Public Class FRMCRLEAD
         Me.og_sede.FieldName = "og_sede"
         Me.og_sede.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_sede.Name = "og_sede"
-        Me.og_sede.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_sede.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_sede.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_sede.SOLNONEXRepositoryItemText = Nothing
+        Me.og_sede.NTSRepositoryComboBox = Nothing
+        Me.og_sede.NTSRepositoryItemCheck = Nothing
+        Me.og_sede.NTSRepositoryItemMemo = Nothing
+        Me.og_sede.NTSRepositoryItemText = Nothing
         Me.og_sede.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_sede.Visible = True
         Me.og_sede.VisibleIndex = 11
@@ -81,10 +81,10 @@ Partial Public Class FRMCRLEAD
         Me.og_divis.FieldName = "og_divis"
         Me.og_divis.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_divis.Name = "og_divis"
-        Me.og_divis.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_divis.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_divis.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_divis.SOLNONEXRepositoryItemText = Nothing
+        Me.og_divis.NTSRepositoryComboBox = Nothing
+        Me.og_divis.NTSRepositoryItemCheck = Nothing
+        Me.og_divis.NTSRepositoryItemMemo = Nothing
+        Me.og_divis.NTSRepositoryItemText = Nothing
         Me.og_divis.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_divis.Visible = True
         Me.og_divis.VisibleIndex = 12
@@ -97,10 +97,10 @@ Partial Public Class FRMCRLEAD
         Me.og_rep.FieldName = "og_rep"
         Me.og_rep.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_rep.Name = "og_rep"
-        Me.og_rep.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_rep.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_rep.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_rep.SOLNONEXRepositoryItemText = Nothing
+        Me.og_rep.NTSRepositoryComboBox = Nothing
+        Me.og_rep.NTSRepositoryItemCheck = Nothing
+        Me.og_rep.NTSRepositoryItemMemo = Nothing
+        Me.og_rep.NTSRepositoryItemText = Nothing
         Me.og_rep.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_rep.Visible = True
         Me.og_rep.VisibleIndex = 13
@@ -113,10 +113,10 @@ Partial Public Class FRMCRLEAD
         Me.og_coddest.FieldName = "og_coddest"
         Me.og_coddest.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_coddest.Name = "og_coddest"
-        Me.og_coddest.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_coddest.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_coddest.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_coddest.SOLNONEXRepositoryItemText = Nothing
+        Me.og_coddest.NTSRepositoryComboBox = Nothing
+        Me.og_coddest.NTSRepositoryItemCheck = Nothing
+        Me.og_coddest.NTSRepositoryItemMemo = Nothing
+        Me.og_coddest.NTSRepositoryItemText = Nothing
         Me.og_coddest.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_coddest.Visible = True
         Me.og_coddest.VisibleIndex = 14
@@ -129,10 +129,10 @@ Partial Public Class FRMCRLEAD
         Me.xx_coddest.FieldName = "xx_coddest"
         Me.xx_coddest.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_coddest.Name = "xx_coddest"
-        Me.xx_coddest.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_coddest.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_coddest.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_coddest.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_coddest.NTSRepositoryComboBox = Nothing
+        Me.xx_coddest.NTSRepositoryItemCheck = Nothing
+        Me.xx_coddest.NTSRepositoryItemMemo = Nothing
+        Me.xx_coddest.NTSRepositoryItemText = Nothing
         Me.xx_coddest.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.xx_coddest.Visible = True
         Me.xx_coddest.VisibleIndex = 15
@@ -145,10 +145,10 @@ Partial Public Class FRMCRLEAD
         Me.og_indir.FieldName = "og_indir"
         Me.og_indir.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_indir.Name = "og_indir"
-        Me.og_indir.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_indir.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_indir.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_indir.SOLNONEXRepositoryItemText = Nothing
+        Me.og_indir.NTSRepositoryComboBox = Nothing
+        Me.og_indir.NTSRepositoryItemCheck = Nothing
+        Me.og_indir.NTSRepositoryItemMemo = Nothing
+        Me.og_indir.NTSRepositoryItemText = Nothing
         Me.og_indir.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_indir.Visible = True
         Me.og_indir.VisibleIndex = 16
@@ -161,10 +161,10 @@ Partial Public Class FRMCRLEAD
         Me.og_cap.FieldName = "og_cap"
         Me.og_cap.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_cap.Name = "og_cap"
-        Me.og_cap.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_cap.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_cap.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_cap.SOLNONEXRepositoryItemText = Nothing
+        Me.og_cap.NTSRepositoryComboBox = Nothing
+        Me.og_cap.NTSRepositoryItemCheck = Nothing
+        Me.og_cap.NTSRepositoryItemMemo = Nothing
+        Me.og_cap.NTSRepositoryItemText = Nothing
         Me.og_cap.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_cap.Visible = True
         Me.og_cap.VisibleIndex = 17
@@ -177,10 +177,10 @@ Partial Public Class FRMCRLEAD
         Me.og_citta.FieldName = "og_citta"
         Me.og_citta.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_citta.Name = "og_citta"
-        Me.og_citta.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_citta.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_citta.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_citta.SOLNONEXRepositoryItemText = Nothing
+        Me.og_citta.NTSRepositoryComboBox = Nothing
+        Me.og_citta.NTSRepositoryItemCheck = Nothing
+        Me.og_citta.NTSRepositoryItemMemo = Nothing
+        Me.og_citta.NTSRepositoryItemText = Nothing
         Me.og_citta.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_citta.Visible = True
         Me.og_citta.VisibleIndex = 18
@@ -193,10 +193,10 @@ Partial Public Class FRMCRLEAD
         Me.og_prov.FieldName = "og_prov"
         Me.og_prov.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_prov.Name = "og_prov"
-        Me.og_prov.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_prov.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_prov.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_prov.SOLNONEXRepositoryItemText = Nothing
+        Me.og_prov.NTSRepositoryComboBox = Nothing
+        Me.og_prov.NTSRepositoryItemCheck = Nothing
+        Me.og_prov.NTSRepositoryItemMemo = Nothing
+        Me.og_prov.NTSRepositoryItemText = Nothing
         Me.og_prov.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_prov.Visible = True
         Me.og_prov.VisibleIndex = 19
@@ -209,10 +209,10 @@ Partial Public Class FRMCRLEAD
         Me.og_stato.FieldName = "og_stato"
         Me.og_stato.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_stato.Name = "og_stato"
-        Me.og_stato.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_stato.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_stato.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_stato.SOLNONEXRepositoryItemText = Nothing
+        Me.og_stato.NTSRepositoryComboBox = Nothing
+        Me.og_stato.NTSRepositoryItemCheck = Nothing
+        Me.og_stato.NTSRepositoryItemMemo = Nothing
+        Me.og_stato.NTSRepositoryItemText = Nothing
         Me.og_stato.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_stato.Visible = True
         Me.og_stato.VisibleIndex = 20
@@ -225,10 +225,10 @@ Partial Public Class FRMCRLEAD
         Me.xx_stato.FieldName = "xx_stato"
         Me.xx_stato.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.xx_stato.Name = "xx_stato"
-        Me.xx_stato.SOLNONEXRepositoryComboBox = Nothing
-        Me.xx_stato.SOLNONEXRepositoryItemCheck = Nothing
-        Me.xx_stato.SOLNONEXRepositoryItemMemo = Nothing
-        Me.xx_stato.SOLNONEXRepositoryItemText = Nothing
+        Me.xx_stato.NTSRepositoryComboBox = Nothing
+        Me.xx_stato.NTSRepositoryItemCheck = Nothing
+        Me.xx_stato.NTSRepositoryItemMemo = Nothing
+        Me.xx_stato.NTSRepositoryItemText = Nothing
         Me.xx_stato.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.xx_stato.Visible = True
         Me.xx_stato.VisibleIndex = 21
@@ -241,10 +241,10 @@ Partial Public Class FRMCRLEAD
         Me.og_datnasc.FieldName = "og_datnasc"
         Me.og_datnasc.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_datnasc.Name = "og_datnasc"
-        Me.og_datnasc.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_datnasc.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_datnasc.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_datnasc.SOLNONEXRepositoryItemText = Nothing
+        Me.og_datnasc.NTSRepositoryComboBox = Nothing
+        Me.og_datnasc.NTSRepositoryItemCheck = Nothing
+        Me.og_datnasc.NTSRepositoryItemMemo = Nothing
+        Me.og_datnasc.NTSRepositoryItemText = Nothing
         Me.og_datnasc.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_datnasc.Visible = True
         Me.og_datnasc.VisibleIndex = 22
@@ -257,10 +257,10 @@ Partial Public Class FRMCRLEAD
         Me.og_sesso.FieldName = "og_sesso"
         Me.og_sesso.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_sesso.Name = "og_sesso"
-        Me.og_sesso.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_sesso.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_sesso.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_sesso.SOLNONEXRepositoryItemText = Nothing
+        Me.og_sesso.NTSRepositoryComboBox = Nothing
+        Me.og_sesso.NTSRepositoryItemCheck = Nothing
+        Me.og_sesso.NTSRepositoryItemMemo = Nothing
+        Me.og_sesso.NTSRepositoryItemText = Nothing
         Me.og_sesso.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_sesso.Visible = True
         Me.og_sesso.VisibleIndex = 23
@@ -273,10 +273,10 @@ Partial Public Class FRMCRLEAD
         Me.og_dtiniz.FieldName = "og_dtiniz"
         Me.og_dtiniz.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_dtiniz.Name = "og_dtiniz"
-        Me.og_dtiniz.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_dtiniz.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_dtiniz.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_dtiniz.SOLNONEXRepositoryItemText = Nothing
+        Me.og_dtiniz.NTSRepositoryComboBox = Nothing
+        Me.og_dtiniz.NTSRepositoryItemCheck = Nothing
+        Me.og_dtiniz.NTSRepositoryItemMemo = Nothing
+        Me.og_dtiniz.NTSRepositoryItemText = Nothing
         Me.og_dtiniz.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_dtiniz.Visible = True
         Me.og_dtiniz.VisibleIndex = 24
@@ -289,10 +289,10 @@ Partial Public Class FRMCRLEAD
         Me.og_dtfine.FieldName = "og_dtfine"
         Me.og_dtfine.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_dtfine.Name = "og_dtfine"
-        Me.og_dtfine.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_dtfine.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_dtfine.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_dtfine.SOLNONEXRepositoryItemText = Nothing
+        Me.og_dtfine.NTSRepositoryComboBox = Nothing
+        Me.og_dtfine.NTSRepositoryItemCheck = Nothing
+        Me.og_dtfine.NTSRepositoryItemMemo = Nothing
+        Me.og_dtfine.NTSRepositoryItemText = Nothing
         Me.og_dtfine.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_dtfine.Visible = True
         Me.og_dtfine.VisibleIndex = 25
@@ -305,10 +305,10 @@ Partial Public Class FRMCRLEAD
         Me.og_codcont.FieldName = "og_codcont"
         Me.og_codcont.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_codcont.Name = "og_codcont"
-        Me.og_codcont.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_codcont.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_codcont.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_codcont.SOLNONEXRepositoryItemText = Nothing
+        Me.og_codcont.NTSRepositoryComboBox = Nothing
+        Me.og_codcont.NTSRepositoryItemCheck = Nothing
+        Me.og_codcont.NTSRepositoryItemMemo = Nothing
+        Me.og_codcont.NTSRepositoryItemText = Nothing
         Me.og_codcont.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_codcont.Visible = True
         Me.og_codcont.VisibleIndex = 26
@@ -321,10 +321,10 @@ Partial Public Class FRMCRLEAD
         Me.og_usaem.FieldName = "og_usaem"
         Me.og_usaem.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.og_usaem.Name = "og_usaem"
-        Me.og_usaem.SOLNONEXRepositoryComboBox = Nothing
-        Me.og_usaem.SOLNONEXRepositoryItemCheck = Nothing
-        Me.og_usaem.SOLNONEXRepositoryItemMemo = Nothing
-        Me.og_usaem.SOLNONEXRepositoryItemText = Nothing
+        Me.og_usaem.NTSRepositoryComboBox = Nothing
+        Me.og_usaem.NTSRepositoryItemCheck = Nothing
+        Me.og_usaem.NTSRepositoryItemMemo = Nothing
+        Me.og_usaem.NTSRepositoryItemText = Nothing
         Me.og_usaem.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.True
         Me.og_usaem.Visible = True
         Me.og_usaem.VisibleIndex = 27
@@ -342,7 +342,7 @@ Partial Public Class FRMCRLEAD
         Me.fmPage1Top.Dock = System.Windows.Forms.DockStyle.Top
         Me.fmPage1Top.Location = New System.Drawing.Point(0, 0)
         Me.fmPage1Top.Name = "fmPage1Top"
-        Me.fmPage1Top.SOLNONEXActiveTrasparency = True
+        Me.fmPage1Top.NTSActiveTrasparency = True
         Me.fmPage1Top.Size = New System.Drawing.Size(781, 209)
         Me.fmPage1Top.TabIndex = 110
         Me.fmPage1Top.Text = "SolnonexPanel1"
@@ -379,7 +379,7 @@ Partial Public Class FRMCRLEAD
         Me.fmPage1TopLeft.Cursor = System.Windows.Forms.Cursors.Default
         Me.fmPage1TopLeft.Location = New System.Drawing.Point(3, 0)
         Me.fmPage1TopLeft.Name = "fmPage1TopLeft"
-        Me.fmPage1TopLeft.SOLNONEXActiveTrasparency = True
+        Me.fmPage1TopLeft.NTSActiveTrasparency = True
         Me.fmPage1TopLeft.Size = New System.Drawing.Size(438, 208)
         Me.fmPage1TopLeft.TabIndex = 105
         Me.fmPage1TopLeft.Text = "SolnonexPanel1"
@@ -391,7 +391,7 @@ Partial Public Class FRMCRLEAD
         Me.cmdAcclead.ImageText = ""
         Me.cmdAcclead.Location = New System.Drawing.Point(117, 182)
         Me.cmdAcclead.Name = "cmdAcclead"
-        Me.cmdAcclead.SOLNONEXContextMenu = Nothing
+        Me.cmdAcclead.NTSContextMenu = Nothing
         Me.cmdAcclead.Size = New System.Drawing.Size(312, 22)
         Me.cmdAcclead.TabIndex = 111
         Me.cmdAcclead.Text = "&Operatori associati al Lead..."
@@ -404,9 +404,9 @@ Partial Public Class FRMCRLEAD
         Me.edLe_acclead.EditValue = ""
         Me.edLe_acclead.Location = New System.Drawing.Point(117, 183)
         Me.edLe_acclead.Name = "edLe_acclead"
-        Me.edLe_acclead.SOLNONEXDbField = ""
-        Me.edLe_acclead.SOLNONEXForzaVisZoom = False
-        Me.edLe_acclead.SOLNONEXOldValue = ""
+        Me.edLe_acclead.NTSDbField = ""
+        Me.edLe_acclead.NTSForzaVisZoom = False
+        Me.edLe_acclead.NTSOldValue = ""
         Me.edLe_acclead.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edLe_acclead.Properties.Appearance.Options.UseBackColor = True
         Me.edLe_acclead.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
@@ -426,7 +426,7 @@ Partial Public Class FRMCRLEAD
         Me.lbLe_acclead.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
         Me.lbLe_acclead.Location = New System.Drawing.Point(5, 186)
         Me.lbLe_acclead.Name = "lbLe_acclead"
-        Me.lbLe_acclead.SOLNONEXDbField = ""
+        Me.lbLe_acclead.NTSDbField = ""
         Me.lbLe_acclead.Size = New System.Drawing.Size(106, 13)
         Me.lbLe_acclead.TabIndex = 109
         Me.lbLe_acclead.Text = "Operat. associato"
@@ -441,9 +441,9 @@ Partial Public Class FRMCRLEAD
         Me.edLe_pariva.EditValue = ""
         Me.edLe_pariva.Location = New System.Drawing.Point(117, 160)
         Me.edLe_pariva.Name = "edLe_pariva"
-        Me.edLe_pariva.SOLNONEXDbField = ""
-        Me.edLe_pariva.SOLNONEXForzaVisZoom = False
-        Me.edLe_pariva.SOLNONEXOldValue = ""
+        Me.edLe_pariva.NTSDbField = ""
+        Me.edLe_pariva.NTSForzaVisZoom = False
+        Me.edLe_pariva.NTSOldValue = ""
         Me.edLe_pariva.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edLe_pariva.Properties.Appearance.Options.UseBackColor = True
         Me.edLe_pariva.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
@@ -463,7 +463,7 @@ Partial Public Class FRMCRLEAD
         Me.lbLe_pariva.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.lbLe_pariva.Location = New System.Drawing.Point(6, 163)
         Me.lbLe_pariva.Name = "lbLe_pariva"
-        Me.lbLe_pariva.SOLNONEXDbField = ""
+        Me.lbLe_pariva.NTSDbField = ""
         Me.lbLe_pariva.Size = New System.Drawing.Size(58, 13)
         Me.lbLe_pariva.TabIndex = 107
         Me.lbLe_pariva.Text = "Partita Iva"
@@ -478,9 +478,9 @@ Partial Public Class FRMCRLEAD
         Me.edLe_codfis.EditValue = ""
         Me.edLe_codfis.Location = New System.Drawing.Point(117, 138)
         Me.edLe_codfis.Name = "edLe_codfis"
-        Me.edLe_codfis.SOLNONEXDbField = ""
-        Me.edLe_codfis.SOLNONEXForzaVisZoom = False
-        Me.edLe_codfis.SOLNONEXOldValue = ""
+        Me.edLe_codfis.NTSDbField = ""
+        Me.edLe_codfis.NTSForzaVisZoom = False
+        Me.edLe_codfis.NTSOldValue = ""
         Me.edLe_codfis.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edLe_codfis.Properties.Appearance.Options.UseBackColor = True
         Me.edLe_codfis.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
@@ -500,7 +500,7 @@ Partial Public Class FRMCRLEAD
         Me.lbLe_codfis.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.lbLe_codfis.Location = New System.Drawing.Point(6, 141)
         Me.lbLe_codfis.Name = "lbLe_codfis"
-        Me.lbLe_codfis.SOLNONEXDbField = ""
+        Me.lbLe_codfis.NTSDbField = ""
         Me.lbLe_codfis.Size = New System.Drawing.Size(74, 13)
         Me.lbLe_codfis.TabIndex = 105
         Me.lbLe_codfis.Text = "Codice Fiscale"
@@ -513,7 +513,7 @@ Partial Public Class FRMCRLEAD
         Me.lbLe_codlead.BackColor = System.Drawing.Color.Transparent
         Me.lbLe_codlead.Location = New System.Drawing.Point(6, 9)
         Me.lbLe_codlead.Name = "lbLe_codlead"
-        Me.lbLe_codlead.SOLNONEXDbField = ""
+        Me.lbLe_codlead.NTSDbField = ""
         Me.lbLe_codlead.Size = New System.Drawing.Size(44, 13)
         Me.lbLe_codlead.TabIndex = 1
         Me.lbLe_codlead.Text = "ID Lead"
@@ -528,9 +528,9 @@ Partial Public Class FRMCRLEAD
         Me.edLe_stato.EditValue = ""
         Me.edLe_stato.Location = New System.Drawing.Point(117, 116)
         Me.edLe_stato.Name = "edLe_stato"
-        Me.edLe_stato.SOLNONEXDbField = ""
-        Me.edLe_stato.SOLNONEXForzaVisZoom = False
-        Me.edLe_stato.SOLNONEXOldValue = ""
+        Me.edLe_stato.NTSDbField = ""
+        Me.edLe_stato.NTSForzaVisZoom = False
+        Me.edLe_stato.NTSOldValue = ""
         Me.edLe_stato.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edLe_stato.Properties.Appearance.Options.UseBackColor = True
         Me.edLe_stato.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
@@ -550,7 +550,7 @@ Partial Public Class FRMCRLEAD
         Me.lbLe_descr1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
         Me.lbLe_descr1.Location = New System.Drawing.Point(5, 31)
         Me.lbLe_descr1.Name = "lbLe_descr1"
-        Me.lbLe_descr1.SOLNONEXDbField = ""
+        Me.lbLe_descr1.NTSDbField = ""
         Me.lbLe_descr1.Size = New System.Drawing.Size(95, 13)
         Me.lbLe_descr1.TabIndex = 4
         Me.lbLe_descr1.Text = "Ragione sociale"
@@ -564,9 +564,9 @@ Partial Public Class FRMCRLEAD
         Me.edLe_prov.EditValue = ""
         Me.edLe_prov.Location = New System.Drawing.Point(398, 94)
         Me.edLe_prov.Name = "edLe_prov"
-        Me.edLe_prov.SOLNONEXDbField = ""
-        Me.edLe_prov.SOLNONEXForzaVisZoom = False
-        Me.edLe_prov.SOLNONEXOldValue = ""
+        Me.edLe_prov.NTSDbField = ""
+        Me.edLe_prov.NTSForzaVisZoom = False
+        Me.edLe_prov.NTSOldValue = ""
         Me.edLe_prov.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edLe_prov.Properties.Appearance.Options.UseBackColor = True
         Me.edLe_prov.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
@@ -586,10 +586,10 @@ Partial Public Class FRMCRLEAD
         Me.edLe_codlead.Enabled = False
         Me.edLe_codlead.Location = New System.Drawing.Point(117, 6)
         Me.edLe_codlead.Name = "edLe_codlead"
-        Me.edLe_codlead.SOLNONEXDbField = ""
-        Me.edLe_codlead.SOLNONEXFormat = "0"
-        Me.edLe_codlead.SOLNONEXForzaVisZoom = False
-        Me.edLe_codlead.SOLNONEXOldValue = ""
+        Me.edLe_codlead.NTSDbField = ""
+        Me.edLe_codlead.NTSFormat = "0"
+        Me.edLe_codlead.NTSForzaVisZoom = False
+        Me.edLe_codlead.NTSOldValue = ""
         Me.edLe_codlead.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edLe_codlead.Properties.Appearance.Options.UseBackColor = True
         Me.edLe_codlead.Properties.Appearance.Options.UseTextOptions = True
@@ -613,9 +613,9 @@ Partial Public Class FRMCRLEAD
         Me.edLe_citta.EditValue = ""
         Me.edLe_citta.Location = New System.Drawing.Point(184, 94)
         Me.edLe_citta.Name = "edLe_citta"
-        Me.edLe_citta.SOLNONEXDbField = ""
-        Me.edLe_citta.SOLNONEXForzaVisZoom = False
-        Me.edLe_citta.SOLNONEXOldValue = ""
+        Me.edLe_citta.NTSDbField = ""
+        Me.edLe_citta.NTSForzaVisZoom = False
+        Me.edLe_citta.NTSOldValue = ""
         Me.edLe_citta.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edLe_citta.Properties.Appearance.Options.UseBackColor = True
         Me.edLe_citta.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
@@ -636,9 +636,9 @@ Partial Public Class FRMCRLEAD
         Me.edLe_descr1.EditValue = ""
         Me.edLe_descr1.Location = New System.Drawing.Point(117, 28)
         Me.edLe_descr1.Name = "edLe_descr1"
-        Me.edLe_descr1.SOLNONEXDbField = ""
-        Me.edLe_descr1.SOLNONEXForzaVisZoom = False
-        Me.edLe_descr1.SOLNONEXOldValue = ""
+        Me.edLe_descr1.NTSDbField = ""
+        Me.edLe_descr1.NTSForzaVisZoom = False
+        Me.edLe_descr1.NTSOldValue = ""
         Me.edLe_descr1.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edLe_descr1.Properties.Appearance.Options.UseBackColor = True
         Me.edLe_descr1.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black
@@ -659,9 +659,9 @@ Partial Public Class FRMCRLEAD
         Me.edLe_cap.EditValue = ""
         Me.edLe_cap.Location = New System.Drawing.Point(117, 94)
         Me.edLe_cap.Name = "edLe_cap"
-        Me.edLe_cap.SOLNONEXDbField = ""
-        Me.edLe_cap.SOLNONEXForzaVisZoom = False
-        Me.edLe_cap.SOLNONEXOldValue = ""
+        Me.edLe_cap.NTSDbField = ""
+        Me.edLe_cap.NTSForzaVisZoom = False
+        Me.edLe_cap.NTSOldValue = ""
         Me.edLe_cap.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edLe_cap.Properties.Appearance.Options.UseBackColor = True
         Me.edLe_cap.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black

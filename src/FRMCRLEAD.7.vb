@@ -18,6 +18,82 @@ Partial Public Class FRMCRLEAD
 #End Region
 
 #Region "Form"
+    Public Overridable Sub InitControls()
+        InitControlsBeginEndInit(Me, False)
+        Try
+            Try
+                ' A missing image file only leaves a button without an icon.
+                tlbNuovo.GlyphPath = oApp.ChildImageDir & "\new.gif"
+                tlbApri.GlyphPath = oApp.ChildImageDir & "\open.gif"
+                tlbSalva.GlyphPath = oApp.ChildImageDir & "\save.gif"
+                tlbRipristina.GlyphPath = oApp.ChildImageDir & "\restore.gif"
+                tlbCancella.GlyphPath = oApp.ChildImageDir & "\delete.gif"
+                tlbZoom.GlyphPath = oApp.ChildImageDir & "\zoom.gif"
+                tlbStampa.GlyphPath = oApp.ChildImageDir & "\print.gif"
+                tlbStampaVideo.GlyphPath = oApp.ChildImageDir & "\preview.gif"
+                tlbGuida.GlyphPath = oApp.ChildImageDir & "\help.gif"
+                tlbEsci.GlyphPath = oApp.ChildImageDir & "\exit.gif"
+            Catch ex As Exception
+            End Try
+            tlbMain.NTSSetToolTip()
+
+            edLe_codlead.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000001, "ID Lead"), "0", -1)
+            edLe_titolo.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000002, "Titolo"), 8, True)
+            edLe_descr1.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000003, "Ragione sociale"), 50, False)
+            edLe_descr2.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000004, "Ragione sociale (seguito)"), 50, True)
+            edLe_indir.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000005, "Indirizzo"), 70, True)
+            edLe_cap.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000006, "C.A.P."), 9, True)
+            edLe_citta.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000007, "Città"), 50, True)
+            edLe_prov.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000008, "Provincia"), 2, True)
+            edLe_stato.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000009, "Stato"), 264, True)
+            edLe_codfis.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000010, "Codice Fiscale"), 16, True)
+            edLe_pariva.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000011, "Partita Iva"), 11, True)
+            edLe_siglaric.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000012, "Sigla di ricerca"), 15, True)
+            edLe_telef.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000013, "Telefono"), 18, True)
+            edLe_faxtlx.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000014, "Fax"), 18, True)
+            edLe_cell.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000015, "Cellulare"), 18, True)
+            edLe_email.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000016, "E-mail"), 100, True)
+            cbLe_usaem.NTSSetParam(oApp.Tr(Me, 128892600000000017, "Mod. corrisp."), "S")
+            edLe_contatt.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000018, "Contatto"), 30, True)
+            cbLe_privacy.NTSSetParam(oApp.Tr(Me, 128892600000000019, "Aut. privacy"), " ")
+            edLe_latitud.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000020, "Latitudine"), 20, True)
+            edLe_longitud.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000021, "Longitudine"), 20, True)
+            edLe_inlavoraz.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000022, "In lavorazione"), 30, True)
+            cbLe_status.NTSSetParam(oApp.Tr(Me, 128892600000000023, "Status"), "P")
+            edLe_acclead.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000024, "Operat. associato"), 19, True)
+            edLe_conto.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000025, "Conto"), 1)
+            edLe_coddest.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000026, "Destinazione diversa"), 2)
+            edLe_zona.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000027, "Zona"), 3)
+            edLe_categ.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000028, "Categoria"), 4)
+            edLe_agente.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000029, "Agente 1"), 5)
+            edLe_agente2.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000030, "Agente 2"), 5)
+            edLe_codcana.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000031, "Canale di vendita"), 6)
+            edLe_codcptr.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000032, "Concorrente principale"), 7)
+            edLe_codpartn.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000033, "Partner"), 8)
+            edLe_codperv.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000034, "Modalità di acquisizione"), 9)
+            edLe_codling.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000035, "Lingua"), 10)
+            edLe_listino.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000036, "Listino"), 11)
+            edLe_clascon.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000037, "Classe di sconto"), 12)
+            edLe_codcamp.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000038, "Campagna"), 13)
+            edLe_capogruppo.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000039, "Lead capogruppo"), 14)
+            edLe_codstco.NTSSetParamTabe(oMenu, oApp.Tr(Me, 128892600000000040, "Status Commerciale"), 15)
+            edLe_note.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000041, "Note"), 100, True)
+            edLe_abi.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000042, "ABI Banca"), "0", 0, 99999)
+            edLe_banc1.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000043, "Banca"), 50, True)
+            edLe_cab.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000044, "CAB Filiale"), "0", 0, 99999)
+            edLe_banc2.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000045, "Filiale"), 50, True)
+            edLe_website.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000046, "Web-site"), 100, True)
+            edLe_webuid.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000047, "UserID Web-site"), 30, True)
+            edLe_webpwd.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000048, "Password Web-site"), 30, True)
+            edLe_note2.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000049, "Note"), 0, True)
+            edLe_notelead.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000050, "Note lead"), 0, True)
+            NTSScriptExec("InitControls", Me, Nothing)
+        Catch ex As Exception
+            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+        InitControlsBeginEndInit(Me, True)
+    End Sub
+
     Public Overridable Sub FRMCRLEAD_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The current company is set before the controls and combos are initialised.

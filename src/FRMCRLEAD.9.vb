@@ -279,102 +279,102 @@ Partial Public Class FRMCRLEAD
         Try
 
             ' Existing bindings are cleared first, so each call starts from an unbound form.
-            SOLNONEXFormClearDataBinding(Me)
+            NTSFormClearDataBinding(Me)
 
-            ' SOLNONEXDbField values take the form "TABLE.column". They only take effect when
-            ' SOLNONEXFormAddDataBinding runs at the end, so new fields must be set above it.
-            edLe_codlead.SOLNONEXDbField = "LEADS.le_codlead"
+            ' NTSDbField values take the form "TABLE.column". They only take effect when
+            ' NTSFormAddDataBinding runs at the end, so new fields must be set above it.
+            edLe_codlead.NTSDbField = "LEADS.le_codlead"
 
-            edLe_titolo.SOLNONEXDbField = "LEADS.le_titolo"
+            edLe_titolo.NTSDbField = "LEADS.le_titolo"
 
-            edLe_descr1.SOLNONEXDbField = "LEADS.le_descr1"
-            edLe_descr2.SOLNONEXDbField = "LEADS.le_descr2"
-            edLe_indir.SOLNONEXDbField = "LEADS.le_indir"
-            edLe_cap.SOLNONEXDbField = "LEADS.le_cap"
-            edLe_citta.SOLNONEXDbField = "LEADS.le_citta"
-            edLe_prov.SOLNONEXDbField = "LEADS.le_prov"
-            edLe_stato.SOLNONEXDbField = "LEADS.le_stato"
+            edLe_descr1.NTSDbField = "LEADS.le_descr1"
+            edLe_descr2.NTSDbField = "LEADS.le_descr2"
+            edLe_indir.NTSDbField = "LEADS.le_indir"
+            edLe_cap.NTSDbField = "LEADS.le_cap"
+            edLe_citta.NTSDbField = "LEADS.le_citta"
+            edLe_prov.NTSDbField = "LEADS.le_prov"
+            edLe_stato.NTSDbField = "LEADS.le_stato"
             ' Each lbXx_ label is bound to the xx_ column matching its code field.
-            lbXx_stato.SOLNONEXDbField = "LEADS.xx_stato"
+            lbXx_stato.NTSDbField = "LEADS.xx_stato"
 
-            edLe_codfis.SOLNONEXDbField = "LEADS.le_codfis"
-            edLe_pariva.SOLNONEXDbField = "LEADS.le_pariva"
-            edLe_siglaric.SOLNONEXDbField = "LEADS.le_siglaric"
+            edLe_codfis.NTSDbField = "LEADS.le_codfis"
+            edLe_pariva.NTSDbField = "LEADS.le_pariva"
+            edLe_siglaric.NTSDbField = "LEADS.le_siglaric"
 
 
-            edLe_telef.SOLNONEXDbField = "LEADS.le_telef"
-            edLe_faxtlx.SOLNONEXDbField = "LEADS.le_faxtlx"
-            edLe_cell.SOLNONEXDbField = "LEADS.le_cell"
-            edLe_email.SOLNONEXDbField = "LEADS.le_email"
-            cbLe_usaem.SOLNONEXDbField = "LEADS.le_usaem"
-            edLe_contatt.SOLNONEXDbField = "LEADS.le_contatt"
-            cbLe_privacy.SOLNONEXDbField = "LEADS.le_privacy"
-            ' Check boxes are bound through their SOLNONEXText member, not directly.
-            ckLe_contattato.SOLNONEXText.SOLNONEXDbField = "LEADS.le_contattato"
-            ckLe_nonint.SOLNONEXText.SOLNONEXDbField = "LEADS.le_nonint"
-            edLe_latitud.SOLNONEXDbField = "LEADS.le_latitud"
-            edLe_longitud.SOLNONEXDbField = "LEADS.le_longitud"
-            edLe_inlavoraz.SOLNONEXDbField = "LEADS.le_inlavoraz"
+            edLe_telef.NTSDbField = "LEADS.le_telef"
+            edLe_faxtlx.NTSDbField = "LEADS.le_faxtlx"
+            edLe_cell.NTSDbField = "LEADS.le_cell"
+            edLe_email.NTSDbField = "LEADS.le_email"
+            cbLe_usaem.NTSDbField = "LEADS.le_usaem"
+            edLe_contatt.NTSDbField = "LEADS.le_contatt"
+            cbLe_privacy.NTSDbField = "LEADS.le_privacy"
+            ' Check boxes are bound through their NTSText member, not directly.
+            ckLe_contattato.NTSText.NTSDbField = "LEADS.le_contattato"
+            ckLe_nonint.NTSText.NTSDbField = "LEADS.le_nonint"
+            edLe_latitud.NTSDbField = "LEADS.le_latitud"
+            edLe_longitud.NTSDbField = "LEADS.le_longitud"
+            edLe_inlavoraz.NTSDbField = "LEADS.le_inlavoraz"
 
-            cbLe_status.SOLNONEXDbField = "LEADS.le_status"
+            cbLe_status.NTSDbField = "LEADS.le_status"
 
-            edLe_conto.SOLNONEXDbField = "LEADS.le_conto"
-            lbXx_conto.SOLNONEXDbField = "LEADS.xx_conto"
-            edLe_coddest.SOLNONEXDbField = "LEADS.le_coddest"
-            lbXx_coddest.SOLNONEXDbField = "LEADS.xx_coddest"
+            edLe_conto.NTSDbField = "LEADS.le_conto"
+            lbXx_conto.NTSDbField = "LEADS.xx_conto"
+            edLe_coddest.NTSDbField = "LEADS.le_coddest"
+            lbXx_coddest.NTSDbField = "LEADS.xx_coddest"
 
-            edLe_zona.SOLNONEXDbField = "LEADS.le_zona"
-            lbXx_zona.SOLNONEXDbField = "LEADS.xx_zona"
-            edLe_categ.SOLNONEXDbField = "LEADS.le_categ"
-            lbXx_categ.SOLNONEXDbField = "LEADS.xx_categ"
-            edLe_zona.SOLNONEXDbField = "LEADS.le_zona"
-            lbXx_zona.SOLNONEXDbField = "LEADS.xx_zona"
-            edLe_agente.SOLNONEXDbField = "LEADS.le_agente"
-            lbXx_agente.SOLNONEXDbField = "LEADS.xx_agente"
-            edLe_agente2.SOLNONEXDbField = "LEADS.le_agente2"
-            lbXx_agente2.SOLNONEXDbField = "LEADS.xx_agente2"
-            edLe_codcana.SOLNONEXDbField = "LEADS.le_codcana"
-            lbXx_codcana.SOLNONEXDbField = "LEADS.xx_codcana"
-            edLe_codcptr.SOLNONEXDbField = "LEADS.le_codcptr"
-            lbXx_codcptr.SOLNONEXDbField = "LEADS.xx_codcptr"
-            edLe_codpartn.SOLNONEXDbField = "LEADS.le_codpartn"
-            lbXx_codpartn.SOLNONEXDbField = "LEADS.xx_codpartn"
-            edLe_codperv.SOLNONEXDbField = "LEADS.le_codperv"
-            lbXx_codperv.SOLNONEXDbField = "LEADS.xx_codperv"
-            edLe_codling.SOLNONEXDbField = "LEADS.le_codling"
-            lbXx_codling.SOLNONEXDbField = "LEADS.xx_codling"
-            edLe_note.SOLNONEXDbField = "LEADS.le_note"
-            edLe_abi.SOLNONEXDbField = "LEADS.le_abi"
-            edLe_banc1.SOLNONEXDbField = "LEADS.le_banc1"
-            edLe_cab.SOLNONEXDbField = "LEADS.le_cab"
-            edLe_banc2.SOLNONEXDbField = "LEADS.le_banc2"
+            edLe_zona.NTSDbField = "LEADS.le_zona"
+            lbXx_zona.NTSDbField = "LEADS.xx_zona"
+            edLe_categ.NTSDbField = "LEADS.le_categ"
+            lbXx_categ.NTSDbField = "LEADS.xx_categ"
+            edLe_zona.NTSDbField = "LEADS.le_zona"
+            lbXx_zona.NTSDbField = "LEADS.xx_zona"
+            edLe_agente.NTSDbField = "LEADS.le_agente"
+            lbXx_agente.NTSDbField = "LEADS.xx_agente"
+            edLe_agente2.NTSDbField = "LEADS.le_agente2"
+            lbXx_agente2.NTSDbField = "LEADS.xx_agente2"
+            edLe_codcana.NTSDbField = "LEADS.le_codcana"
+            lbXx_codcana.NTSDbField = "LEADS.xx_codcana"
+            edLe_codcptr.NTSDbField = "LEADS.le_codcptr"
+            lbXx_codcptr.NTSDbField = "LEADS.xx_codcptr"
+            edLe_codpartn.NTSDbField = "LEADS.le_codpartn"
+            lbXx_codpartn.NTSDbField = "LEADS.xx_codpartn"
+            edLe_codperv.NTSDbField = "LEADS.le_codperv"
+            lbXx_codperv.NTSDbField = "LEADS.xx_codperv"
+            edLe_codling.NTSDbField = "LEADS.le_codling"
+            lbXx_codling.NTSDbField = "LEADS.xx_codling"
+            edLe_note.NTSDbField = "LEADS.le_note"
+            edLe_abi.NTSDbField = "LEADS.le_abi"
+            edLe_banc1.NTSDbField = "LEADS.le_banc1"
+            edLe_cab.NTSDbField = "LEADS.le_cab"
+            edLe_banc2.NTSDbField = "LEADS.le_banc2"
 
-            edLe_listino.SOLNONEXDbField = "LEADS.le_listino"
-            lbXx_listino.SOLNONEXDbField = "LEADS.xx_listino"
-            edLe_clascon.SOLNONEXDbField = "LEADS.le_clascon"
-            lbXx_clascon.SOLNONEXDbField = "LEADS.xx_clascon"
+            edLe_listino.NTSDbField = "LEADS.le_listino"
+            lbXx_listino.NTSDbField = "LEADS.xx_listino"
+            edLe_clascon.NTSDbField = "LEADS.le_clascon"
+            lbXx_clascon.NTSDbField = "LEADS.xx_clascon"
 
-            edLe_codling.SOLNONEXDbField = "LEADS.le_codling"
+            edLe_codling.NTSDbField = "LEADS.le_codling"
 
-            edLe_website.SOLNONEXDbField = "LEADS.le_website"
-            edLe_webuid.SOLNONEXDbField = "LEADS.le_webuid"
-            edLe_webpwd.SOLNONEXDbField = "LEADS.le_webpwd"
+            edLe_website.NTSDbField = "LEADS.le_website"
+            edLe_webuid.NTSDbField = "LEADS.le_webuid"
+            edLe_webpwd.NTSDbField = "LEADS.le_webpwd"
 
-            edLe_codcamp.SOLNONEXDbField = "LEADS.le_codcamp"
-            lbXx_codcamp.SOLNONEXDbField = "LEADS.xx_codcamp"
+            edLe_codcamp.NTSDbField = "LEADS.le_codcamp"
+            lbXx_codcamp.NTSDbField = "LEADS.xx_codcamp"
 
-            edLe_capogruppo.SOLNONEXDbField = "LEADS.le_capogruppo"
-            lbXx_capogruppo.SOLNONEXDbField = "LEADS.xx_capogruppo"
+            edLe_capogruppo.NTSDbField = "LEADS.le_capogruppo"
+            lbXx_capogruppo.NTSDbField = "LEADS.xx_capogruppo"
 
-            edLe_codstco.SOLNONEXDbField = "LEADS.le_codstco"
-            lbXx_codstco.SOLNONEXDbField = "LEADS.xx_codstco"
+            edLe_codstco.NTSDbField = "LEADS.le_codstco"
+            lbXx_codstco.NTSDbField = "LEADS.xx_codstco"
 
-            edLe_note2.SOLNONEXDbField = "LEADS.le_note2"
+            edLe_note2.NTSDbField = "LEADS.le_note2"
 
-            edLe_notelead.SOLNONEXDbField = "LEADS.le_notelead"
+            edLe_notelead.NTSDbField = "LEADS.le_notelead"
 
             ' dcLead supplies the data for every field named above.
-            SOLNONEXFormAddDataBinding(dcLead, Me)
+            NTSFormAddDataBinding(dcLead, Me)
         Catch Err As Exception
             Dim strErr As String = CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
@@ -439,7 +439,7 @@ Partial Public Class FRMCRLEAD
 #End Region 'CaricaCombo
 
 #Region "GestisciEventiEntity"
-    Public Overrides Sub GestisciEventiEntity(ByVal sender As Object, ByRef e As SytaVan.SOLNONEXEventArgs)
+    Public Overrides Sub GestisciEventiEntity(ByVal sender As Object, ByRef e As SytaVan.NTSEventArgs)
         Dim index As Integer = 0
         Dim eventi() As String
         Dim myevent As String

@@ -33,7 +33,7 @@ Partial Public Class FRMCRLEAD_T
                 dtPar.Rows.Add(DittaCorrente, "L", CLN__STD.NTSCInt(dsLead.Tables("LEADS").Rows(dcLead.Position).Item("le_codlead")))
                 'aggiungo la tabella delle righe selezionate ai parametri 
                 clpars.ctlPar1 = dtPar
-                ceColl.SOLNONEXSetParam(oMenu, "", "BNCRLEAD", clpars)
+                ceColl.NTSSetParam(oMenu, "", "BNCRLEAD", clpars)
 
             End If
         Catch ex As Exception

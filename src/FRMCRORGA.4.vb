@@ -58,44 +58,44 @@ Partial Public Class FRMCRORGA
         Try
             ' Bindings are cleared first and added back only at the end, so every call rebuilds
             ' the whole set from the field names below.
-            Me.SOLNONEXFormClearDataBinding(Me)
+            Me.NTSFormClearDataBinding(Me)
 
-            edOg_progr.SOLNONEXDbField = "ORGANIG.og_progr"
-            lbXx_codlead.SOLNONEXDbField = "ORGANIG.xx_codlead"
-            edOg_conto.SOLNONEXDbField = "ORGANIG.og_conto"
-            lbXx_conto.SOLNONEXDbField = "ORGANIG.xx_conto"
-            edOg_coddest.SOLNONEXDbField = "ORGANIG.og_coddest"
-            lbXx_coddest.SOLNONEXDbField = "ORGANIG.xx_coddest"
-            edOg_sede.SOLNONEXDbField = "ORGANIG.og_sede"
-            edOg_divis.SOLNONEXDbField = "ORGANIG.og_divis"
-            edOg_rep.SOLNONEXDbField = "ORGANIG.og_rep"
-            edOg_codruaz.SOLNONEXDbField = "ORGANIG.og_codruaz"
-            lbXx_codruaz.SOLNONEXDbField = "ORGANIG.xx_codruaz"
-            edOg_codcont.SOLNONEXDbField = "ORGANIG.og_codcont"
-            lbXx_codcont.SOLNONEXDbField = "ORGANIG.xx_codcont"
-            edOg_titolo.SOLNONEXDbField = "ORGANIG.og_titolo"
-            edOg_descont.SOLNONEXDbField = "ORGANIG.og_descont"
-            edOg_descont2.SOLNONEXDbField = "ORGANIG.og_descont2"
-            edOg_indir.SOLNONEXDbField = "ORGANIG.og_indir"
-            edOg_cap.SOLNONEXDbField = "ORGANIG.og_cap"
-            edOg_citta.SOLNONEXDbField = "ORGANIG.og_citta"
-            edOg_prov.SOLNONEXDbField = "ORGANIG.og_prov"
-            edOg_stato.SOLNONEXDbField = "ORGANIG.og_stato"
-            lbXx_stato.SOLNONEXDbField = "ORGANIG.xx_stato"
-            edOg_telef.SOLNONEXDbField = "ORGANIG.og_telef"
-            edOg_cell.SOLNONEXDbField = "ORGANIG.og_cell"
-            edOg_fax.SOLNONEXDbField = "ORGANIG.og_fax"
-            edOg_email.SOLNONEXDbField = "ORGANIG.og_email"
-            cbOg_sesso.SOLNONEXDbField = "ORGANIG.og_sesso"
-            edOg_datnasc.SOLNONEXDbField = "ORGANIG.og_datnasc"
-            edOg_dtiniz.SOLNONEXDbField = "ORGANIG.og_dtiniz"
-            edOg_dtfine.SOLNONEXDbField = "ORGANIG.og_dtfine"
-            cbOg_usaem.SOLNONEXDbField = "ORGANIG.og_usaem"
-            edOg_mansioni.SOLNONEXDbField = "ORGANIG.og_mansioni"
+            edOg_progr.NTSDbField = "ORGANIG.og_progr"
+            lbXx_codlead.NTSDbField = "ORGANIG.xx_codlead"
+            edOg_conto.NTSDbField = "ORGANIG.og_conto"
+            lbXx_conto.NTSDbField = "ORGANIG.xx_conto"
+            edOg_coddest.NTSDbField = "ORGANIG.og_coddest"
+            lbXx_coddest.NTSDbField = "ORGANIG.xx_coddest"
+            edOg_sede.NTSDbField = "ORGANIG.og_sede"
+            edOg_divis.NTSDbField = "ORGANIG.og_divis"
+            edOg_rep.NTSDbField = "ORGANIG.og_rep"
+            edOg_codruaz.NTSDbField = "ORGANIG.og_codruaz"
+            lbXx_codruaz.NTSDbField = "ORGANIG.xx_codruaz"
+            edOg_codcont.NTSDbField = "ORGANIG.og_codcont"
+            lbXx_codcont.NTSDbField = "ORGANIG.xx_codcont"
+            edOg_titolo.NTSDbField = "ORGANIG.og_titolo"
+            edOg_descont.NTSDbField = "ORGANIG.og_descont"
+            edOg_descont2.NTSDbField = "ORGANIG.og_descont2"
+            edOg_indir.NTSDbField = "ORGANIG.og_indir"
+            edOg_cap.NTSDbField = "ORGANIG.og_cap"
+            edOg_citta.NTSDbField = "ORGANIG.og_citta"
+            edOg_prov.NTSDbField = "ORGANIG.og_prov"
+            edOg_stato.NTSDbField = "ORGANIG.og_stato"
+            lbXx_stato.NTSDbField = "ORGANIG.xx_stato"
+            edOg_telef.NTSDbField = "ORGANIG.og_telef"
+            edOg_cell.NTSDbField = "ORGANIG.og_cell"
+            edOg_fax.NTSDbField = "ORGANIG.og_fax"
+            edOg_email.NTSDbField = "ORGANIG.og_email"
+            cbOg_sesso.NTSDbField = "ORGANIG.og_sesso"
+            edOg_datnasc.NTSDbField = "ORGANIG.og_datnasc"
+            edOg_dtiniz.NTSDbField = "ORGANIG.og_dtiniz"
+            edOg_dtfine.NTSDbField = "ORGANIG.og_dtfine"
+            cbOg_usaem.NTSDbField = "ORGANIG.og_usaem"
+            edOg_mansioni.NTSDbField = "ORGANIG.og_mansioni"
 
             ' This runs last, after every control has its ORGANIG field name, and binds them all
             ' to dcOrga.
-            Me.SOLNONEXFormAddDataBinding(dcOrga, Me)
+            Me.NTSFormAddDataBinding(dcOrga, Me)
 
         Catch ex As Exception
             Dim Msg As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
@@ -144,7 +144,7 @@ Partial Public Class FRMCRORGA
         End Try
     End Sub
 
-    Public Overrides Sub GestisciEventiEntity(ByVal sender As Object, ByRef e As SOLNONEXEventArgs)
+    Public Overrides Sub GestisciEventiEntity(ByVal sender As Object, ByRef e As NTSEventArgs)
         ' Only events raised by this form's own context go on to the base handler and the parsing
         ' below; any other event returns at once.
         If IsMyThrowRemoteEvent() = False Then Exit Sub

@@ -1,0 +1,11 @@
+''' <summary>A toolbar menu.</summary>
+Public Class NTSBarSubItem
+    Inherits DevExpress.XtraBars.BarSubItem
+
+    ''' <summary>The image file of the menu.</summary>
+    Public WriteOnly Property GlyphPath As String
+        Set(ByVal value As String)
+            Glyph = Image.FromFile(value)
+        End Set
+    End Property
+End Class

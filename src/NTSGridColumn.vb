@@ -1,0 +1,59 @@
+Imports DevExpress.XtraEditors.Repository
+
+''' <summary>A column of a grid: its label, length, whether it is required, its lookup, check values, and whether it can be edited.</summary>
+Public Class NTSGridColumn
+    Inherits DevExpress.XtraGrid.Columns.GridColumn
+
+    Public NTSRepositoryComboBox As RepositoryItemComboBox
+    Public NTSRepositoryItemCheck As RepositoryItemCheckEdit
+    Public NTSRepositoryItemMemo As RepositoryItemMemoEdit
+    Public NTSRepositoryItemText As RepositoryItemTextEdit
+    Public NTSEtichetta As String = ""
+    Public NTSMaxLen As Integer = 0
+    Public NTSRichiesto As Boolean = False
+    Public NTSZoom As String = ""
+    Public NTSCheckValue As String = Nothing
+    Public NTSUnCheckValue As String = Nothing
+
+    ''' <summary>False locks the column's cells.</summary>
+    Public Property Enabled As Boolean
+        Get
+            Return OptionsColumn.AllowEdit
+        End Get
+        Set(ByVal value As Boolean)
+            OptionsColumn.AllowEdit = value
+            If GridViewColumn IsNot Nothing Then GridViewColumn.ReadOnly = Not value
+        End Set
+    End Property
+
+    ''' <summary>A text column: its label, its length, and whether it may stay empty.</summary>
+    Public Sub NTSSetParamSTR(ByVal oMenu As CLE__MENU, ByVal strEtichetta As String, ByVal nMaxLen As Integer, ByVal bAccettaVuoto As Boolean)
+        NTSEtichetta = strEtichetta
+        NTSMaxLen = nMaxLen
+        NTSRichiesto = Not bAccettaVuoto
+    End Sub
+
+    ''' <summary>A check column that stores strCheck when checked and strUnCheck when not.</summary>
+    Public Sub NTSSetParamCHK(ByVal oMenu As CLE__MENU, ByVal strEtichetta As String, ByVal strCheck As String, ByVal strUnCheck As String)
+        NTSEtichetta = strEtichetta
+        NTSCheckValue = strCheck
+        NTSUnCheckValue = strUnCheck
+    End Sub
+
+    Public Sub NTSSetRichiesto()
+        NTSRichiesto = True
+    End Sub
+
+    Public Sub NTSSetParamZoom(ByVal strZoom As String)
+        NTSZoom = strZoom
+    End Sub
+
+    Public Overrides Function CreateGridViewColumn() As DataGridViewColumn
+        If NTSCheckValue IsNot Nothing Then
+            Return New DataGridViewCheckBoxColumn With {.TrueValue = NTSCheckValue, .FalseValue = NTSUnCheckValue}
+        End If
+        Dim c As New DataGridViewTextBoxColumn
+        If NTSMaxLen > 0 Then c.MaxInputLength = NTSMaxLen
+        Return c
+    End Function
+End Class

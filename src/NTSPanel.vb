@@ -1,0 +1,6 @@
+''' <summary>A panel.</summary>
+Public Class NTSPanel
+    Inherits DevExpress.XtraEditors.PanelControl
+
+    Public NTSActiveTrasparency As Boolean = False
+End Class

@@ -1,0 +1,84 @@
+Imports System.Threading
+
+' The tests run one at a time: they share the database and the windows' display.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>The application of the tests: it keeps the messages the windows show and gives the answers queued in Risposte (Yes when none is).</summary>
+Public Class AppDiProva
+    Inherits CLE__APP
+
+    Public ReadOnly Messaggi As New List(Of String)
+    Public ReadOnly Risposte As New Queue(Of DialogResult)
+
+    Public Overrides Function MsgBoxShow(ByVal strText As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon, ByVal defaultButton As MessageBoxDefaultButton) As DialogResult
+        Messaggi.Add(strText)
+        If buttons = MessageBoxButtons.OK Then Return DialogResult.OK
+        Return If(Risposte.Count > 0, Risposte.Dequeue(), DialogResult.Yes)
+    End Function
+End Class
+
+Public Module Aiuti
+    ''' <summary>Empties the data the tests write, and runs the body of a test on a thread of its own for its windows.</summary>
+    Public Sub Esegui(ByVal corpo As Action)
+        For Each t As String In {"organig", "anaext", "acclead", "numeraz", "registro", "socpost"}
+            Sql("DELETE FROM " & t)
+        Next
+        Sql("DELETE FROM leads WHERE le_codlead <> -1")
+        Dim errore As Exception = Nothing
+        Dim th As New Thread(Sub()
+                                 Try
+                                     corpo()
+                                 Catch ex As Exception
+                                     errore = ex
+                                 Finally
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                         f.Dispose()
+                                     Next
+                                 End Try
+                             End Sub)
+        th.SetApartmentState(ApartmentState.STA)
+        th.Start()
+        th.Join()
+        If errore IsNot Nothing Then Throw New Exception(errore.ToString)
+    End Sub
+
+    Public Function Sql(ByVal strSQL As String, ByVal ParamArray valori() As Object) As DataTable
+        Return New CLE__MENU(New CLE__APP).oCleComm.Query(strSQL, valori)
+    End Function
+
+    ''' <summary>Lets the windows handle what waits for them.</summary>
+    Public Sub Attendi(Optional ByVal nVolte As Integer = 5)
+        For i As Integer = 1 To nVolte
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Next
+    End Sub
+
+    ''' <summary>The program's start: the lead window run through the menu, with the call parameter string strParam.</summary>
+    Public Function ApriFinestra(ByVal oApp As AppDiProva, Optional ByVal strForm As String = "FRMCRLEAD", Optional ByVal strParam As String = "") As Object
+        Dim wnd As Form = New CLE__MENU(oApp).RunChild("SytaVan", strForm, "", oApp.Ditta, "", "", Nothing, strParam, False, True)
+        Attendi()
+        Return wnd
+    End Function
+
+    ''' <summary>Runs azione on the first window of type T that opens from now on, such as a modal dialog.</summary>
+    Public Sub QuandoAperta(Of T As Form)(ByVal azione As Action(Of T))
+        Dim tm As New Windows.Forms.Timer With {.Interval = 30}
+        AddHandler tm.Tick, Sub()
+                                Dim f As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                If f Is Nothing Then Return
+                                tm.Stop()
+                                tm.Dispose()
+                                azione(f)
+                            End Sub
+        tm.Start()
+    End Sub
+
+    ''' <summary>Types strTesto into a field as the operator does: focus, text, then the focus moves on.</summary>
+    Public Sub Scrivi(ByVal ed As Control, ByVal strTesto As String, Optional ByVal prossimo As Control = Nothing)
+        ed.Focus()
+        ed.Text = strTesto
+        If prossimo IsNot Nothing Then prossimo.Focus()
+        Attendi(2)
+    End Sub
+End Module
