@@ -34,6 +34,16 @@ Public Class FRM__CHIL
 
     Protected Overrides Sub OnActivated(ByVal e As EventArgs)
         MyBase.OnActivated(e)
+        AttivataPrimaVolta()
+    End Sub
+
+    ''' <summary>Where no window manager activates windows, being shown counts as being activated.</summary>
+    Protected Overrides Sub OnShown(ByVal e As EventArgs)
+        MyBase.OnShown(e)
+        AttivataPrimaVolta()
+    End Sub
+
+    Private Sub AttivataPrimaVolta()
         If bActivatedFirst Then Return
         bActivatedFirst = True
         RaiseEvent ActivatedFirst(Me, EventArgs.Empty)

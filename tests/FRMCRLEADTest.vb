@@ -44,4 +44,130 @@ Public Class FRMCRLEADTest
                    Assert.Equal(0, Sql("SELECT * FROM leads WHERE le_codlead > 0").Rows.Count)
                End Sub)
     End Sub
+
+    ''' <summary>A saved lead, with a contact and an operator, as the window writes them.</summary>
+    Public Shared Sub LeadDiProva(ByVal lCodlead As Integer, ByVal strDescr As String, Optional ByVal lConto As Integer = 0)
+        Sql("INSERT INTO leads (codditt, le_codlead, le_descr1, le_citta, le_conto, le_stato) VALUES ('PROVA', @p0, @p1, 'Milano', @p2, 'I')", lCodlead, strDescr, lConto)
+        Sql("INSERT INTO organig (codditt, og_progr, og_codlead, og_descont, og_email) VALUES ('PROVA', @p0, @p1, 'Verdi', 'verdi@example.com')", lCodlead * 10, lCodlead)
+        Sql("INSERT INTO acclead (codditt, opcr_codlead, opcr_opnome) VALUES ('PROVA', @p0, 'Admin')", lCodlead)
+    End Sub
+
+    ''' <summary>Opens the lead lCodlead with Apri, through the selection dialog.</summary>
+    Public Shared Sub ApriLead(ByVal wnd As Object, ByVal lCodlead As Integer)
+        QuandoAperta(Of FRMCRAPLE)(Sub(dlg)
+                                       Scrivi(dlg.edCodlead, lCodlead.ToString, dlg.cmdOk)
+                                       dlg.cmdOk.PerformClick()
+                                   End Sub)
+        wnd.tlbApri.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub L3_D1_ApriTramiteLaSelezioneMostraIlLead()
+        Esegui(Sub()
+                   LeadDiProva(7, "Beta Spa")
+                   Dim oApp As New AppDiProva
+                   Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
+                   Dim strDescr As String = ""
+                   QuandoAperta(Of FRMCRAPLE)(Sub(dlg)
+                                                  Scrivi(dlg.edCodlead, "7", dlg.cmdOk)
+                                                  strDescr = dlg.lbXx_codlead.Text
+                                                  dlg.cmdOk.PerformClick()
+                                              End Sub)
+                   wnd.tlbApri.PerformClick()
+                   Assert.Equal("Beta Spa", strDescr)
+                   Assert.Equal("Beta Spa", wnd.edLe_descr1.Text)
+                   Assert.Equal("Italia", wnd.lbXx_stato.Text)
+                   Assert.Equal(1, wnd.grvOrga.GridControl.Grid.Rows.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub D1_D2_D3_LaSelezioneRifiutaCodiciSconosciutiONonPositivi()
+        Esegui(Sub()
+                   Dim oApp As New AppDiProva
+                   Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
+                   Dim strDopo As String = ""
+                   Dim bAncoraAperta As Boolean
+                   QuandoAperta(Of FRMCRAPLE)(Sub(dlg)
+                                                  Scrivi(dlg.edCodlead, "99", dlg.cmdOk)
+                                                  strDopo = dlg.edCodlead.Text
+                                                  dlg.cmdOk.PerformClick()
+                                                  bAncoraAperta = dlg.Visible
+                                                  dlg.cmdAnnulla.PerformClick()
+                                              End Sub)
+                   wnd.tlbApri.PerformClick()
+                   Assert.Equal("0", strDopo)
+                   Assert.True(bAncoraAperta)
+                   Assert.Contains("Lead '99' inesistente.", oApp.Messaggi)
+                   Assert.Contains("Indicare un Codice Lead valido.", oApp.Messaggi)
+                   Assert.False(wnd.tsLead.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L3_UnCodiceSconosciutoDatoAllaFinestraELeadInesistente()
+        Esegui(Sub()
+                   Dim oApp As New AppDiProva
+                   ApriFinestra(oApp, "FRMCRLEAD", "APRI;99")
+                   Assert.Contains("Lead inesistente.", oApp.Messaggi)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L6_RipristinaChiedeEScartaLeModifiche()
+        Esegui(Sub()
+                   LeadDiProva(7, "Beta Spa")
+                   Dim oApp As New AppDiProva
+                   Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
+                   ApriLead(wnd, 7)
+                   Scrivi(wnd.edLe_descr1, "Cambiato", wnd.edLe_titolo)
+                   wnd.tlbRipristina.PerformClick()
+                   Assert.Contains("Ripristinare le modifiche apportate?", oApp.Messaggi)
+                   Assert.False(wnd.tsLead.Visible)
+                   Assert.Equal("Beta Spa", wnd.dsLead.Tables("LEADS").Rows(0)!le_descr1)
+                   Assert.Equal("Beta Spa", Sql("SELECT le_descr1 FROM leads WHERE le_codlead = 7").Rows(0)(0))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L7_CancellaChiedeEEliminaIlLeadEISuoiContatti()
+        Esegui(Sub()
+                   LeadDiProva(7, "Beta Spa")
+                   Dim oApp As New AppDiProva
+                   Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
+                   ApriLead(wnd, 7)
+                   wnd.tlbCancella.PerformClick()
+                   Assert.Contains("Confermare la cancellazione del Lead e degli eventuali contatti collegati?", oApp.Messaggi)
+                   Assert.Equal(0, Sql("SELECT * FROM leads WHERE le_codlead = 7").Rows.Count)
+                   Assert.Equal(0, Sql("SELECT * FROM organig WHERE og_codlead = 7").Rows.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L7_CancellaRifiutaUnLeadCollegatoAUnConto()
+        Esegui(Sub()
+                   LeadDiProva(8, "Cliente Srl", 1001)
+                   Dim oApp As New AppDiProva
+                   Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
+                   ApriLead(wnd, 8)
+                   wnd.tlbCancella.PerformClick()
+                   Assert.Contains("collegato all'Anagrafica Clienti", String.Join("|", oApp.Messaggi))
+                   Assert.Equal(1, Sql("SELECT * FROM leads WHERE le_codlead = 8").Rows.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L22_EsciSalvaEChiude()
+        Esegui(Sub()
+                   LeadDiProva(7, "Beta Spa")
+                   Dim oApp As New AppDiProva
+                   Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
+                   ApriLead(wnd, 7)
+                   Scrivi(wnd.edLe_telef, "011 555")
+                   wnd.tlbEsci.PerformClick()
+                   Attendi()
+                   Assert.True(wnd.IsDisposed OrElse Not wnd.Visible)
+                   Assert.Equal("011 555", Sql("SELECT le_telef FROM leads WHERE le_codlead = 7").Rows(0)(0))
+               End Sub)
+    End Sub
 End Class
