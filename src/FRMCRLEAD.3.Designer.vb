@@ -621,6 +621,7 @@ Partial Class FRMCRLEAD
         Me.cmdConto.Size = New System.Drawing.Size(75, 27)
         Me.cmdConto.TabIndex = 636
         Me.cmdConto.Text = "Conto"
+        Me.cmdConto.Visible = False
         '
         'fmSitoWeb
         '

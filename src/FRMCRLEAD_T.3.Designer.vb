@@ -567,6 +567,7 @@ Partial Class FRMCRLEAD_T
         Me.cmdConto.Size = New System.Drawing.Size(75, 27)
         Me.cmdConto.TabIndex = 637
         Me.cmdConto.Text = "Conto"
+        Me.cmdConto.Visible = False
         '
         'fmPage2Left
         '
