@@ -61,7 +61,7 @@ Public Module CLN__STD
     ''' <summary>Opens a file or an address with the program the machine has for it; under Mono an address goes to xdg-open.</summary>
     Public Sub NTSProcessStart(ByVal strFile As String, ByVal strArgs As String)
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso strFile.Contains(":") Then
-            Process.Start("xdg-open", """" & strFile & """")
+            Process.Start(New ProcessStartInfo("xdg-open", """" & strFile & """") With {.UseShellExecute = False})
         Else
             Process.Start(strFile, strArgs)
         End If

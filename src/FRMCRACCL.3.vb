@@ -161,7 +161,7 @@ Partial Public Class FRMCRACCL
    Public Overridable Sub tlbGuida_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) _
    Handles tlbGuida.ItemClick
       '------------------------------------------------------------
-      SendKeys.Send("{F1}")
+      NTSGuida()
       '------------------------------------------------------------
    End Sub
 

@@ -580,8 +580,8 @@ Partial Public Class FRMCRLEAD
     End Sub
 
     Public Overridable Sub tlbGuida_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbGuida.ItemClick
-        ' Help is raised by simulating the F1 key.
-        SendKeys.SendWait("{F1}")
+        ' Help is asked for as the F1 key does (Mono's SendKeys sends P for {F1}).
+        NTSGuida()
     End Sub
 
     Public Overridable Sub tlbEsci_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbEsci.ItemClick

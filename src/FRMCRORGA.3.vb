@@ -362,8 +362,8 @@ Partial Public Class FRMCRORGA
 
 
     Public Overridable Sub tlbGuida_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbGuida.ItemClick
-        ' F1 is simulated so the form's standard help handling runs.
-        System.Windows.Forms.SendKeys.SendWait("{F1}")
+        ' The form's standard help runs, as the F1 key does (Mono's SendKeys sends P for {F1}).
+        NTSGuida()
     End Sub
 
     Public Overridable Sub tlbEsci_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbEsci.ItemClick

@@ -57,11 +57,16 @@ Public Class FRM__CHIL
     ''' <summary>F1 shows the help of the window.</summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.F1 Then
-            NTSHelpViewer.Mostra(Me)
+            NTSGuida()
             Return True
         End If
         Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
+
+    ''' <summary>Shows the help of the window.</summary>
+    Public Sub NTSGuida()
+        NTSHelpViewer.Mostra(Me)
+    End Sub
 
     ''' <summary>Shows the message an entity sends; a message whose event starts with INFO is information, any other an error.</summary>
     Public Overridable Sub GestisciEventiEntity(ByVal sender As Object, ByRef e As NTSEventArgs)

@@ -82,3 +82,40 @@ Public Module Aiuti
         Attendi(2)
     End Sub
 End Module
+
+Public Module Esterni
+    Private ReadOnly strCartella As String = IO.Path.Combine(IO.Path.GetTempPath(), "sytavan-xdg")
+    Private ReadOnly strAperto As String = IO.Path.Combine(strCartella, "aperto.txt")
+    Private bPronto As Boolean = False
+
+    ''' <summary>Runs azione with an xdg-open of the test's own on the PATH, and returns the address it was handed ("" for none).</summary>
+    Public Function IndirizzoAperto(ByVal azione As Action) As String
+        If Not bPronto Then
+            bPronto = True
+            IO.Directory.CreateDirectory(strCartella)
+            Dim strScript As String = IO.Path.Combine(strCartella, "xdg-open")
+            IO.File.WriteAllText(strScript, "#!/bin/sh" & vbLf & "printf '%s' ""$1"" > """ & strAperto & """.tmp && mv """ & strAperto & ".tmp"" """ & strAperto & """" & vbLf)
+            Process.Start("chmod", "+x """ & strScript & """").WaitForExit()
+            Environment.SetEnvironmentVariable("PATH", strCartella & ":" & Environment.GetEnvironmentVariable("PATH"))
+        End If
+        IO.File.Delete(strAperto)
+        azione()
+        For i As Integer = 1 To 100
+            If IO.File.Exists(strAperto) Then Return IO.File.ReadAllText(strAperto)
+            Threading.Thread.Sleep(50)
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>What the stand-in module window T showed, opened modal by azione, which it then closes.</summary>
+    Public Function DatiDelModulo(Of T As NTSModulo)(ByVal azione As Action) As String
+        Dim strDati As String = ""
+        QuandoAperta(Of T)(Sub(w)
+                               strDati = w.txtDati.Text
+                               w.Close()
+                           End Sub)
+        azione()
+        Attendi()
+        Return strDati
+    End Function
+End Module

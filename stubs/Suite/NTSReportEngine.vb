@@ -20,6 +20,18 @@ Public NotInheritable Class NTSReportEngine
         End Function
     End Class
 
+    ''' <summary>The window that shows a print on screen.</summary>
+    Public Class Anteprima
+        Inherits Form
+
+        Public ReadOnly txtStampa As New TextBox With {.Multiline = True, .ReadOnly = True, .Dock = DockStyle.Fill}
+
+        Public Sub New()
+            ClientSize = New Size(520, 200)
+            Controls.Add(txtStampa)
+        End Sub
+    End Class
+
     Private Shared ReadOnly oLavori As New List(Of LavoroStampa)
 
     ''' <summary>The folder the printer destination writes to.</summary>
@@ -41,14 +53,9 @@ Public NotInheritable Class NTSReportEngine
     Public Shared Sub Stampa(ByVal nHandle As Integer)
         Dim l As LavoroStampa = Lavoro(nHandle)
         If l.nDestin = 0 Then
-            Using wnd As New Form, tb As New TextBox
+            Using wnd As New Anteprima
                 wnd.Text = l.strTitolo
-                wnd.ClientSize = New Size(520, 200)
-                tb.Multiline = True
-                tb.ReadOnly = True
-                tb.Dock = DockStyle.Fill
-                tb.Text = l.ToString
-                wnd.Controls.Add(tb)
+                wnd.txtStampa.Text = l.ToString
                 wnd.ShowDialog()
             End Using
         Else

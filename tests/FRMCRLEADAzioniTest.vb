@@ -1,0 +1,206 @@
+''' <summary>The lead window's actions: other modules, web, e-mail, map, Skype, print, printer setup, help.</summary>
+Public Class FRMCRLEADAzioniTest
+
+    Private Shared Function LeadAperto(ByVal oApp As AppDiProva, Optional ByVal lConto As Integer = 0) As FRMCRLEAD
+        FRMCRLEADTest.LeadDiProva(7, "Beta Spa", lConto)
+        Sql("UPDATE leads SET le_email = 'info@beta.example', le_website = 'www.beta.example', le_indir = 'Via Roma 1' WHERE le_codlead = 7")
+        Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
+        FRMCRLEADTest.ApriLead(wnd, 7)
+        Return wnd
+    End Function
+
+    Private Shared Sub Opzione(ByVal strProgramma As String, ByVal strSezione As String, ByVal strChiave As String, ByVal strValore As String)
+        Sql("INSERT INTO registro VALUES (@p0, @p1, '.', @p2, @p3)", strProgramma, strSezione, strChiave, strValore)
+    End Sub
+
+    <Fact>
+    Public Sub L9_LeEstensioniSiModificanoESiSalvanoColLead()
+        Esegui(Sub()
+                   Opzione("BS--CLIE", "OPZIONI", "GestAnaExt", "1")
+                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Assert.True(wnd.tlbEstensioni.Enabled)
+                   QuandoAperta(Of FRM__ANEX)(Sub(w)
+                                                  Dim dt As DataTable = CType(w.grDati.DataSource, DataTable)
+                                                  Dim r As DataRow = dt.NewRow()
+                                                  r!ae_campo = "Settore"
+                                                  r!ae_valore = "Edilizia"
+                                                  dt.Rows.Add(r)
+                                                  w.Close()
+                                              End Sub)
+                   wnd.tlbEstensioni.PerformClick()
+                   Assert.True(wnd.Salva(False))
+                   Assert.Equal("Edilizia", Sql("SELECT ae_valore FROM anaext WHERE ae_tipo = 'L' AND ae_codice = 7 AND ae_campo = 'Settore'").Rows(0)(0))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L9_SenzaLOpzioneLeEstensioniSonoSpente()
+        Esegui(Sub()
+                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Assert.False(wnd.tlbEstensioni.Enabled)
+                   Assert.Null(wnd.tlbEstensioni.ItemShortcut)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L10_L11_OggettiEDatiAssistenzaColLead_RifiutatiSuUnLeadNuovo()
+        Esegui(Sub()
+                   Dim oApp As New AppDiProva
+                   Dim wnd As FRMCRLEAD = LeadAperto(oApp)
+                   Assert.Contains("strParam: APRI§R§0§7", DatiDelModulo(Of CLS__AOLE)(Sub() wnd.tlbOle.PerformClick()))
+                   Assert.Contains("strParam: 04;000000007;000000000;", DatiDelModulo(Of CLSCSSTAA)(Sub() wnd.tlbDatiAssistenza.PerformClick()))
+                   wnd.tlbRipristina.PerformClick()
+                   wnd.tlbNuovo.PerformClick()
+                   wnd.tlbOle_ItemClick(Nothing, Nothing)
+                   wnd.tlbDatiAssistenza_ItemClick(Nothing, Nothing)
+                   Assert.Contains("Salvare il Lead prima di accedere agli oggetti associati", oApp.Messaggi)
+                   Assert.Contains("Salvare il Lead prima di accedere alla visualizzazione dei dati assistenza", oApp.Messaggi)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L13_RuoliCollegatiDelContattoSoloConLOpzione()
+        Esegui(Sub()
+                   Dim oApp As New AppDiProva
+                   Dim wnd As FRMCRLEAD = LeadAperto(oApp)
+                   wnd.tlbRuoliMultipli.PerformClick()
+                   Assert.Contains("Funzionalità disponibile attivando l'opzione di registro 'OPZIONI\AttivaRuoliMultipli'", oApp.Messaggi)
+                   Opzione("OPZIONI", ".", "AttivaRuoliMultipli", "1")
+                   Assert.Contains("dPar1: 70", DatiDelModulo(Of FRM__ORRU)(Sub() wnd.tlbRuoliMultipli.PerformClick()))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L14_IlSitoWebSiApreConHttp()
+        Esegui(Sub()
+                   Dim oApp As New AppDiProva
+                   Dim wnd As FRMCRLEAD = LeadAperto(oApp)
+                   Assert.Equal("http://www.beta.example", IndirizzoAperto(Sub() wnd.tlbInternetWeb.PerformClick()))
+                   wnd.tsLead.SelectedTabPageIndex = 1
+                   Scrivi(wnd.edLe_website, "ab", wnd.edLe_webuid)
+                   wnd.tlbInternetWeb.PerformClick()
+                   Assert.Contains("Manca sito Web oppure nome sito non valido.", oApp.Messaggi)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L15_EmailAlLeadConAttivitaEAlContattoDellaGriglia()
+        Esegui(Sub()
+                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Assert.Equal("mailto:info@beta.example", IndirizzoAperto(Sub() wnd.tlbEmail.PerformClick()))
+                   Dim att As FRMCRCRAC = Application.OpenForms.OfType(Of FRMCRCRAC).Single
+                   Assert.StartsWith("000000001;000000000;000000000;", att.oCallParams.strParam)
+                   Assert.Equal(1, Sql("SELECT nu_valore FROM numeraz WHERE nu_tipo = 'C7'").Rows(0)(0))
+                   wnd.grOrga.Grid.Focus()
+                   Assert.Equal("mailto:verdi@example.com", IndirizzoAperto(Sub() wnd.tlbEmail.PerformClick()))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L15_L16_ConLaMailIntegrataSiComponeESiVedonoLeEmailScambiate()
+        Esegui(Sub()
+                   Opzione("OPZIONI", ".", "UsaEmailIntegrata", "1")
+                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Assert.True(wnd.tlbEmailScambiate.Visible)
+                   wnd.tlbEmail.PerformClick()
+                   Assert.Equal("info@beta.example", Application.OpenForms.OfType(Of FRMEMWMAI).Single.oCallParams.strPar3)
+                   wnd.tlbEmailScambiate.PerformClick()
+                   Dim cons As FRMEMCMAI = Application.OpenForms.OfType(Of FRMEMCMAI).Single
+                   Assert.Equal("7", cons.oCallParams.strPar1)
+                   Assert.Equal("Lead", cons.oCallParams.strPar3)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L17_LaMappaDaCoordinateODaCittaStatoEIndirizzo()
+        Esegui(Sub()
+                   Dim oApp As New AppDiProva
+                   Dim wnd As FRMCRLEAD = LeadAperto(oApp)
+                   Assert.Equal("http://maps.google.it/maps?q=%20Milano%20Italia%20Via Roma 1", IndirizzoAperto(Sub() wnd.tlbGoogleMaps.PerformClick()))
+                   wnd.tsLead.SelectedTabPageIndex = 1
+                   Scrivi(wnd.edLe_latitud, "45,07", wnd.edLe_longitud)
+                   Scrivi(wnd.edLe_longitud, "7,68", wnd.edLe_latitud)
+                   Assert.Equal("http://maps.google.it/maps?q=45.07,7.68", IndirizzoAperto(Sub() wnd.tlbGoogleMaps.PerformClick()))
+                   Scrivi(wnd.edLe_latitud, "", wnd.edLe_longitud)
+                   wnd.tsLead.SelectedTabPageIndex = 0
+                   Scrivi(wnd.edLe_citta, "", wnd.edLe_indir)
+                   wnd.tlbGoogleMaps.PerformClick()
+                   Assert.Contains("Specificare la città (oppure latitudine e longitudine) per poter procedere alla localizzazione", oApp.Messaggi)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L18_SkypeDelLeadSalvato()
+        Esegui(Sub()
+                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   wnd.tlbSkype.PerformClick()
+                   Dim sk As FRM__SKYP = Application.OpenForms.OfType(Of FRM__SKYP).Single
+                   Assert.Equal(7, sk.oCallParams.dPar1)
+                   Assert.Equal("L", sk.oCallParams.strPar1)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L19_StampaEStampaAVideoDelLead()
+        Esegui(Sub()
+                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   NTSReportEngine.CartellaStampa = IO.Path.GetTempPath()
+                   Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "BSCRLEAD.txt")
+                   IO.File.Delete(strFile)
+                   wnd.tlbStampa.PerformClick()
+                   Assert.Contains("Selezione: {leads.codditt} = 'PROVA' And {leads.le_codlead} = 7", IO.File.ReadAllText(strFile))
+                   Dim strVideo As String = ""
+                   QuandoAperta(Of NTSReportEngine.Anteprima)(Sub(w)
+                                                                  strVideo = w.txtStampa.Text
+                                                                  w.Close()
+                                                              End Sub)
+                   wnd.tlbStampaVideo.PerformClick()
+                   Assert.Contains("Report: BSCRLEAD.RPT", strVideo)
+                   Assert.Contains("Titolo: Stampa dati Leads", strVideo)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L20_ImpostaStampanteMostraLaScelta()
+        Esegui(Sub()
+                   Dim wnd As FRMCRLEAD = ApriFinestra(New AppDiProva)
+                   Dim dlg As Form = Nothing
+                   Dim tm As New Windows.Forms.Timer With {.Interval = 50}
+                   AddHandler tm.Tick, Sub()
+                                           dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not f Is wnd)
+                                           If dlg Is Nothing Then Return
+                                           tm.Stop()
+                                           dlg.Close()
+                                       End Sub
+                   tm.Start()
+                   wnd.tlbImpostaStampante.PerformClick()
+                   Assert.NotNull(dlg)
+                   Assert.Empty(CType(wnd.oApp, AppDiProva).Messaggi)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L21_LaGuidaDellaFinestra()
+        Esegui(Sub()
+                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Dim strGuida As String = ""
+                   QuandoAperta(Of NTSHelpViewer)(Sub(w)
+                                                      strGuida = w.lbArgomento.Text
+                                                      w.Close()
+                                                  End Sub)
+                   wnd.tlbGuida.PerformClick()
+                   Attendi()
+                   Assert.Equal("Guida di FRMCRLEAD: GESTIONE LEADS", strGuida)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L24_IlBottoneContoApreIlCliente()
+        Esegui(Sub()
+                   Opzione("BSCRLEAD", "OPZIONI", "VisLeadConto", "1")
+                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva, 1001)
+                   wnd.tsLead.SelectedTabPageIndex = 1
+                   Assert.Contains("strParam: APRI;C;1001", DatiDelModulo(Of FRM__CLIE)(Sub() wnd.cmdConto.PerformClick()))
+               End Sub)
+    End Sub
+End Class
