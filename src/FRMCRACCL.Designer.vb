@@ -171,6 +171,7 @@ Partial Class FRMCRACCL
     Me.opcr_opnome.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
     Me.opcr_opnome.Caption = "Operatore"
     Me.opcr_opnome.Enabled = True
+    Me.opcr_opnome.FieldName = "opcr_opnome"
     Me.opcr_opnome.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
     Me.opcr_opnome.Name = "opcr_opnome"
     Me.opcr_opnome.NTSRepositoryComboBox = Nothing

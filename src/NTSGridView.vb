@@ -72,7 +72,7 @@ Public Class NTSGridView
     ''' <summary>Adds a row and puts the grid on it.</summary>
     Public Function NTSNuovo(ByVal strColonna As String) As Boolean
         If Not NTSAllowInsert OrElse BindingSource Is Nothing Then Return False
-        BindingSource.AddNew()
+        BindingSource.Position = BindingSource.IndexOf(BindingSource.AddNew())
         GridControl.Grid.Focus()
         Return True
     End Function

@@ -174,7 +174,7 @@ CREATE TABLE tabcscl (codditt varchar(12) NOT NULL, tb_codcscl integer NOT NULL,
 CREATE TABLE tabcamp (codditt varchar(12) NOT NULL, tb_codcamp integer NOT NULL, tb_descamp varchar(50) NOT NULL, PRIMARY KEY (codditt, tb_codcamp));
 
 -- The company PROVA: the operator of the settings, the fictitious lead -1, and a few lookup rows.
-INSERT INTO operat VALUES ('PROVA', 'Admin', 'Amministratore', 'N', ''), ('PROVA', 'Rossi', 'Mario Rossi', 'S', 'CRM');
+INSERT INTO operat VALUES ('PROVA', 'Admin', 'Amministratore', 'N', ''), ('PROVA', 'Rossi', 'Mario Rossi', 'S', 'CRM'), ('PROVA', 'Bianchi', 'Anna Bianchi', 'N', '');
 INSERT INTO leads (codditt, le_codlead, le_descr1) VALUES ('PROVA', -1, 'Lead fittizio');
 INSERT INTO tabstat VALUES ('PROVA', 'I', 'Italia'), ('PROVA', 'F', 'Francia'), ('PROVA', 'D', 'Germania');
 INSERT INTO comuni VALUES ('PROVA', 'F205', 'Milano', '20121', 'MI'), ('PROVA', 'H501', 'Roma', '00118', 'RM'), ('PROVA', 'L219', 'Torino', '10121', 'TO');
