@@ -95,9 +95,7 @@ Public Class CLECRLEAD
             If dt.Columns.Contains(a(0)) AndAlso Not dt.Columns.Contains(a(2)) Then dt.Columns.Add(a(2), GetType(String)).DefaultValue = ""
         Next
         For Each dr As DataRow In dt.Rows
-            For Each c As DataColumn In dt.Columns
-                Decodifica(dr, c.ColumnName, dr(c))
-            Next
+            DecodificaRiga(dr)
         Next
         dt.AcceptChanges()
         AddHandler dt.ColumnChanging, AddressOf Tabella_ColumnChanging
@@ -105,6 +103,13 @@ Public Class CLECRLEAD
         AddHandler dt.TableNewRow, AddressOf Tabella_TableNewRow
         Return ds
     End Function
+
+    ''' <summary>Fills the descriptions of the codes of a row.</summary>
+    Private Sub DecodificaRiga(ByVal dr As DataRow)
+        For Each c As DataColumn In dr.Table.Columns
+            Decodifica(dr, c.ColumnName, dr(c))
+        Next
+    End Sub
 
     ''' <summary>Looks up the code oValore of column strColonna; fills its description and says whether it is known (an empty code is).</summary>
     Private Function Decodifica(ByVal dr As DataRow, ByVal strColonna As String, ByVal oValore As Object) As Boolean
@@ -275,6 +280,7 @@ Public Class CLECRLEAD
                 dr!og_tipork = If(lConto = 0, "L", "I")
                 dr!og_conto = lConto
                 dr!og_coddest = lCoddest
+                DecodificaRiga(dr)
                 ds.Tables("ORGANIG").Rows.Add(dr)
             End If
             dsOrgaEdit = ds

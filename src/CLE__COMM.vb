@@ -127,12 +127,14 @@ Public Class CLE__COMM
         Return " WHERE " & String.Join(" AND ", parti)
     End Function
 
-    ''' <summary>A new row of dt with empty values: "" for text, 0 for numbers, no date.</summary>
+    ''' <summary>A new row of dt with empty values: "" for text, 0 for numbers, 01/01/1900 for dates.</summary>
     Public Shared Function NuovaRiga(ByVal dr As DataRow) As DataRow
         For Each c As DataColumn In dr.Table.Columns
             If c.DataType Is GetType(String) Then
                 dr(c) = ""
-            ElseIf c.DataType IsNot GetType(Date) Then
+            ElseIf c.DataType Is GetType(Date) Then
+                dr(c) = NTSCDate("")
+            Else
                 dr(c) = 0
             End If
         Next

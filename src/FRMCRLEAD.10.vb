@@ -48,7 +48,15 @@ Partial Public Class FRMCRLEAD
                 cpar.bPar2 = True
                 cpar.bPar4 = False
 
-                oMenu.RunChild("SytaVan", "FRM__ORGA", "", DittaCorrente, "", "BN__ORGA", cpar, "", True, True)
+                Dim wndOrga As FRMCRORGA = NTSNewFormModal("FRMCRORGA")
+                wndOrga.Init(oMenu, cpar, DittaCorrente, Nothing)
+                wndOrga.lProgr = lOrganig
+                wndOrga.lConto = NTSCInt(edLe_conto.Text)
+                wndOrga.lCoddest = NTSCInt(edLe_coddest.Text)
+                wndOrga.lCodlead = NTSCInt(edLe_codlead.Text)
+                wndOrga.InitEntity(oCleLead)
+                wndOrga.ShowDialog()
+                wndOrga.Dispose()
 
                 ' bPar2 is sent as True. Saving happens only when the child form has set it to
                 ' False.

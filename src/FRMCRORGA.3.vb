@@ -295,7 +295,7 @@ Partial Public Class FRMCRORGA
         Dim strAzienda As String
         Dim strEmailAddress As String
         strDtAdsc = "01011900"
-        strEmailAddress = ""
+        strEmailAddress = Me.edOg_email.Text
         strAzienda = ""
 
         Dim lId As Integer = 0
@@ -316,12 +316,11 @@ Partial Public Class FRMCRORGA
                     strEmailAddress = "nome_utente@dominio..."
                 End If
 
-                cCldp.strPar3 = Me.edOg_email.Text
+                cCldp.strPar3 = strEmailAddress
 
                 Me.oMenu.RunChild("SytaVan", "FRMEMWMAI", Me.oApp.Tr(Me, 128992049516638268, "Composizione e-mail"), strAzienda, "", "BNEMWMAI", cCldp, "", False, True)
 
             Else
-                If dtAppoggio.Rows.Count > 0 Then
                     If strCreaAttivitàInvioEmail = "P" Or strCreaAttivitàInvioEmail = "S" Then
                         If strAzienda = "" Then strAzienda = Me.DittaCorrente
 
@@ -350,7 +349,6 @@ Partial Public Class FRMCRORGA
                     Else
                         NTSProcessStart("mailto:" + strEmailAddress, "")
                     End If
-                End If
 
             End If
 

@@ -190,7 +190,10 @@ Public Class FRM__CHIL
     ''' that column of the current record of bs. A control writes its value when it is validated.
     ''' </summary>
     Public Sub NTSFormAddDataBinding(ByVal bs As BindingSource, ByVal frm As Control)
-        If Not oBindingSources.Contains(bs) Then oBindingSources.Add(bs)
+        If Not oBindingSources.Contains(bs) Then
+            oBindingSources.Add(bs)
+            AddHandler bs.ListChanged, Sub(s, e) NTSRileggi(bs)
+        End If
         Dim dt As DataTable = TryCast(bs.DataSource, DataTable)
         For Each c As Control In NTSControlli(frm)
             Dim strField As String = ""
@@ -212,7 +215,10 @@ Public Class FRM__CHIL
             Dim b As New Binding(strProp, bs, col.ColumnName, True, DataSourceUpdateMode.Never)
             b.NullValue = ""
             If col.DataType Is GetType(String) Then b.DataSourceNullValue = ""
-            If col.DataType Is GetType(Date) Then b.FormatString = "dd/MM/yyyy"
+            If col.DataType Is GetType(Date) Then
+                AddHandler b.Format, Sub(s, e) If TypeOf e.Value Is Date Then e.Value = CDate(e.Value).ToString("dd/MM/yyyy")
+                AddHandler b.Parse, Sub(s, e) e.Value = NTSCDate(e.Value)
+            End If
             c.DataBindings.Add(b)
             RemoveHandler c.Validated, AddressOf Campo_Validated
             AddHandler c.Validated, AddressOf Campo_Validated
@@ -235,6 +241,7 @@ Public Class FRM__CHIL
             Dim strValore As String = If(TypeOf oValore Is Date, CDate(oValore).ToString("dd/MM/yyyy"), NTSCStr(oValore))
             If NTSCStr(CallByName(ctrl, b.PropertyName, CallType.Get)) = strValore Then Continue For
             b.WriteValue()
+            CType(b.DataSource, BindingSource).EndEdit()
             NTSRileggi(CType(b.DataSource, BindingSource))
         Next
     End Sub

@@ -18,6 +18,17 @@ Public Class AppDiProva
 End Class
 
 Public Module Aiuti
+    ''' <summary>The tests' own database, loaded by the test command.</summary>
+    Public Const strConnessione As String = "Host=localhost;Port=5432;Database=sytavan_test;Username=sytavan;Password=sytavan"
+
+    ''' <summary>The menu of oApp, on the tests' database.</summary>
+    Public Function Menu(ByVal oApp As CLE__APP) As CLE__MENU
+        Dim oMenu As New CLE__MENU(oApp)
+        oMenu.oCleComm = New CLE__COMM(strConnessione)
+        NTSZOOM.oCleComm = oMenu.oCleComm
+        Return oMenu
+    End Function
+
     ''' <summary>Empties the data the tests write, and runs the body of a test on a thread of its own for its windows.</summary>
     Public Sub Esegui(ByVal corpo As Action)
         For Each t As String In {"organig", "anaext", "acclead", "numeraz", "registro", "socpost"}
@@ -43,7 +54,7 @@ Public Module Aiuti
     End Sub
 
     Public Function Sql(ByVal strSQL As String, ByVal ParamArray valori() As Object) As DataTable
-        Return New CLE__MENU(New CLE__APP).oCleComm.Query(strSQL, valori)
+        Return New CLE__COMM(strConnessione).Query(strSQL, valori)
     End Function
 
     ''' <summary>Lets the windows handle what waits for them.</summary>
@@ -56,7 +67,7 @@ Public Module Aiuti
 
     ''' <summary>The program's start: the lead window run through the menu, with the call parameter string strParam.</summary>
     Public Function ApriFinestra(ByVal oApp As AppDiProva, Optional ByVal strForm As String = "FRMCRLEAD", Optional ByVal strParam As String = "") As Object
-        Dim wnd As Form = New CLE__MENU(oApp).RunChild("SytaVan", strForm, "", oApp.Ditta, "", "", Nothing, strParam, False, True)
+        Dim wnd As Form = Menu(oApp).RunChild("SytaVan", strForm, "", oApp.Ditta, "", "", Nothing, strParam, False, True)
         Attendi()
         Return wnd
     End Function

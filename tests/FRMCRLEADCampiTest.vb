@@ -122,7 +122,7 @@ Public Class FRMCRLEADCampiTest
                    dt.Rows.Add("Gamma Srl", "Roma", "06 123")
                    Dim oParam As New CLE__CLDP With {.ctlPar1 = dt.Rows(0)}
                    Dim oApp As New AppDiProva
-                   Dim wnd As FRMCRLEAD = New CLE__MENU(oApp).RunChild("SytaVan", "FRMCRLEAD", "", "", "", "", oParam, "NUOV", False, True)
+                   Dim wnd As FRMCRLEAD = Menu(oApp).RunChild("SytaVan", "FRMCRLEAD", "", "", "", "", oParam, "NUOV", False, True)
                    Attendi()
                    Assert.Equal("Gamma Srl", wnd.edLe_descr1.Text)
                    Assert.Equal("06 123", wnd.edLe_faxtlx.Text)
@@ -148,7 +148,7 @@ Public Class FRMCRLEADCampiTest
                    Sql("INSERT INTO acclead VALUES ('PROVA', 7, 'Rossi', 'S', 'N')")
                    Dim oApp As New AppDiProva
                    oApp.User.Nome = "Rossi"
-                   Dim oMenu As New CLE__MENU(oApp)
+                   Dim oMenu As CLE__MENU = Menu(oApp)
                    Dim bCrm As Boolean, strUtente As String = "", s2 As String = "", strProfilo As String = "", s4 As String = ""
                    Assert.True(oMenu.IsCrmUser("PROVA", bCrm, strUtente, s2, strProfilo, s4))
                    Assert.Equal("CRM", strProfilo)
@@ -189,7 +189,7 @@ Public Class FRMCRLEADCampiTest
     <Fact>
     Public Sub LeOpzioniVengonoDalRegistroOppureDalDefault()
         Esegui(Sub()
-                   Dim oMenu As New CLE__MENU(New AppDiProva)
+                   Dim oMenu As CLE__MENU = Menu(New AppDiProva)
                    Assert.Equal("X", oMenu.GetSettingBus("OPZIONI", ".", ".", "Assente", "X", "", "X"))
                    Sql("INSERT INTO registro VALUES ('OPZIONI', '.', '.', 'Presente', 'Y')")
                    Assert.Equal("Y", oMenu.GetSettingBus("OPZIONI", ".", ".", "Presente", "X", "", "X"))

@@ -81,9 +81,9 @@ CREATE TABLE organig (
     og_fax varchar(18) NOT NULL DEFAULT '',
     og_email varchar(100) NOT NULL DEFAULT '',
     og_sesso varchar(1) NOT NULL DEFAULT '',
-    og_datnasc date,
-    og_dtiniz date,
-    og_dtfine date,
+    og_datnasc date NOT NULL DEFAULT '1900-01-01',
+    og_dtiniz date NOT NULL DEFAULT '1900-01-01',
+    og_dtfine date NOT NULL DEFAULT '1900-01-01',
     og_usaem varchar(1) NOT NULL DEFAULT '',
     og_mansioni text NOT NULL DEFAULT '',
     PRIMARY KEY (codditt, og_progr)
