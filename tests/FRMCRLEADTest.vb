@@ -114,6 +114,16 @@ Public Class FRMCRLEADTest
     End Sub
 
     <Fact>
+    Public Sub L4_ApriLeadFittizio()
+        Esegui(Sub()
+                   Dim wnd As FRMCRLEAD = ApriFinestra(New AppDiProva)
+                   wnd.tlbApriFittizio.PerformClick()
+                   Assert.Equal("-1", wnd.edLe_codlead.Text)
+                   Assert.Equal("Lead fittizio", wnd.edLe_descr1.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub L6_RipristinaChiedeEScartaLeModifiche()
         Esegui(Sub()
                    LeadDiProva(7, "Beta Spa")

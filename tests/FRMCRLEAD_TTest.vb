@@ -1,0 +1,151 @@
+''' <summary>The lead window in the touch layout: the lead jobs from its toolbar, menus and contact buttons.</summary>
+Public Class FRMCRLEAD_TTest
+
+    Private Shared Function LeadAperto(ByVal oApp As AppDiProva) As FRMCRLEAD_T
+        FRMCRLEADTest.LeadDiProva(7, "Beta Spa", 1001)
+        Sql("UPDATE leads SET le_website = 'www.beta.example', le_email = 'info@beta.example' WHERE le_codlead = 7")
+        Dim wnd As FRMCRLEAD_T = ApriFinestra(oApp, "FRMCRLEAD_T")
+        FRMCRLEADTest.ApriLead(wnd, 7)
+        Return wnd
+    End Function
+
+    <Fact>
+    Public Sub T1_NuovoSalvaRipristinaFittizioEdEsci()
+        Esegui(Sub()
+                   Dim oApp As New AppDiProva
+                   Dim wnd As FRMCRLEAD_T = ApriFinestra(oApp, "FRMCRLEAD_T")
+                   Assert.True(wnd.tlbNuovo.Enabled)
+                   Assert.False(wnd.tsLead.Visible)
+                   wnd.tlbNuovo.PerformClick()
+                   Scrivi(wnd.edLe_descr1, "Delta Srl", wnd.edLe_titolo)
+                   wnd.tlbSalva.PerformClick()
+                   Assert.Equal("Delta Srl", Sql("SELECT le_descr1 FROM leads WHERE le_codlead = 1").Rows(0)(0))
+                   Scrivi(wnd.edLe_descr1, "Cambiato", wnd.edLe_titolo)
+                   wnd.tlbRipristina.PerformClick()
+                   Assert.False(wnd.tsLead.Visible)
+                   wnd.tlbApriFittizio.PerformClick()
+                   Assert.Equal("Lead fittizio", wnd.edLe_descr1.Text)
+                   wnd.tlbEsci.PerformClick()
+                   Assert.True(wnd.IsDisposed OrElse Not wnd.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub T1_ApriZoomContoECancellaRifiutata()
+        Esegui(Sub()
+                   Sql("INSERT INTO registro VALUES ('BSCRLEAD', 'OPZIONI', '.', 'VisLeadConto', '1')")
+                   Dim oApp As New AppDiProva
+                   Dim wnd As FRMCRLEAD_T = LeadAperto(oApp)
+                   Assert.Equal("Beta Spa", wnd.edLe_descr1.Text)
+                   Assert.Equal("Bonifico 30 gg", wnd.lbXxPagaConto.Text)
+                   Assert.False(wnd.edLe_descr1.Enabled)
+                   wnd.tsLead.SelectedTabPageIndex = 1
+                   Assert.Contains("strParam: APRI;C;1001", DatiDelModulo(Of FRM__CLIE)(Sub() wnd.cmdConto.PerformClick()))
+                   wnd.edLe_codpartn.Focus()
+                   QuandoAperta(Of NTSZOOM)(Sub(z)
+                                                z.grZoom.CurrentCell = z.grZoom.Rows(0).Cells(0)
+                                                z.cmdOk.PerformClick()
+                                            End Sub)
+                   wnd.tlbZoom.PerformClick()
+                   Assert.Equal("Partner Beta", wnd.lbXx_codpartn.Text)
+                   wnd.tlbCancella.PerformClick()
+                   Assert.Contains("collegato all'Anagrafica Clienti", String.Join("|", oApp.Messaggi))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub T1_ContattiDaiBottoniDellaScheda()
+        Esegui(Sub()
+                   Dim oApp As New AppDiProva
+                   Dim wnd As FRMCRLEAD_T = LeadAperto(oApp)
+                   wnd.tsLead.SelectedTab = wnd.tsPage4
+                   QuandoAperta(Of FRMCRORGA)(Sub(w)
+                                                  Attendi()
+                                                  Scrivi(w.edOg_descont, "Neri", w.edOg_descont2)
+                                                  w.tlbEsci.PerformClick()
+                                              End Sub)
+                   wnd.cmdContNuovo.PerformClick()
+                   Assert.Equal(2, wnd.grOrga.Grid.Rows.Count)
+                   Dim strApri As String = ""
+                   QuandoAperta(Of FRMCRORGA)(Sub(w)
+                                                  Attendi()
+                                                  strApri = w.edOg_descont.Text
+                                                  w.Close()
+                                              End Sub)
+                   wnd.tsLead.SelectedTab = wnd.tsPage4
+                   wnd.cmdContApri.PerformClick()
+                   Assert.Equal("Neri", strApri)
+                   wnd.tsLead.SelectedTab = wnd.tsPage4
+                   wnd.cmdContRuoli.PerformClick()
+                   Assert.Contains("Funzionalità disponibile attivando l'opzione di registro 'OPZIONI\AttivaRuoliMultipli'", oApp.Messaggi)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub T1_EstensioniOggettiAssistenzaWebEmailMappaSkype()
+        Esegui(Sub()
+                   Sql("INSERT INTO registro VALUES ('BS--CLIE', 'OPZIONI', '.', 'GestAnaExt', '1')")
+                   Dim wnd As FRMCRLEAD_T = LeadAperto(New AppDiProva)
+                   Assert.Contains("strPar1: L", DatiDelModulo(Of FRM__ANEX)(Sub() wnd.tlbEstensioni.PerformClick()))
+                   Assert.Contains("strParam: APRI§R§0§7", DatiDelModulo(Of CLS__AOLE)(Sub() wnd.tlbOle.PerformClick()))
+                   Assert.Contains("strParam: 04;000000007;000001001;", DatiDelModulo(Of CLSCSSTAA)(Sub() wnd.tlbDatiAssistenza.PerformClick()))
+                   Assert.Equal("http://www.beta.example", IndirizzoAperto(Sub() wnd.tlbInternetWeb.PerformClick()))
+                   Assert.Equal("mailto:info@beta.example", IndirizzoAperto(Sub() wnd.tlbEmail.PerformClick()))
+                   Assert.StartsWith("http://maps.google.it/maps?q=%20Milano", IndirizzoAperto(Sub() wnd.tlbGoogleMaps.PerformClick()))
+                   wnd.tlbSkype.PerformClick()
+                   Assert.Equal(7, Application.OpenForms.OfType(Of FRM__SKYP).Single.oCallParams.dPar1)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub T1_EmailScambiateConLaMailIntegrata()
+        Esegui(Sub()
+                   Sql("INSERT INTO registro VALUES ('OPZIONI', '.', '.', 'UsaEmailIntegrata', '1')")
+                   Dim wnd As FRMCRLEAD_T = LeadAperto(New AppDiProva)
+                   wnd.tlbEmailScambiate.PerformClick()
+                   Assert.Equal("7", Application.OpenForms.OfType(Of FRMEMCMAI).Single.oCallParams.strPar1)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub T1_StampaAnteprimaStampanteGuidaEOperatori()
+        Esegui(Sub()
+                   Dim wnd As FRMCRLEAD_T = LeadAperto(New AppDiProva)
+                   NTSReportEngine.CartellaStampa = IO.Path.GetTempPath()
+                   IO.File.Delete(IO.Path.Combine(IO.Path.GetTempPath(), "BSCRLEAD.txt"))
+                   wnd.tlbStampa.PerformClick()
+                   Assert.True(IO.File.Exists(IO.Path.Combine(IO.Path.GetTempPath(), "BSCRLEAD.txt")))
+                   Dim bAnteprima, bGuida, bOperatori As Boolean
+                   QuandoAperta(Of NTSReportEngine.Anteprima)(Sub(w)
+                                                                  bAnteprima = True
+                                                                  w.Close()
+                                                              End Sub)
+                   wnd.tlbStampaVideo.PerformClick()
+                   Dim dlg As Form = Nothing
+                   Dim tm As New Windows.Forms.Timer With {.Interval = 50}
+                   AddHandler tm.Tick, Sub()
+                                           dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not f Is wnd)
+                                           If dlg Is Nothing Then Return
+                                           tm.Stop()
+                                           dlg.Close()
+                                       End Sub
+                   tm.Start()
+                   wnd.tlbImpostaStampante.PerformClick()
+                   QuandoAperta(Of NTSHelpViewer)(Sub(w)
+                                                      bGuida = w.lbArgomento.Text.StartsWith("Guida di FRMCRLEAD_T")
+                                                      w.Close()
+                                                  End Sub)
+                   wnd.tlbGuida.PerformClick()
+                   QuandoAperta(Of FRMCRACCL)(Sub(w)
+                                                  Attendi()
+                                                  bOperatori = w.grAccl.Grid.Rows.Count = 1
+                                                  w.Close()
+                                              End Sub)
+                   wnd.cmdAcclead.PerformClick()
+                   Assert.True(bAnteprima)
+                   Assert.NotNull(dlg)
+                   Assert.True(bGuida)
+                   Assert.True(bOperatori)
+               End Sub)
+    End Sub
+End Class
