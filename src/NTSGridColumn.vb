@@ -50,10 +50,24 @@ Public Class NTSGridColumn
 
     Public Overrides Function CreateGridViewColumn() As DataGridViewColumn
         If NTSCheckValue IsNot Nothing Then
-            Return New DataGridViewCheckBoxColumn With {.TrueValue = NTSCheckValue, .FalseValue = NTSUnCheckValue}
+            Return New DataGridViewCheckBoxColumn With {.CellTemplate = New CellaCheck, .TrueValue = NTSCheckValue, .FalseValue = NTSUnCheckValue}
         End If
         Dim c As New DataGridViewTextBoxColumn
         If NTSMaxLen > 0 Then c.MaxInputLength = NTSMaxLen
         Return c
     End Function
+
+    ''' <summary>A check cell over a text column: checked when it holds TrueValue; it writes TrueValue or FalseValue.</summary>
+    Private Class CellaCheck
+        Inherits DataGridViewCheckBoxCell
+
+        Protected Overrides Function GetValue(ByVal rowIndex As Integer) As Object
+            Return NTSCStr(MyBase.GetValue(rowIndex)) = NTSCStr(TrueValue)
+        End Function
+
+        Protected Overrides Function SetValue(ByVal rowIndex As Integer, ByVal value As Object) As Boolean
+            If TypeOf value Is Boolean Then value = If(CBool(value), TrueValue, FalseValue)
+            Return MyBase.SetValue(rowIndex, value)
+        End Function
+    End Class
 End Class

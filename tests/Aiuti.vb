@@ -85,6 +85,37 @@ Public Module Aiuti
         tm.Start()
     End Sub
 
+    ''' <summary>Runs comando, which opens the modal window T, and azione on that window, then closes it; a failure of azione fails the test.</summary>
+    Public Sub NellaFinestra(Of T As Form)(ByVal comando As Action, ByVal azione As Action(Of T))
+        Dim errore As Exception = Nothing
+        QuandoAperta(Of T)(Sub(w)
+                               Try
+                                   Attendi()
+                                   azione(w)
+                               Catch ex As Exception
+                                   errore = ex
+                               End Try
+                               If Not w.IsDisposed Then w.Dispose()
+                           End Sub)
+        comando()
+        If errore IsNot Nothing Then Throw errore
+    End Sub
+
+    ''' <summary>Runs comando, which opens a dialog of the platform over wnd, closes that dialog, and returns it.</summary>
+    Public Function DialogoChiuso(ByVal wnd As Form, ByVal comando As Action) As Form
+        Dim dlg As Form = Nothing
+        Dim tm As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not f Is wnd)
+                                If dlg Is Nothing Then Return
+                                tm.Stop()
+                                dlg.Close()
+                            End Sub
+        tm.Start()
+        comando()
+        Return dlg
+    End Function
+
     ''' <summary>Types strTesto into a field as the operator does: focus, text, then the focus moves on.</summary>
     Public Sub Scrivi(ByVal ed As Control, ByVal strTesto As String, Optional ByVal prossimo As Control = Nothing)
         ed.Focus()

@@ -8,18 +8,7 @@ Public Class FRMCRACCLTest
         Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
         FRMCRLEADTest.ApriLead(wnd, 7)
         wnd.oCleLead.bAccmod = bAccmod
-        Dim errore As Exception = Nothing
-        QuandoAperta(Of FRMCRACCL)(Sub(w)
-                                       Try
-                                           Attendi()
-                                           azione(w)
-                                       Catch ex As Exception
-                                           errore = ex
-                                       End Try
-                                       If Not w.IsDisposed Then w.Dispose()
-                                   End Sub)
-        wnd.cmdAcclead.PerformClick()
-        If errore IsNot Nothing Then Throw errore
+        NellaFinestra(Of FRMCRACCL)(Sub() wnd.cmdAcclead.PerformClick(), azione)
     End Sub
 
     Private Shared Function Riga(ByVal w As FRMCRACCL, ByVal strOperatore As String) As DataRowView
@@ -43,6 +32,8 @@ Public Class FRMCRACCLTest
                                                        Riga(w, "Rossi")
                                                        Assert.Equal("N", w.grvAccl.GetFocusedRowCellValue(w.opcr_crmmod))
                                                        Assert.Equal("Rossi", w.grAccl.Grid.CurrentRow.Cells(0).FormattedValue)
+                                                       Assert.Equal(True, w.grAccl.Grid.CurrentRow.Cells(1).Value)
+                                                       Assert.Equal(False, w.grAccl.Grid.CurrentRow.Cells(2).Value)
                                                        Assert.False(w.opcr_opnome.Enabled)
                                                    End Sub)
                End Sub)

@@ -164,16 +164,7 @@ Public Class FRMCRLEADAzioniTest
     Public Sub L20_ImpostaStampanteMostraLaScelta()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD = ApriFinestra(New AppDiProva)
-                   Dim dlg As Form = Nothing
-                   Dim tm As New Windows.Forms.Timer With {.Interval = 50}
-                   AddHandler tm.Tick, Sub()
-                                           dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not f Is wnd)
-                                           If dlg Is Nothing Then Return
-                                           tm.Stop()
-                                           dlg.Close()
-                                       End Sub
-                   tm.Start()
-                   wnd.tlbImpostaStampante.PerformClick()
+                   Dim dlg As Form = DialogoChiuso(wnd, Sub() wnd.tlbImpostaStampante.PerformClick())
                    Assert.NotNull(dlg)
                    Assert.Empty(CType(wnd.oApp, AppDiProva).Messaggi)
                End Sub)

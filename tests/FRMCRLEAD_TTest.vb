@@ -121,16 +121,7 @@ Public Class FRMCRLEAD_TTest
                                                                   w.Close()
                                                               End Sub)
                    wnd.tlbStampaVideo.PerformClick()
-                   Dim dlg As Form = Nothing
-                   Dim tm As New Windows.Forms.Timer With {.Interval = 50}
-                   AddHandler tm.Tick, Sub()
-                                           dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not f Is wnd)
-                                           If dlg Is Nothing Then Return
-                                           tm.Stop()
-                                           dlg.Close()
-                                       End Sub
-                   tm.Start()
-                   wnd.tlbImpostaStampante.PerformClick()
+                   Dim dlg As Form = DialogoChiuso(wnd, Sub() wnd.tlbImpostaStampante.PerformClick())
                    QuandoAperta(Of NTSHelpViewer)(Sub(w)
                                                       bGuida = w.lbArgomento.Text.StartsWith("Guida di FRMCRLEAD_T")
                                                       w.Close()

@@ -6,18 +6,7 @@ Public Class FRMCRORGATest
         FRMCRLEADTest.LeadDiProva(7, "Beta Spa")
         Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
         FRMCRLEADTest.ApriLead(wnd, 7)
-        Dim errore As Exception = Nothing
-        QuandoAperta(Of FRMCRORGA)(Sub(w)
-                                       Try
-                                           Attendi()
-                                           azione(w)
-                                       Catch ex As Exception
-                                           errore = ex
-                                       End Try
-                                       If Not w.IsDisposed Then w.Dispose()
-                                   End Sub)
-        comando(wnd)
-        If errore IsNot Nothing Then Throw errore
+        NellaFinestra(Of FRMCRORGA)(Sub() comando(wnd), azione)
         Return wnd
     End Function
 

@@ -222,10 +222,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
+        ''' <summary>The value of the column's field in the focused row's record.</summary>
         Public Function GetFocusedRowCellValue(ByVal column As GridColumn) As Object
             Dim n As Integer = FocusedRowHandle
-            If n < 0 OrElse column.GridViewColumn Is Nothing Then Return Nothing
-            Return GridControl.Grid.Rows(n).Cells(column.GridViewColumn.Index).Value
+            If n < 0 Then Return Nothing
+            Dim drv As System.Data.DataRowView = TryCast(GridControl.Grid.Rows(n).DataBoundItem, System.Data.DataRowView)
+            If drv Is Nothing Then Return GridControl.Grid.Rows(n).Cells(column.GridViewColumn.Index).Value
+            Return drv(column.FieldName)
         End Function
 
         Protected Overrides Sub OnGridControlSet(ByVal grid As DataGridView)
