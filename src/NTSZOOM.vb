@@ -37,6 +37,13 @@ Public Class NTSZOOM
         AddHandler grZoom.CellDoubleClick, Sub(s, e) If e.RowIndex >= 0 Then DialogResult = DialogResult.OK
     End Sub
 
+    ''' <summary>Enter picks the current row, also when the grid has the focus.</summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        If keyData <> Keys.Enter Then Return MyBase.ProcessCmdKey(msg, keyData)
+        DialogResult = DialogResult.OK
+        Return True
+    End Function
+
     ''' <summary>Shows the lookup strZoom of the company strDitta, restricted to the type oParam.strTipo where the table has one.</summary>
     Public Shared Sub ZoomStrIn(ByVal strZoom As String, ByVal strDitta As String, ByVal oParam As CLE__PATB)
         Dim info() As String = CLE__COMM.InfoTabella(strZoom)
