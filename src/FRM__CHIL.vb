@@ -192,6 +192,7 @@ Public Class FRM__CHIL
     Public Sub NTSFormAddDataBinding(ByVal bs As BindingSource, ByVal frm As Control)
         If Not oBindingSources.Contains(bs) Then
             oBindingSources.Add(bs)
+            ' Any change of the records, by a field, the entity or a restore, shows them again.
             AddHandler bs.ListChanged, Sub(s, e) NTSRileggi(bs)
         End If
         Dim dt As DataTable = TryCast(bs.DataSource, DataTable)
@@ -230,8 +231,9 @@ Public Class FRM__CHIL
     End Sub
 
     ''' <summary>
-    ''' Writes the value of ctrl into the record when it differs from the record's, then shows the
-    ''' record again: the entity may have refused the value or filled a description.
+    ''' Writes the value of ctrl into the record when it differs from the record's, and commits it; the
+    ''' change of the record shows it again (see NTSFormAddDataBinding), as the entity may have refused
+    ''' the value or filled a description.
     ''' </summary>
     Private Sub NTSScriviBinding(ByVal ctrl As Control)
         For Each b As Binding In ctrl.DataBindings
@@ -242,7 +244,6 @@ Public Class FRM__CHIL
             If NTSCStr(CallByName(ctrl, b.PropertyName, CallType.Get)) = strValore Then Continue For
             b.WriteValue()
             CType(b.DataSource, BindingSource).EndEdit()
-            NTSRileggi(CType(b.DataSource, BindingSource))
         Next
     End Sub
 
@@ -255,7 +256,7 @@ Public Class FRM__CHIL
         Next
     End Sub
 
-    ''' <summary>Writes oValore into the column of the current record that ctrl is bound to, and shows the record again.</summary>
+    ''' <summary>Writes oValore into the column of the current record that ctrl is bound to; the change of the record shows it again.</summary>
     Public Sub NTSScriviCampo(ByVal ctrl As Control, ByVal oValore As Object)
         For Each b As Binding In ctrl.DataBindings
             Dim drv As DataRowView = TryCast(CType(b.DataSource, BindingSource).Current, DataRowView)
@@ -263,7 +264,6 @@ Public Class FRM__CHIL
             Dim col As DataColumn = drv.Row.Table.Columns(b.BindingMemberInfo.BindingField)
             If col.DataType IsNot GetType(String) AndAlso NTSCStr(oValore).Trim = "" Then oValore = If(col.DataType Is GetType(Date), DBNull.Value, CObj(0))
             drv.Row(col) = oValore
-            NTSRileggi(CType(b.DataSource, BindingSource))
         Next
     End Sub
 
