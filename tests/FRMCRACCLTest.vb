@@ -23,6 +23,15 @@ Public Class FRMCRACCLTest
         Return Nothing
     End Function
 
+    ''' <summary>Ticks or clears the check cell of column nColonna in the current row as a click does, leaving its edit open.</summary>
+    Private Shared Sub Spunta(ByVal w As FRMCRACCL, ByVal nColonna As Integer, ByVal bValore As Boolean)
+        Dim g As DataGridView = w.grAccl.Grid
+        g.CurrentCell = g.CurrentRow.Cells(nColonna)
+        g.BeginEdit(True)
+        CType(g.CurrentCell, DataGridViewCheckBoxCell).EditingCellFormattedValue = bValore
+        g.NotifyCurrentCellDirty(True)
+    End Sub
+
     <Fact>
     Public Sub L23_A1_LaGrigliaMostraGliOperatoriConVisibilitaEModifica()
         Esegui(Sub()
@@ -132,6 +141,57 @@ Public Class FRMCRACCLTest
                    Assert.True(bAperta)
                    Assert.Contains("Indicare l'operatore.", oApp.Messaggi)
                    Assert.Equal("S", Sql("SELECT opcr_crmmod FROM acclead WHERE opcr_opnome = 'Rossi'").Rows(0)(0))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A3_A4_A5_A8_NessunErroreDopoSalvaRipristinaCancellaEdEsci()
+        Esegui(Sub()
+                   Dim oApp As New AppDiProva
+                   ConGliOperatori(oApp, Sub(w)
+                                             Riga(w, "Rossi")
+                                             Spunta(w, 2, True)
+                                             w.tlbSalva.PerformClick()
+                                             w.tlbNuovo.PerformClick()
+                                             w.grAccl.Grid.CurrentRow.Cells(0).Value = "Bianchi"
+                                             w.tlbSalva.PerformClick()
+                                             Attendi()
+                                             Assert.Equal(3, w.grAccl.Grid.Rows.Count)
+                                             w.tlbRipristina.PerformClick()
+                                             w.tlbCancella.PerformClick()
+                                             w.tlbEsci.PerformClick()
+                                         End Sub)
+                   Assert.DoesNotContain(oApp.Messaggi, Function(m) m.StartsWith("FRMCRACCL:"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A3_LasciareUnaRigaCambiataLaSalva_SenzaOperatoreRestaSullaRiga()
+        Esegui(Sub()
+                   Dim oApp As New AppDiProva
+                   ConGliOperatori(oApp, Sub(w)
+                                             Dim g As DataGridView = w.grAccl.Grid
+                                             Riga(w, "Rossi")
+                                             Spunta(w, 2, True)
+                                             g.CurrentCell = g.Rows(0).Cells(0)
+                                             Assert.Equal("S", Sql("SELECT opcr_crmmod FROM acclead WHERE opcr_opnome = 'Rossi'").Rows(0)(0))
+                                             w.tlbNuovo.PerformClick()
+                                             g.CurrentCell = g.Rows(0).Cells(0)
+                                             Assert.Equal(2, w.grvAccl.FocusedRowHandle)
+                                         End Sub)
+                   Assert.Contains("Il campo 'Operatore' è obbligatorio.", oApp.Messaggi)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A8_EsciSalvaLaCellaInModifica()
+        Esegui(Sub()
+                   ConGliOperatori(New AppDiProva, Sub(w)
+                                                       Riga(w, "Rossi")
+                                                       Spunta(w, 1, False)
+                                                       w.tlbEsci.PerformClick()
+                                                   End Sub)
+                   Assert.Equal("N", Sql("SELECT opcr_crmvis FROM acclead WHERE opcr_opnome = 'Rossi'").Rows(0)(0))
                End Sub)
     End Sub
 

@@ -1,6 +1,7 @@
 ' Stand-in for the DevExpress grid: a GridControl hosts a WinForms DataGridView, its GridView makes
 ' one DataGridView column a GridColumn, shows and edits the rows of the DataSource, and reports the
-' focused row, leaving a row and double clicks.
+' focused row, leaving a row and double clicks. As DevExpress, it posts the edit of its current row
+' when its window closes.
 Imports System.ComponentModel
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Columns
@@ -24,7 +25,7 @@ Namespace DevExpress.XtraGrid
         Private oMainView As BaseView
         Private oDataSource As Object
 
-        Public ReadOnly Property Grid As New DataGridView
+        Public ReadOnly Property Grid As DataGridView = New GrigliaDati
         Public ReadOnly Property EmbeddedNavigator As New GridEmbeddedNavigator
         Public ReadOnly Property ViewCollection As New List(Of BaseView)
 
@@ -66,6 +67,81 @@ Namespace DevExpress.XtraGrid
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             If oMainView IsNot Nothing Then oMainView.BuildColumns()
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            Dim f As Form = FindForm()
+            If f Is Nothing Then Return
+            RemoveHandler f.Closing, AddressOf Form_Closing
+            AddHandler f.Closing, AddressOf Form_Closing
+        End Sub
+
+        ''' <summary>The window closes: the value being edited in a cell goes into its row, before the window's own closing handlers run.</summary>
+        Private Sub Form_Closing(ByVal sender As Object, ByVal e As CancelEventArgs)
+            Grid.EndEdit()
+            CType(Grid, GrigliaDati).Gestore?.EndCurrentEdit()
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' The DataGridView of a GridControl. Mono raises no RowValidating when the current row changes,
+    ''' and shows a new row of a DataView twice once that row is committed: this one raises
+    ''' RigaInUscita before it leaves a row for another, and shows its rows again when it holds more
+    ''' than its list.
+    ''' </summary>
+    Friend Class GrigliaDati
+        Inherits DataGridView
+
+        Private bSpostamento As Boolean
+        Private bRigheInPiu As Boolean
+
+        ''' <summary>Raised before the current row is left for another one; Cancel keeps the current row.</summary>
+        Public Event RigaInUscita As CancelEventHandler
+
+        ''' <summary>The list the rows show and its position; Nothing when the grid is not bound.</summary>
+        Friend ReadOnly Property Gestore As CurrencyManager
+            Get
+                If DataSource Is Nothing OrElse BindingContext Is Nothing Then Return Nothing
+                Return TryCast(BindingContext(DataSource, DataMember), CurrencyManager)
+            End Get
+        End Property
+
+        Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+            Dim nRiga As Integer = CurrentCellAddress.Y
+            ' A move that the list's position has not made yet: the grid's, by the operator or by code.
+            If nRiga >= 0 AndAlso rowIndex >= 0 AndAlso rowIndex <> nRiga AndAlso Gestore IsNot Nothing AndAlso Gestore.Position = nRiga Then
+                If Not EndEdit() Then Return False
+                Dim e As New CancelEventArgs
+                RaiseEvent RigaInUscita(Me, e)
+                If e.Cancel OrElse rowIndex >= RowCount Then Return False
+            End If
+            bSpostamento = True
+            Try
+                Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            Finally
+                bSpostamento = False
+                If bRigheInPiu Then MostraRighe()
+            End Try
+        End Function
+
+        ''' <summary>Bound to a list: its changes come here after the grid has shown them.</summary>
+        Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
+            MyBase.OnDataBindingComplete(e)
+            If Gestore Is Nothing Then Return
+            RemoveHandler Gestore.ListChanged, AddressOf Gestore_ListChanged
+            AddHandler Gestore.ListChanged, AddressOf Gestore_ListChanged
+        End Sub
+
+        Private Sub Gestore_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            If sender IsNot Gestore OrElse e.ListChangedType <> ListChangedType.ItemAdded OrElse RowCount <= Gestore.Count Then Return
+            bRigheInPiu = True
+            If Not bSpostamento Then MostraRighe()
+        End Sub
+
+        Private Sub MostraRighe()
+            bRigheInPiu = False
+            Gestore.Refresh()
         End Sub
     End Class
 
@@ -233,7 +309,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Protected Overrides Sub OnGridControlSet(ByVal grid As DataGridView)
             AddHandler grid.CurrentCellChanged, AddressOf Grid_CurrentCellChanged
-            AddHandler grid.RowValidating, AddressOf Grid_RowValidating
+            AddHandler CType(grid, GrigliaDati).RigaInUscita, AddressOf Grid_RigaInUscita
             AddHandler grid.CellDoubleClick, Sub(s, e) RaiseEvent DoubleClick(Me, EventArgs.Empty)
         End Sub
 
@@ -256,16 +332,18 @@ Namespace DevExpress.XtraGrid.Views.Base
             Next
         End Sub
 
+        ''' <summary>The focused row changes; as in DevExpress, a list that has rows always has one focused, also while the grid shows them again.</summary>
         Private Sub Grid_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs)
             Dim n As Integer = FocusedRowHandle
-            If n = nFocusedRow Then Return
+            Dim cm As CurrencyManager = CType(GridControl.Grid, GrigliaDati).Gestore
+            If n = nFocusedRow OrElse (n < 0 AndAlso cm IsNot Nothing AndAlso cm.Count > 0) Then Return
             Dim nPrev As Integer = nFocusedRow
             nFocusedRow = n
             RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(nPrev, n))
         End Sub
 
-        Private Sub Grid_RowValidating(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
-            Dim ea As New RowAllowEventArgs(e.RowIndex, True)
+        Private Sub Grid_RigaInUscita(ByVal sender As Object, ByVal e As CancelEventArgs)
+            Dim ea As New RowAllowEventArgs(FocusedRowHandle, True)
             RaiseEvent BeforeLeaveRow(Me, ea)
             e.Cancel = Not ea.Allow
         End Sub
