@@ -187,7 +187,9 @@ Public Class FRM__CHIL
 
     ''' <summary>
     ''' Binds every control of frm whose NTSDbField is "TABLE.column", TABLE being the table of bs, to
-    ''' that column of the current record of bs. A control writes its value when it is validated.
+    ''' that column of the current record of bs. A control writes its value while it is validated,
+    ''' as DevExpress editors do, so that a value the entity refuses is gone before the window's own
+    ''' Validated handlers run.
     ''' </summary>
     Public Sub NTSFormAddDataBinding(ByVal bs As BindingSource, ByVal frm As Control)
         If Not oBindingSources.Contains(bs) Then
@@ -221,12 +223,12 @@ Public Class FRM__CHIL
                 AddHandler b.Parse, Sub(s, e) e.Value = NTSCDate(e.Value)
             End If
             c.DataBindings.Add(b)
-            RemoveHandler c.Validated, AddressOf Campo_Validated
-            AddHandler c.Validated, AddressOf Campo_Validated
+            RemoveHandler c.Validating, AddressOf Campo_Validating
+            AddHandler c.Validating, AddressOf Campo_Validating
         Next
     End Sub
 
-    Private Sub Campo_Validated(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Campo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         NTSScriviBinding(CType(sender, Control))
     End Sub
 

@@ -20,16 +20,21 @@ Public Class FRMCRLEADAzioniTest
                    Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
                    Assert.True(wnd.tlbEstensioni.Enabled)
                    QuandoAperta(Of FRM__ANEX)(Sub(w)
-                                                  Dim dt As DataTable = CType(w.grDati.DataSource, DataTable)
-                                                  Dim r As DataRow = dt.NewRow()
-                                                  r!ae_campo = "Settore"
-                                                  r!ae_valore = "Edilizia"
-                                                  dt.Rows.Add(r)
+                                                  w.cmdNuovaRiga.PerformClick()
+                                                  Assert.Equal(1, w.grDati.Rows.Count)
+                                                  For Each c As String In {"ae_campo|Settore", "ae_valore|Edilizia"}
+                                                      w.grDati.CurrentCell = w.grDati.CurrentRow.Cells(c.Split("|"c)(0))
+                                                      w.grDati.BeginEdit(True)
+                                                      w.grDati.EditingControl.Text = c.Split("|"c)(1)
+                                                  Next
+                                                  w.cmdNuovaRiga.PerformClick()
+                                                  w.cmdEliminaRiga.PerformClick()
+                                                  Assert.Equal(1, w.grDati.Rows.Count)
                                                   w.Close()
                                               End Sub)
                    wnd.tlbEstensioni.PerformClick()
                    Assert.True(wnd.Salva(False))
-                   Assert.Equal("Edilizia", Sql("SELECT ae_valore FROM anaext WHERE ae_tipo = 'L' AND ae_codice = 7 AND ae_campo = 'Settore'").Rows(0)(0))
+                   Assert.Equal("Edilizia", Sql("SELECT ae_valore FROM anaext WHERE ae_tipo = 'L' AND ae_codice = 7").Rows.Cast(Of DataRow).Single()!ae_valore)
                End Sub)
     End Sub
 

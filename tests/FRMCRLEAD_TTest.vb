@@ -108,6 +108,22 @@ Public Class FRMCRLEAD_TTest
     End Sub
 
     <Fact>
+    Public Sub T1_EmailDalMenuStrumentiAlContattoDellaGriglia()
+        Esegui(Sub()
+                   Dim wnd As FRMCRLEAD_T = LeadAperto(New AppDiProva)
+                   wnd.tsLead.SelectedTab = wnd.tsPage4
+                   wnd.grOrga.Grid.Focus()
+                   Dim mnuStrumenti As ToolStripDropDownItem = wnd.tlbMain.ToolStrip.Items.OfType(Of ToolStripDropDownItem).Single(Function(i) i.Tag Is wnd.tlbStrumenti)
+                   mnuStrumenti.ShowDropDown()
+                   ' As Mono's menu does when one of its items is clicked.
+                   mnuStrumenti.DropDown.Focus()
+                   Dim mnuInternet As ToolStripDropDownItem = mnuStrumenti.DropDownItems.OfType(Of ToolStripDropDownItem).Single(Function(i) i.Tag Is wnd.tlbInternet)
+                   Dim mnuEmail As ToolStripItem = mnuInternet.DropDownItems.Cast(Of ToolStripItem).Single(Function(i) i.Tag Is wnd.tlbEmail)
+                   Assert.Equal("mailto:verdi@example.com", IndirizzoAperto(Sub() mnuEmail.PerformClick()))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub T1_StampaAnteprimaStampanteGuidaEOperatori()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD_T = LeadAperto(New AppDiProva)

@@ -60,25 +60,33 @@ Public Class FRMCRORGATest
     End Sub
 
     <Fact>
-    Public Sub C5_C6_RipristinaScartaECancellaElimina()
+    Public Sub C5_C6_RipristinaScartaECancellaEliminaIlContattoDellUltimaRiga()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
-                   ConIlContatto(oApp, Sub(l) l.tlbApriContatto.PerformClick(),
-                                 Sub(w)
-                                     Scrivi(w.edOg_descont, "Cambiato", w.edOg_descont2)
-                                     w.tlbRipristina.PerformClick()
-                                     Assert.Equal("Verdi", w.edOg_descont.Text)
-                                     w.tlbCancella.PerformClick()
-                                 End Sub)
+                   Sql("INSERT INTO organig (codditt, og_progr, og_codlead, og_descont) VALUES ('PROVA', 71, 7, 'Bruni')")
+                   Dim wnd As FRMCRLEAD = ConIlContatto(oApp, Sub(l)
+                                                                   l.grOrga.Grid.CurrentCell = l.grOrga.Grid.Rows(1).Cells(0)
+                                                                   l.tlbApriContatto.PerformClick()
+                                                               End Sub,
+                                                        Sub(w)
+                                                            Scrivi(w.edOg_descont, "Cambiato", w.edOg_descont2)
+                                                            w.tlbRipristina.PerformClick()
+                                                            Assert.Equal("Bruni", w.edOg_descont.Text)
+                                                            w.tlbCancella.PerformClick()
+                                                        End Sub)
+                   Assert.True(wnd.Salva(False))
                    Assert.Contains("Ripristinare le modifiche apportate?", oApp.Messaggi)
                    Assert.Contains("Cancellare il Contatto?", oApp.Messaggi)
-                   Assert.Equal(0, Sql("SELECT * FROM organig WHERE og_progr = 70").Rows.Count)
+                   Assert.DoesNotContain(oApp.Messaggi, Function(m) m.StartsWith("FRMCRLEAD:"))
+                   Assert.Equal(0, Sql("SELECT * FROM organig WHERE og_progr = 71").Rows.Count)
+                   Assert.Equal(1, wnd.grOrga.Grid.Rows.Count)
                End Sub)
     End Sub
 
     <Fact>
     Public Sub C7_C12_ZoomDelloStatoEUnaRisorsaBloccaIDatiPersonali()
         Esegui(Sub()
+                   Sql("INSERT INTO registro VALUES ('OPZIONI', '.', '.', 'GestTabcont', '1')")
                    ConIlContatto(New AppDiProva, Sub(l) l.tlbApriContatto.PerformClick(),
                                  Sub(w)
                                      w.edOg_stato.Focus()
@@ -90,6 +98,9 @@ Public Class FRMCRORGATest
                                                               End Sub)
                                      w.tlbZoom.PerformClick()
                                      Assert.Equal("Francia", w.lbXx_stato.Text)
+                                     Scrivi(w.edOg_codcont, "99", w.edOg_sede)
+                                     Assert.Equal("0", w.edOg_codcont.Text)
+                                     Assert.True(w.edOg_descont.Enabled)
                                      Scrivi(w.edOg_codcont, "1", w.edOg_sede)
                                      Assert.False(w.edOg_descont.Enabled)
                                      Assert.False(w.cbOg_sesso.Enabled)

@@ -1,6 +1,6 @@
 ' Stand-in for the DevExpress bar manager: each bar is shown as a WinForms ToolStrip in its dock
 ' control, sub items as drop-down menus; an item raises ItemClick when clicked and when its
-' shortcut key is pressed on the form.
+' shortcut key is pressed on the form, leaving the focus where it was.
 Imports System.ComponentModel
 
 Namespace DevExpress.XtraBars
@@ -128,10 +128,29 @@ Namespace DevExpress.XtraBars
             t.Visible = bVisible
             t.Name = Name
             t.Tag = Me
-            AddHandler t.Click, Sub(s, e) PerformClick()
+            AddHandler t.Click, Sub(s, e)
+                                    RipristinaFuoco(t)
+                                    PerformClick()
+                                End Sub
             oLinks.Add(t)
             Return t
         End Function
+
+        ''' <summary>
+        ''' DevExpress bar items and their menus take no focus, while a WinForms menu may: the control
+        ''' of the window that had the focus before the toolbar was used gets it back.
+        ''' </summary>
+        Private Shared Sub RipristinaFuoco(ByVal t As ToolStripItem)
+            Dim ts As ToolStrip = t.Owner
+            While TypeOf ts Is ToolStripDropDown AndAlso CType(ts, ToolStripDropDown).OwnerItem IsNot Nothing
+                ts = CType(ts, ToolStripDropDown).OwnerItem.Owner
+            End While
+            Dim c As Control = ts?.FindForm()
+            While TypeOf c Is ContainerControl AndAlso CType(c, ContainerControl).ActiveControl IsNot Nothing
+                c = CType(c, ContainerControl).ActiveControl
+            End While
+            If c IsNot Nothing AndAlso Not c.Focused Then c.Focus()
+        End Sub
 
         Protected Overridable Function NewToolStripItem(ByVal bInMenu As Boolean) As ToolStripItem
             If bInMenu Then Return New ToolStripMenuItem

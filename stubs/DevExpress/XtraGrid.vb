@@ -58,7 +58,7 @@ Namespace DevExpress.XtraGrid
             Set(ByVal value As Object)
                 oDataSource = value
                 If oMainView IsNot Nothing Then oMainView.BuildColumns()
-                Grid.DataSource = value
+                CType(Grid, GrigliaDati).Lega(value)
             End Set
         End Property
 
@@ -125,7 +125,28 @@ Namespace DevExpress.XtraGrid
             End Try
         End Function
 
+        ''' <summary>
+        ''' Shows the rows of value. Mono's CurrencyManager keeps its position when its list is reset or
+        ''' replaced, past the end of a shorter list: as on .NET, it goes to the last row before the
+        ''' grid shows the new rows, whatever row the grid stood on.
+        ''' </summary>
+        Friend Sub Lega(ByVal value As Object)
+            Dim cm As CurrencyManager = If(value Is Nothing OrElse BindingContext Is Nothing, Nothing, TryCast(BindingContext(value), CurrencyManager))
+            If cm IsNot Nothing AndAlso value IsNot DataSource Then
+                RemoveHandler cm.ListChanged, AddressOf Gestore_ListaCambiata
+                AddHandler cm.ListChanged, AddressOf Gestore_ListaCambiata
+            End If
+            DataSource = value
+        End Sub
+
+        Private Shared Sub Gestore_ListaCambiata(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            Dim cm As CurrencyManager = CType(sender, CurrencyManager)
+            If cm.Position < cm.Count Then Return
+            GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(cm, cm.Count - 1)
+        End Sub
+
         ''' <summary>Bound to a list: its changes come here after the grid has shown them.</summary>
+
         Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
             MyBase.OnDataBindingComplete(e)
             If Gestore Is Nothing Then Return
