@@ -1019,7 +1019,9 @@ Partial Public Class FRMCRLEAD_T
                 tlbStampa.Enabled = False
                 tlbStampaVideo.Enabled = False
             Else
+                ' The operator field lies under the button in the lead window; here it would cover it.
                 lbLe_acclead.Visible = False
+                edLe_acclead.Visible = False
                 GctlSetVisEnab(cmdAcclead, True)
                 GctlSetVisEnab(tlbCancella, False)
 

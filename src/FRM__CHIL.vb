@@ -22,6 +22,7 @@ Public Class FRM__CHIL
     Public Event ActivatedFirst As EventHandler
 
     Private bActivatedFirst As Boolean = False
+    Private bChiusa As Boolean = False
     Private ReadOnly oRegole As New List(Of Control)
     Private ReadOnly oBindingSources As New List(Of BindingSource)
     ''' <summary>The modal windows open now, the topmost last.</summary>
@@ -50,8 +51,15 @@ Public Class FRM__CHIL
     End Sub
 
     Protected Overrides Sub OnFormClosed(ByVal e As FormClosedEventArgs)
+        bChiusa = True
         oModali.Remove(Me)
         MyBase.OnFormClosed(e)
+    End Sub
+
+    ''' <summary>A window disposed without being closed is no longer an open modal window either.</summary>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        oModali.Remove(Me)
+        MyBase.Dispose(disposing)
     End Sub
 
     ''' <summary>F1 shows the help of the window.</summary>
@@ -68,14 +76,18 @@ Public Class FRM__CHIL
         NTSHelpViewer.Mostra(Me)
     End Sub
 
-    ''' <summary>Shows the message an entity sends; a message whose event starts with INFO is information, any other an error.</summary>
+    ''' <summary>
+    ''' Shows the message an entity sends; a message whose event starts with INFO is information, any
+    ''' other an error. A window that was closed shows none: the messages go to the windows in use.
+    ''' </summary>
     Public Overridable Sub GestisciEventiEntity(ByVal sender As Object, ByRef e As NTSEventArgs)
-        If e.Message = "" Then Return
+        If bChiusa OrElse IsDisposed OrElse e.Message = "" Then Return
         If e.TipoEvento.StartsWith("INFO") Then oApp.MsgBoxInfo(e.Message) Else oApp.MsgBoxErr(e.Message)
     End Sub
 
-    ''' <summary>True when this window handles the entity's events: it is the topmost modal window, or none is open.</summary>
+    ''' <summary>True when this window handles the entity's events: it is not closed, and it is the topmost modal window, or none is open.</summary>
     Public Function IsMyThrowRemoteEvent() As Boolean
+        If bChiusa OrElse IsDisposed Then Return False
         If oModali.Count = 0 Then Return True
         Return oModali(oModali.Count - 1) Is Me
     End Function

@@ -167,6 +167,26 @@ Public Class FRMCRLEADTest
     End Sub
 
     <Fact>
+    Public Sub D1_L5_OgniMessaggioDellEntitaSiVedeUnaVoltaSola()
+        Esegui(Sub()
+                   LeadDiProva(7, "Beta Spa")
+                   Dim oApp As New AppDiProva
+                   Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
+                   ApriLead(wnd, 7)
+                   Scrivi(wnd.edLe_telef, "011 555", wnd.edLe_faxtlx)
+                   Assert.True(wnd.Salva(False))
+                   wnd.tlbRipristina.PerformClick()
+                   QuandoAperta(Of FRMCRAPLE)(Sub(dlg)
+                                                  Scrivi(dlg.edCodlead, "99", dlg.cmdOk)
+                                                  dlg.cmdAnnulla.PerformClick()
+                                              End Sub)
+                   wnd.tlbApri.PerformClick()
+                   Assert.Single(oApp.Messaggi, "Attenzione: l'autorizzazione privacy del lead non è definita.")
+                   Assert.Single(oApp.Messaggi, "Lead '99' inesistente.")
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub L22_EsciSalvaEChiude()
         Esegui(Sub()
                    LeadDiProva(7, "Beta Spa")
