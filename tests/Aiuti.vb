@@ -72,8 +72,8 @@ Public Module Aiuti
         Return wnd
     End Function
 
-    ''' <summary>Runs azione on the first window of type T that opens from now on, such as a modal dialog.</summary>
-    Public Sub QuandoAperta(Of T As Form)(ByVal azione As Action(Of T))
+    ''' <summary>Runs azione on the first window of type T that opens from now on, such as a modal dialog; the timer that waits for it.</summary>
+    Public Function QuandoAperta(Of T As Form)(ByVal azione As Action(Of T)) As Windows.Forms.Timer
         Dim tm As New Windows.Forms.Timer With {.Interval = 30}
         AddHandler tm.Tick, Sub()
                                 Dim f As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
@@ -83,22 +83,27 @@ Public Module Aiuti
                                 azione(f)
                             End Sub
         tm.Start()
-    End Sub
+        Return tm
+    End Function
 
-    ''' <summary>Runs comando, which opens the modal window T, and azione on that window, then closes it; a failure of azione fails the test.</summary>
+    ''' <summary>Runs comando, which opens the modal window T, and azione on that window, then closes it; a failure of azione, or a window that does not open, fails the test.</summary>
     Public Sub NellaFinestra(Of T As Form)(ByVal comando As Action, ByVal azione As Action(Of T))
         Dim errore As Exception = Nothing
-        QuandoAperta(Of T)(Sub(w)
-                               Try
-                                   Attendi()
-                                   azione(w)
-                               Catch ex As Exception
-                                   errore = ex
-                               End Try
-                               If Not w.IsDisposed Then w.Dispose()
-                           End Sub)
+        Dim bAperta As Boolean = False
+        Dim tm As Windows.Forms.Timer = QuandoAperta(Of T)(Sub(w)
+                                                               bAperta = True
+                                                               Try
+                                                                   Attendi()
+                                                                   azione(w)
+                                                               Catch ex As Exception
+                                                                   errore = ex
+                                                               End Try
+                                                               If Not w.IsDisposed Then w.Dispose()
+                                                           End Sub)
         comando()
+        tm.Dispose()
         If errore IsNot Nothing Then Throw errore
+        Assert.True(bAperta, GetType(T).Name & " non si è aperta.")
     End Sub
 
     ''' <summary>Runs comando, which opens a dialog of the platform over wnd, closes that dialog, and returns it.</summary>

@@ -196,6 +196,21 @@ Public Class FRMCRACCLTest
     End Sub
 
     <Fact>
+    Public Sub A7_LaGuidaDegliOperatori()
+        Esegui(Sub()
+                   Dim strGuida As String = ""
+                   ConGliOperatori(New AppDiProva, Sub(w)
+                                                       QuandoAperta(Of NTSHelpViewer)(Sub(h)
+                                                                                          strGuida = h.lbArgomento.Text
+                                                                                          h.Close()
+                                                                                      End Sub)
+                                                       w.tlbGuida.PerformClick()
+                                                   End Sub)
+                   Assert.StartsWith("Guida di FRMCRACCL", strGuida)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub A_SenzaDirittiDiModificaTuttoESpentoTranneGuidaEdEsci()
         Esegui(Sub()
                    ConGliOperatori(New AppDiProva, Sub(w)

@@ -196,6 +196,7 @@ Public Class FRMCRLEADAzioniTest
                    Opzione("BSCRLEAD", "OPZIONI", "VisLeadConto", "1")
                    Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva, 1001)
                    wnd.tsLead.SelectedTabPageIndex = 1
+                   Assert.True(wnd.cmdConto.Visible)
                    Assert.Contains("strParam: APRI;C;1001", DatiDelModulo(Of FRM__CLIE)(Sub() wnd.cmdConto.PerformClick()))
                End Sub)
     End Sub

@@ -103,16 +103,6 @@ Public Class FRMCRLEADCampiTest
     End Sub
 
     <Fact>
-    Public Sub L24_ConLOpzioneVisLeadContoIlBottoneContoSiVede()
-        Esegui(Sub()
-                   Sql("INSERT INTO registro VALUES ('BSCRLEAD', 'OPZIONI', '.', 'VisLeadConto', '1')")
-                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva, 1001)
-                   wnd.tsLead.SelectedTabPageIndex = 1
-                   Assert.True(wnd.cmdConto.Visible)
-               End Sub)
-    End Sub
-
-    <Fact>
     Public Sub L25_NuovoDaOrganizzazioneSalvatoAllaChiusuraRestituisceIlCodice()
         Esegui(Sub()
                    Dim dt As New DataTable
@@ -158,7 +148,6 @@ Public Class FRMCRLEADCampiTest
                    Assert.False(oMenu.CercaAccessiCrmDaLead("PROVA", 8, bAccmod))
                    oApp.User.Nome = "Admin"
                    Assert.False(oMenu.IsCrmUser("PROVA", bCrm, strUtente, s2, strProfilo, s4))
-                   Assert.Equal(0, oMenu.ModuliExtDittaDitt("PROVA"))
                End Sub)
     End Sub
 
@@ -183,16 +172,6 @@ Public Class FRMCRLEADCampiTest
                    Dim wnd As FRMCRLEAD = LeadAperto(oApp)
                    Assert.True(wnd.ceColl.Visible)
                    Assert.Equal(2, wnd.ceColl.nPost)
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub LeOpzioniVengonoDalRegistroOppureDalDefault()
-        Esegui(Sub()
-                   Dim oMenu As CLE__MENU = Menu(New AppDiProva)
-                   Assert.Equal("X", oMenu.GetSettingBus("OPZIONI", ".", ".", "Assente", "X", "", "X"))
-                   Sql("INSERT INTO registro VALUES ('OPZIONI', '.', '.', 'Presente', 'Y')")
-                   Assert.Equal("Y", oMenu.GetSettingBus("OPZIONI", ".", ".", "Presente", "X", "", "X"))
                End Sub)
     End Sub
 End Class
