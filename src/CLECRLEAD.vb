@@ -11,7 +11,6 @@ Public Class CLECRLEAD
     Public oApp As CLE__APP
     Public oScript As NTSScriptEngine
     Public oCleComm As CLE__COMM
-    Public strNomeTabella As String = "LEADS"
     Public bRemoting As Boolean = False
     Public strDittaCorrente As String = ""
 
@@ -25,7 +24,7 @@ Public Class CLECRLEAD
     Public bDisattivaMessaggioPrivacy As Boolean = False
     Public bGestTabcont As Boolean = False
 
-    Public dsShared As DataSet
+    Public dsLead As DataSet
     Public dsOrga As DataSet
     Public dsAnaext As DataSet
     Public dsOrgaEdit As DataSet
@@ -44,50 +43,49 @@ Public Class CLECRLEAD
         "og_codlead|LEADS|xx_codlead", "og_conto|ANAGRA|xx_conto", "og_coddest|DESTDIV|xx_coddest",
         "og_codruaz|TABRUAZ|xx_codruaz", "og_codcont|TABCONT|xx_codcont", "og_stato|TABSTAT|xx_stato"}
 
-    Public Function Init(ByVal oApp As CLE__APP, ByVal oScript As NTSScriptEngine, ByVal oCleComm As CLE__COMM, ByVal strTabella As String, ByVal bRemoting As Boolean, ByVal strRemoteServer As String, ByVal strRemotePort As String) As Boolean
+    Public Overridable Function Init(ByVal oApp As CLE__APP, ByVal oScript As NTSScriptEngine, ByVal oCleComm As CLE__COMM, ByVal strTabella As String, ByVal bRemoting As Boolean, ByVal strRemoteServer As String, ByVal strRemotePort As String) As Boolean
         Me.oApp = oApp
         Me.oScript = oScript
         Me.oCleComm = oCleComm
-        strNomeTabella = strTabella
         Me.bRemoting = bRemoting
         strDittaCorrente = oApp.Ditta
         Return True
     End Function
 
-    Public Sub ThrowRemoteEvent(ByVal e As NTSEventArgs)
+    Public Overridable Sub ThrowRemoteEvent(ByVal e As NTSEventArgs)
         RaiseEvent RemoteEvent(Me, e)
     End Sub
 
     ''' <summary>True when the lead, its extension fields or its operators have changes not yet saved.</summary>
-    Public ReadOnly Property RecordIsChanged As Boolean
+    Public Overridable ReadOnly Property RecordIsChanged As Boolean
         Get
-            Return bHasChanges OrElse (dsShared IsNot Nothing AndAlso dsShared.HasChanges) OrElse (dsAccl IsNot Nothing AndAlso dsAccl.HasChanges)
+            Return bHasChanges OrElse (dsLead IsNot Nothing AndAlso dsLead.HasChanges) OrElse (dsAccl IsNot Nothing AndAlso dsAccl.HasChanges)
         End Get
     End Property
 
-    Public ReadOnly Property RecordIsChangedOrga As Boolean
+    Public Overridable ReadOnly Property RecordIsChangedOrga As Boolean
         Get
             Return bHasChangesOrga OrElse (dsOrgaEdit IsNot Nothing AndAlso dsOrgaEdit.HasChanges)
         End Get
     End Property
 
     ''' <summary>The extension scripts of the entity agree to go on; with no script loaded they do.</summary>
-    Public Function VerificaEstensioni() As Boolean
+    Public Overridable Function VerificaEstensioni() As Boolean
         Return NTSCStr(oScript.Exec("VerificaEstensioni", Me, Nothing)) <> "False"
     End Function
 
-    Public Function LegNuma(ByVal strTipo As String, ByVal strSerie As String, ByVal nAnno As Integer) As Integer
+    Public Overridable Function LegNuma(ByVal strTipo As String, ByVal strSerie As String, ByVal nAnno As Integer) As Integer
         Return oCleComm.LegNuma(strDittaCorrente, strTipo, strSerie, nAnno)
     End Function
 
-    Public Function AggNuma(ByVal strTipo As String, ByVal strSerie As String, ByVal nAnno As Integer, Optional ByVal lNum As Integer = 0) As Integer
+    Public Overridable Function AggNuma(ByVal strTipo As String, ByVal strSerie As String, ByVal nAnno As Integer, Optional ByVal lNum As Integer = 0) As Integer
         Return oCleComm.AggNuma(strDittaCorrente, strTipo, strSerie, nAnno, lNum)
     End Function
 
     ''' <summary>The rows of a table as a DataSet, with a description column beside each coded column, filled.</summary>
     Private Function Carica(ByVal strTabella As String, ByVal strSQL As String, ByVal ParamArray valori() As Object) As DataSet
         Dim ds As New DataSet
-        Dim dt As DataTable = oCleComm.Query(strSQL, valori)
+        Dim dt As DataTable = oCleComm.Leggi(strSQL, valori)
         dt.TableName = strTabella
         ds.Tables.Add(dt)
         For Each s As String In Codici
@@ -176,7 +174,7 @@ Public Class CLECRLEAD
     ''' Reads the lead lCodlead with its contacts and extension fields; for a new lead, an empty lead.
     ''' A lead that does not exist gives an empty LEADS table.
     ''' </summary>
-    Public Function ApriTutto(ByVal bNuovo As Boolean, ByVal lCodlead As Integer, ByRef dsLead As DataSet, ByRef dsOrga As DataSet, ByRef dsAnaext As DataSet) As Boolean
+    Public Overridable Function ApriTutto(ByVal bNuovo As Boolean, ByVal lCodlead As Integer, ByRef dsLead As DataSet, ByRef dsOrga As DataSet, ByRef dsAnaext As DataSet) As Boolean
         bCaricamento = True
         Try
             lCodleadCorrente = If(bNuovo, 0, lCodlead)
@@ -185,7 +183,7 @@ Public Class CLECRLEAD
             dsAnaext = Carica("ANAEXT", "SELECT * FROM anaext WHERE codditt = @p0 AND ae_tipo = 'L' AND ae_codice = @p1 ORDER BY ae_campo", strDittaCorrente, lCodleadCorrente)
             bCaricamento = False
             If bNuovo Then dsLead.Tables("LEADS").Rows.Add(dsLead.Tables("LEADS").NewRow())
-            dsShared = dsLead
+            Me.dsLead = dsLead
             Me.dsOrga = dsOrga
             Me.dsAnaext = dsAnaext
             bHasChanges = False
@@ -196,8 +194,8 @@ Public Class CLECRLEAD
     End Function
 
     ''' <summary>Drops the changes of the lead and of its extension fields.</summary>
-    Public Sub RipristinaLead()
-        dsShared?.RejectChanges()
+    Public Overridable Sub RipristinaLead()
+        dsLead?.RejectChanges()
         dsAnaext?.RejectChanges()
         bHasChanges = False
     End Sub
@@ -206,18 +204,18 @@ Public Class CLECRLEAD
     ''' Writes the lead and its extension fields. A new lead takes its code from the counter "LE" and
     ''' strAcclead as its first operator. With bCancella the lead is deleted instead.
     ''' </summary>
-    Public Function SalvaLead(ByVal bCancella As Boolean, ByVal strAcclead As String, ByVal dsAnaext As DataSet) As Boolean
+    Public Overridable Function SalvaLead(ByVal bCancella As Boolean, ByVal strAcclead As String, ByVal dsAnaext As DataSet) As Boolean
         If bCancella Then Return CancellaLead(lCodleadCorrente)
-        Dim dr As DataRow = dsShared.Tables("LEADS").Rows(0)
+        Dim dr As DataRow = dsLead.Tables("LEADS").Rows(0)
         If Not bDisattivaMessaggioPrivacy AndAlso NTSCStr(dr!le_privacy).Trim = "" Then
             ThrowRemoteEvent(New NTSEventArgs("INFO", oApp.Tr(Me, 0, "Attenzione: l'autorizzazione privacy del lead non è definita.")))
         End If
         Dim bNuovo As Boolean = dr.RowState = DataRowState.Added
         If bNuovo Then dr!le_codlead = AggNuma("LE", " ", 0, LegNuma("LE", " ", 0))
         lCodleadCorrente = NTSCInt(dr!le_codlead)
-        oCleComm.SalvaTabella(dsShared.Tables("LEADS"), "leads", "codditt", "le_codlead")
+        oCleComm.SalvaTabella(dsLead.Tables("LEADS"), "leads", "codditt", "le_codlead")
         If bNuovo Then
-            oCleComm.Execute("INSERT INTO acclead (codditt, opcr_codlead, opcr_opnome, opcr_crmvis, opcr_crmmod) VALUES (@p0, @p1, @p2, 'S', 'S')", strDittaCorrente, lCodleadCorrente, strAcclead)
+            oCleComm.Esegui("INSERT INTO acclead (codditt, opcr_codlead, opcr_opnome, opcr_crmvis, opcr_crmmod) VALUES (@p0, @p1, @p2, 'S', 'S')", strDittaCorrente, lCodleadCorrente, strAcclead)
         End If
         If dsAnaext IsNot Nothing Then
             For Each r As DataRow In dsAnaext.Tables("ANAEXT").Rows
@@ -231,29 +229,29 @@ Public Class CLECRLEAD
     End Function
 
     ''' <summary>False, with the reason in strMsg, for a lead linked to a customer account.</summary>
-    Public Function IsLeadDeletable(ByVal lCodlead As Integer, ByRef strMsg As String) As Boolean
-        Dim dt As DataTable = oCleComm.Query("SELECT le_conto FROM leads WHERE codditt = @p0 AND le_codlead = @p1", strDittaCorrente, lCodlead)
+    Public Overridable Function IsLeadDeletable(ByVal lCodlead As Integer, ByRef strMsg As String) As Boolean
+        Dim dt As DataTable = oCleComm.Leggi("SELECT le_conto FROM leads WHERE codditt = @p0 AND le_codlead = @p1", strDittaCorrente, lCodlead)
         If dt.Rows.Count > 0 AndAlso NTSCInt(dt.Rows(0)(0)) <> 0 Then
-            strMsg = "Attenzione!" & vbCrLf & "Il Lead che si vuole eliminare è collegato all'Anagrafica Clienti." & vbCrLf & "Cancellazione non possibile."
+            strMsg = oApp.Tr(Me, 0, "Attenzione!" & vbCrLf & "Il Lead che si vuole eliminare è collegato all'Anagrafica Clienti." & vbCrLf & "Cancellazione non possibile.")
             Return False
         End If
         Return True
     End Function
 
     ''' <summary>Deletes the lead with its contacts, extension fields and operators.</summary>
-    Public Function CancellaLead(ByVal lCodlead As Integer) As Boolean
-        oCleComm.Execute("DELETE FROM organig WHERE codditt = @p0 AND og_codlead = @p1", strDittaCorrente, lCodlead)
-        oCleComm.Execute("DELETE FROM anaext WHERE codditt = @p0 AND ae_tipo = 'L' AND ae_codice = @p1", strDittaCorrente, lCodlead)
-        oCleComm.Execute("DELETE FROM acclead WHERE codditt = @p0 AND opcr_codlead = @p1", strDittaCorrente, lCodlead)
-        oCleComm.Execute("DELETE FROM leads WHERE codditt = @p0 AND le_codlead = @p1", strDittaCorrente, lCodlead)
-        dsShared?.Clear()
-        dsShared?.AcceptChanges()
+    Public Overridable Function CancellaLead(ByVal lCodlead As Integer) As Boolean
+        oCleComm.Esegui("DELETE FROM organig WHERE codditt = @p0 AND og_codlead = @p1", strDittaCorrente, lCodlead)
+        oCleComm.Esegui("DELETE FROM anaext WHERE codditt = @p0 AND ae_tipo = 'L' AND ae_codice = @p1", strDittaCorrente, lCodlead)
+        oCleComm.Esegui("DELETE FROM acclead WHERE codditt = @p0 AND opcr_codlead = @p1", strDittaCorrente, lCodlead)
+        oCleComm.Esegui("DELETE FROM leads WHERE codditt = @p0 AND le_codlead = @p1", strDittaCorrente, lCodlead)
+        dsLead?.Clear()
+        dsLead?.AcceptChanges()
         bHasChanges = False
         Return True
     End Function
 
     ''' <summary>The description of the lead lCodlead; False for a code that is not 0 and not a lead.</summary>
-    Public Function edCodlead_Validated(ByVal lCodlead As Integer, ByRef strDescr As String) As Boolean
+    Public Overridable Function edCodlead_Validated(ByVal lCodlead As Integer, ByRef strDescr As String) As Boolean
         strDescr = ""
         If lCodlead = 0 OrElse oCleComm.Decodifica(strDittaCorrente, "LEADS", lCodlead, strDescr, Nothing) Then Return True
         ThrowRemoteEvent(New NTSEventArgs("", oApp.Tr(Me, 0, "Lead '|" & lCodlead & "|' inesistente.")))
@@ -261,7 +259,7 @@ Public Class CLECRLEAD
     End Function
 
     ''' <summary>Fills a new lead from the fields of an organisation row: og_xxx goes to le_xxx, name and fax to their lead columns.</summary>
-    Public Sub CopiaOrganizzazioneSuLead(ByVal drLead As DataRow, ByVal drOrga As DataRow)
+    Public Overridable Sub CopiaOrganizzazioneSuLead(ByVal drLead As DataRow, ByVal drOrga As DataRow)
         For Each c As DataColumn In drOrga.Table.Columns
             Dim strLe As String = c.ColumnName.Replace("og_descont2", "le_descr2").Replace("og_descont", "le_descr1").Replace("og_fax", "le_faxtlx").Replace("og_", "le_")
             If strLe.StartsWith("le_") AndAlso strLe <> "le_codlead" AndAlso drLead.Table.Columns.Contains(strLe) AndAlso Not IsDBNull(drOrga(c)) Then drLead(strLe) = drOrga(c)
@@ -269,7 +267,7 @@ Public Class CLECRLEAD
     End Sub
 
     ''' <summary>The contact lProgr; for a new one, an empty contact of the current lead with the account and destination given.</summary>
-    Public Function ApriOrganig(ByVal bNuovo As Boolean, ByVal lProgr As Integer, ByVal lConto As Integer, ByVal lCoddest As Integer, ByRef ds As DataSet) As Boolean
+    Public Overridable Function ApriOrganig(ByVal bNuovo As Boolean, ByVal lProgr As Integer, ByVal lConto As Integer, ByVal lCoddest As Integer, ByRef ds As DataSet) As Boolean
         bCaricamento = True
         Try
             ds = Carica("ORGANIG", "SELECT * FROM organig WHERE codditt = @p0 AND og_progr = @p1 AND NOT @p2", strDittaCorrente, lProgr, bNuovo)
@@ -292,9 +290,9 @@ Public Class CLECRLEAD
     End Function
 
     ''' <summary>Writes the contact being edited; with bCancella deletes the contact lProgr.</summary>
-    Public Function SalvaOrganig(ByVal bCancella As Boolean, ByVal lProgr As Integer) As Boolean
+    Public Overridable Function SalvaOrganig(ByVal bCancella As Boolean, ByVal lProgr As Integer) As Boolean
         If bCancella Then
-            oCleComm.Execute("DELETE FROM organig WHERE codditt = @p0 AND og_progr = @p1", strDittaCorrente, lProgr)
+            oCleComm.Esegui("DELETE FROM organig WHERE codditt = @p0 AND og_progr = @p1", strDittaCorrente, lProgr)
             dsOrgaEdit.AcceptChanges()
         Else
             oCleComm.SalvaTabella(dsOrgaEdit.Tables("ORGANIG"), "organig", "codditt", "og_progr")
@@ -303,20 +301,20 @@ Public Class CLECRLEAD
         Return True
     End Function
 
-    Public Sub RipristinaOrga()
+    Public Overridable Sub RipristinaOrga()
         dsOrgaEdit.RejectChanges()
         bHasChangesOrga = False
     End Sub
 
     ''' <summary>The descriptions of a contact's lead, account and destination.</summary>
-    Public Sub DecodificheOrganig(ByVal lCodlead As Integer, ByVal lConto As Integer, ByVal lCoddest As Integer, ByRef strDeslead As String, ByRef strDesconto As String, ByRef strDesdest As String)
+    Public Overridable Sub DecodificheOrganig(ByVal lCodlead As Integer, ByVal lConto As Integer, ByVal lCoddest As Integer, ByRef strDeslead As String, ByRef strDesconto As String, ByRef strDesdest As String)
         oCleComm.Decodifica(strDittaCorrente, "LEADS", lCodlead, strDeslead, Nothing)
         oCleComm.Decodifica(strDittaCorrente, "ANAGRA", lConto, strDesconto, Nothing)
         oCleComm.Decodifica(strDittaCorrente, "DESTDIV", lCoddest, strDesdest, Nothing, lConto.ToString)
     End Sub
 
     ''' <summary>The operators of the lead lCodlead.</summary>
-    Public Function ApriAcclead(ByVal lCodlead As Integer, ByRef ds As DataSet) As Boolean
+    Public Overridable Function ApriAcclead(ByVal lCodlead As Integer, ByRef ds As DataSet) As Boolean
         lCodleadCorrente = lCodlead
         ds = Carica("ACCLEAD", "SELECT * FROM acclead WHERE codditt = @p0 AND opcr_codlead = @p1 ORDER BY opcr_opnome", strDittaCorrente, lCodlead)
         dsAccl = ds
@@ -324,7 +322,7 @@ Public Class CLECRLEAD
     End Function
 
     ''' <summary>Writes the operators of the lead; every row but a deleted one needs its operator.</summary>
-    Public Function SalvaAcclead(ByVal bCancella As Boolean) As Boolean
+    Public Overridable Function SalvaAcclead(ByVal bCancella As Boolean) As Boolean
         If Not bCancella Then
             For Each r As DataRow In dsAccl.Tables("ACCLEAD").Rows
                 If r.RowState <> DataRowState.Deleted AndAlso NTSCStr(r!opcr_opnome).Trim = "" Then
@@ -337,12 +335,12 @@ Public Class CLECRLEAD
         Return True
     End Function
 
-    Public Sub RipristinaAcclead()
+    Public Overridable Sub RipristinaAcclead()
         dsAccl.RejectChanges()
     End Sub
 
     ''' <summary>Drops the changes of the operator row at nPosition of the rows that strFilter shows.</summary>
-    Public Sub Ripristina(ByVal nPosition As Integer, ByVal strFilter As String)
+    Public Overridable Sub Ripristina(ByVal nPosition As Integer, ByVal strFilter As String)
         Dim dv As New DataView(dsAccl.Tables("ACCLEAD"), strFilter, "", DataViewRowState.CurrentRows)
         If nPosition >= 0 AndAlso nPosition < dv.Count Then dv(nPosition).Row.RejectChanges()
     End Sub

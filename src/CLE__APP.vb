@@ -21,32 +21,32 @@ Public Class CLE__APP
     End Sub
 
     ''' <summary>Shows a message box and returns the operator's answer; every message of the program goes through here.</summary>
-    Public Overridable Function MsgBoxShow(ByVal strText As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon, ByVal defaultButton As MessageBoxDefaultButton) As DialogResult
+    Public Overridable Function MsgBoxMostra(ByVal strText As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon, ByVal defaultButton As MessageBoxDefaultButton) As DialogResult
         Return MessageBox.Show(strText, "SytaVan", buttons, icon, defaultButton)
     End Function
 
-    Public Sub MsgBoxErr(ByVal strText As String)
-        MsgBoxShow(strText, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+    Public Overridable Sub MsgBoxErr(ByVal strText As String)
+        MsgBoxMostra(strText, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
     End Sub
 
-    Public Sub MsgBoxInfo(ByVal strText As String)
-        MsgBoxShow(strText, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+    Public Overridable Sub MsgBoxInfo(ByVal strText As String)
+        MsgBoxMostra(strText, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
     End Sub
 
-    Public Function MsgBoxInfoYesNo_DefYes(ByVal strText As String) As DialogResult
-        Return MsgBoxShow(strText, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+    Public Overridable Function MsgBoxInfoYesNo_DefYes(ByVal strText As String) As DialogResult
+        Return MsgBoxMostra(strText, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
     End Function
 
-    Public Function MsgBoxInfoYesNo_DefNo(ByVal strText As String) As DialogResult
-        Return MsgBoxShow(strText, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+    Public Overridable Function MsgBoxInfoYesNo_DefNo(ByVal strText As String) As DialogResult
+        Return MsgBoxMostra(strText, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
     End Function
 
-    Public Function MsgBoxInfoYesNoCancel_DefYes(ByVal strText As String) As DialogResult
-        Return MsgBoxShow(strText, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+    Public Overridable Function MsgBoxInfoYesNoCancel_DefYes(ByVal strText As String) As DialogResult
+        Return MsgBoxMostra(strText, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
     End Function
 
     ''' <summary>The text in the operator's language; parts between "|" are data, kept as they are.</summary>
-    Public Function Tr(ByVal oForm As Object, ByVal lId As Long, ByVal strText As String) As String
+    Public Overridable Function Tr(ByVal oForm As Object, ByVal lId As Long, ByVal strText As String) As String
         Return strText.Replace("|", "")
     End Function
 End Class

@@ -34,10 +34,10 @@ Public Class CLE__COMM
         "249|ZOOMTABRUAZ|TABRUAZ|tb_codruaz|tb_desruaz||S",
         "264|ZOOMTABSTAT|TABSTAT|tb_codstat|tb_desstat||S"}
 
-    Public ReadOnly strConnectionString As String
+    Public ReadOnly strConnessione As String
 
-    Public Sub New(ByVal strConnection As String)
-        strConnectionString = strConnection
+    Public Sub New(ByVal strConnessione As String)
+        Me.strConnessione = strConnessione
     End Sub
 
     ''' <summary>The lookup table named by its number, its zoom or its own name: number, zoom, table, code, description, type column, S or N.</summary>
@@ -58,9 +58,9 @@ Public Class CLE__COMM
     End Function
 
     ''' <summary>The rows of a query whose values are the parameters @p0, @p1, ...</summary>
-    Public Function Query(ByVal strSQL As String, ByVal ParamArray valori() As Object) As DataTable
+    Public Overridable Function Leggi(ByVal strSQL As String, ByVal ParamArray valori() As Object) As DataTable
         Dim dt As New DataTable
-        Using cn As New NpgsqlConnection(strConnectionString)
+        Using cn As New NpgsqlConnection(strConnessione)
             cn.Open()
             Using da As New NpgsqlDataAdapter(Comando(cn, strSQL, valori))
                 da.Fill(dt)
@@ -69,8 +69,8 @@ Public Class CLE__COMM
         Return dt
     End Function
 
-    Public Function Execute(ByVal strSQL As String, ByVal ParamArray valori() As Object) As Integer
-        Using cn As New NpgsqlConnection(strConnectionString)
+    Public Overridable Function Esegui(ByVal strSQL As String, ByVal ParamArray valori() As Object) As Integer
+        Using cn As New NpgsqlConnection(strConnessione)
             cn.Open()
             Return Comando(cn, strSQL, valori).ExecuteNonQuery()
         End Using
@@ -80,12 +80,12 @@ Public Class CLE__COMM
     ''' Writes the added, changed and deleted rows of dt to the table strTabella, keyed by the columns
     ''' chiavi, in one transaction, and accepts them. Columns xx_ are descriptions, not stored.
     ''' </summary>
-    Public Sub SalvaTabella(ByVal dt As DataTable, ByVal strTabella As String, ByVal ParamArray chiavi() As String)
+    Public Overridable Sub SalvaTabella(ByVal dt As DataTable, ByVal strTabella As String, ByVal ParamArray chiavi() As String)
         Dim colonne As New List(Of String)
         For Each c As DataColumn In dt.Columns
             If Not c.ColumnName.StartsWith("xx_") Then colonne.Add(c.ColumnName)
         Next
-        Using cn As New NpgsqlConnection(strConnectionString)
+        Using cn As New NpgsqlConnection(strConnessione)
             cn.Open()
             Using tr As NpgsqlTransaction = cn.BeginTransaction()
                 For Each dr As DataRow In dt.Rows
@@ -142,14 +142,14 @@ Public Class CLE__COMM
     End Function
 
     ''' <summary>The next number of the counter strTipo, not yet taken.</summary>
-    Public Function LegNuma(ByVal strDitta As String, ByVal strTipo As String, ByVal strSerie As String, ByVal nAnno As Integer) As Integer
-        Dim dt As DataTable = Query("SELECT nu_valore FROM numeraz WHERE codditt = @p0 AND nu_tipo = @p1 AND nu_serie = @p2 AND nu_anno = @p3", strDitta, strTipo, strSerie, nAnno)
+    Public Overridable Function LegNuma(ByVal strDitta As String, ByVal strTipo As String, ByVal strSerie As String, ByVal nAnno As Integer) As Integer
+        Dim dt As DataTable = Leggi("SELECT nu_valore FROM numeraz WHERE codditt = @p0 AND nu_tipo = @p1 AND nu_serie = @p2 AND nu_anno = @p3", strDitta, strTipo, strSerie, nAnno)
         Return If(dt.Rows.Count = 0, 1, NTSCInt(dt.Rows(0)(0)) + 1)
     End Function
 
     ''' <summary>Takes the number lNum of the counter strTipo, or its next number when lNum is 0, and returns the number taken.</summary>
-    Public Function AggNuma(ByVal strDitta As String, ByVal strTipo As String, ByVal strSerie As String, ByVal nAnno As Integer, Optional ByVal lNum As Integer = 0) As Integer
-        Dim dt As DataTable = Query("INSERT INTO numeraz (codditt, nu_tipo, nu_serie, nu_anno, nu_valore) VALUES (@p0, @p1, @p2, @p3, GREATEST(@p4, 1)) " &
+    Public Overridable Function AggNuma(ByVal strDitta As String, ByVal strTipo As String, ByVal strSerie As String, ByVal nAnno As Integer, Optional ByVal lNum As Integer = 0) As Integer
+        Dim dt As DataTable = Leggi("INSERT INTO numeraz (codditt, nu_tipo, nu_serie, nu_anno, nu_valore) VALUES (@p0, @p1, @p2, @p3, GREATEST(@p4, 1)) " &
                                     "ON CONFLICT (codditt, nu_tipo, nu_serie, nu_anno) DO UPDATE SET nu_valore = GREATEST(numeraz.nu_valore + 1, @p4) RETURNING nu_valore",
                                     strDitta, strTipo, strSerie, nAnno, lNum)
         Return NTSCInt(dt.Rows(0)(0))
@@ -160,7 +160,7 @@ Public Class CLE__COMM
     ''' description in strDescr. A code that is 0 or empty, or not in the table, gives False.
     ''' strFiltro, when given, is the account that the destinations belong to.
     ''' </summary>
-    Public Function Decodifica(ByVal strDitta As String, ByVal strTabella As String, ByVal oCodice As Object, ByRef strDescr As String, ByRef dtRet As DataTable, Optional ByVal strFiltro As String = "") As Boolean
+    Public Overridable Function Decodifica(ByVal strDitta As String, ByVal strTabella As String, ByVal oCodice As Object, ByRef strDescr As String, ByRef dtRet As DataTable, Optional ByVal strFiltro As String = "") As Boolean
         Dim info() As String = InfoTabella(strTabella)
         Dim oValore As Object = If(info(6) = "N", CObj(NTSCInt(oCodice)), CObj(NTSCStr(oCodice).Trim))
         strDescr = ""
@@ -168,9 +168,9 @@ Public Class CLE__COMM
         If NTSCStr(oValore) = "" OrElse NTSCStr(oValore) = "0" Then Return False
         Dim strSQL As String = "SELECT * FROM " & info(2) & " WHERE codditt = @p0 AND " & info(3) & " = @p1"
         If strFiltro <> "" AndAlso info(2) = "DESTDIV" Then
-            dtRet = Query(strSQL & " AND dd_conto = @p2", strDitta, oValore, NTSCInt(strFiltro))
+            dtRet = Leggi(strSQL & " AND dd_conto = @p2", strDitta, oValore, NTSCInt(strFiltro))
         Else
-            dtRet = Query(strSQL, strDitta, oValore)
+            dtRet = Leggi(strSQL, strDitta, oValore)
         End If
         If dtRet.Rows.Count = 0 Then Return False
         strDescr = NTSCStr(dtRet.Rows(0)(info(4)))

@@ -9,7 +9,7 @@ Public Class CLE__MENU
     ''' <summary>The menu of oApp, on the database of the settings.</summary>
     Public Sub New(ByVal oApp As CLE__APP)
         App = oApp
-        oCleComm = New CLE__COMM(My.Settings.ConnectionString)
+        oCleComm = New CLE__COMM(My.Settings.Connessione)
         NTSZOOM.oCleComm = oCleComm
     End Sub
 
@@ -18,7 +18,7 @@ Public Class CLE__MENU
     ''' REGISTRO. strDescr and strDefaultDitta are kept for the callers.
     ''' </summary>
     Public Overridable Function GetSettingBus(ByVal strProgramma As String, ByVal strSezione As String, ByVal strSottoSezione As String, ByVal strChiave As String, ByVal strDefault As String, ByVal strDescr As String, ByVal strDefaultDitta As String) As String
-        Dim dt As DataTable = oCleComm.Query("SELECT rg_valore FROM registro WHERE rg_programma = @p0 AND rg_sezione = @p1 AND rg_sottosezione = @p2 AND rg_chiave = @p3", strProgramma, strSezione, strSottoSezione, strChiave)
+        Dim dt As DataTable = oCleComm.Leggi("SELECT rg_valore FROM registro WHERE rg_programma = @p0 AND rg_sezione = @p1 AND rg_sottosezione = @p2 AND rg_chiave = @p3", strProgramma, strSezione, strSottoSezione, strChiave)
         If dt.Rows.Count = 0 Then Return strDefault
         Return NTSCStr(dt.Rows(0)(0))
     End Function
@@ -70,12 +70,12 @@ Public Class CLE__MENU
     End Function
 
     ''' <summary>The modules of the company that the licence grants.</summary>
-    Public Function ModuliDittaDitt(ByVal strDitta As String) As Integer
+    Public Overridable Function ModuliDittaDitt(ByVal strDitta As String) As Integer
         Return NTSLicenza.ModuliDitta(strDitta)
     End Function
 
     ''' <summary>The extended modules of the company that the licence grants; 32 is the CRM.</summary>
-    Public Function ModuliExtDittaDitt(ByVal strDitta As String) As Integer
+    Public Overridable Function ModuliExtDittaDitt(ByVal strDitta As String) As Integer
         Return NTSLicenza.ModuliExtDitta(strDitta)
     End Function
 
@@ -83,8 +83,8 @@ Public Class CLE__MENU
     ''' True when the operator is a CRM user (OPERAT.op_crmuser "S"); strUtenteCrm is then the
     ''' operator and strProfiloCrm the operator's CRM profile.
     ''' </summary>
-    Public Function IsCrmUser(ByVal strDitta As String, ByRef bIsUtenteCrm As Boolean, ByRef strUtenteCrm As String, ByRef strUtenteQuo As String, ByRef strProfiloCrm As String, ByRef strProfiloQuo As String) As Boolean
-        Dim dt As DataTable = oCleComm.Query("SELECT op_crmuser, op_profcrm FROM operat WHERE codditt = @p0 AND op_nome = @p1", strDitta, App.User.Nome)
+    Public Overridable Function IsCrmUser(ByVal strDitta As String, ByRef bIsUtenteCrm As Boolean, ByRef strUtenteCrm As String, ByRef strUtenteQuo As String, ByRef strProfiloCrm As String, ByRef strProfiloQuo As String) As Boolean
+        Dim dt As DataTable = oCleComm.Leggi("SELECT op_crmuser, op_profcrm FROM operat WHERE codditt = @p0 AND op_nome = @p1", strDitta, App.User.Nome)
         bIsUtenteCrm = dt.Rows.Count > 0 AndAlso NTSCStr(dt.Rows(0)!op_crmuser) = "S"
         If bIsUtenteCrm Then
             strUtenteCrm = App.User.Nome
@@ -97,8 +97,8 @@ Public Class CLE__MENU
     ''' The operator's access to a lead, from ACCLEAD: False when the operator may not see it,
     ''' otherwise True, with bAccmod telling whether the operator may change it.
     ''' </summary>
-    Public Function CercaAccessiCrmDaLead(ByVal strDitta As String, ByVal lCodlead As Integer, ByRef bAccmod As Boolean) As Boolean
-        Dim dt As DataTable = oCleComm.Query("SELECT opcr_crmvis, opcr_crmmod FROM acclead WHERE codditt = @p0 AND opcr_codlead = @p1 AND opcr_opnome = @p2", strDitta, lCodlead, App.User.Nome)
+    Public Overridable Function CercaAccessiCrmDaLead(ByVal strDitta As String, ByVal lCodlead As Integer, ByRef bAccmod As Boolean) As Boolean
+        Dim dt As DataTable = oCleComm.Leggi("SELECT opcr_crmvis, opcr_crmmod FROM acclead WHERE codditt = @p0 AND opcr_codlead = @p1 AND opcr_opnome = @p2", strDitta, lCodlead, App.User.Nome)
         bAccmod = False
         If dt.Rows.Count = 0 OrElse NTSCStr(dt.Rows(0)!opcr_crmvis) <> "S" Then Return False
         bAccmod = NTSCStr(dt.Rows(0)!opcr_crmmod) = "S"
@@ -106,7 +106,7 @@ Public Class CLE__MENU
     End Function
 
     ''' <summary>True when the entities of strNomeBN run on a remote server, with its address.</summary>
-    Public Function Remoting(ByVal strNomeBN As String, ByRef strServer As String, ByRef strPort As String) As Boolean
+    Public Overridable Function Remoting(ByVal strNomeBN As String, ByRef strServer As String, ByRef strPort As String) As Boolean
         Return NTSRemoteServer.Trova(strNomeBN, strServer, strPort)
     End Function
 
@@ -114,29 +114,29 @@ Public Class CLE__MENU
     ''' Prepares the print of strReport: a table whose column n holds, for the n-th report to print,
     ''' its handle in row 0; Nothing when there is nothing to print.
     ''' </summary>
-    Public Function ReportPEInit(ByVal strDitta As String, ByVal oForm As Form, ByVal strProgramma As String, ByVal strSezione As String, ByVal strGruppo As String, ByVal nCopie As Integer, ByVal nDestin As Integer, ByVal strReport As String, ByVal bEsporta As Boolean, ByVal strTitolo As String, ByVal bAnteprima As Boolean) As Object
+    Public Overridable Function ReportPEInit(ByVal strDitta As String, ByVal oForm As Form, ByVal strProgramma As String, ByVal strSezione As String, ByVal strGruppo As String, ByVal nCopie As Integer, ByVal nDestin As Integer, ByVal strReport As String, ByVal bEsporta As Boolean, ByVal strTitolo As String, ByVal bAnteprima As Boolean) As Object
         Dim ret(22, 1) As Object
         ret(0, 1) = NTSReportEngine.Apri(strReport, strTitolo, nDestin)
         Return ret
     End Function
 
-    Public Function PESetSelectionFormula(ByVal nHandle As Integer, ByVal strFormula As String) As Integer
+    Public Overridable Function PESetSelectionFormula(ByVal nHandle As Integer, ByVal strFormula As String) As Integer
         NTSReportEngine.Lavoro(nHandle).strSelezione = strFormula
         Return nHandle
     End Function
 
-    Public Function PESetFormula(ByVal nHandle As Integer, ByVal strNome As String, ByVal strFormula As String) As Integer
+    Public Overridable Function PESetFormula(ByVal nHandle As Integer, ByVal strNome As String, ByVal strFormula As String) As Integer
         NTSReportEngine.Lavoro(nHandle).Formule(strNome) = strFormula
         Return nHandle
     End Function
 
-    Public Function ReportPEVai(ByVal nHandle As Integer) As Integer
+    Public Overridable Function ReportPEVai(ByVal nHandle As Integer) As Integer
         NTSReportEngine.Stampa(nHandle)
         Return nHandle
     End Function
 
     ''' <summary>Shows the printer setup dialog for the window's reports.</summary>
-    Public Sub ReportImposta(ByVal oForm As Form)
+    Public Overridable Sub ReportImposta(ByVal oForm As Form)
         Using dlg As New PrintDialog
             dlg.UseEXDialog = True
             dlg.ShowDialog(oForm)

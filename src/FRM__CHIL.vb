@@ -21,10 +21,10 @@ Public Class FRM__CHIL
     ''' <summary>Raised the first time the window is activated.</summary>
     Public Event ActivatedFirst As EventHandler
 
-    Private bActivatedFirst As Boolean = False
+    Private bAttivataPrimaVolta As Boolean = False
     Private bChiusa As Boolean = False
     Private ReadOnly oRegole As New List(Of Control)
-    Private ReadOnly oBindingSources As New List(Of BindingSource)
+    Private ReadOnly oSorgenti As New List(Of BindingSource)
     ''' <summary>The modal windows open now, the topmost last.</summary>
     Private Shared ReadOnly oModali As New List(Of FRM__CHIL)
 
@@ -45,8 +45,8 @@ Public Class FRM__CHIL
     End Sub
 
     Private Sub AttivataPrimaVolta()
-        If bActivatedFirst Then Return
-        bActivatedFirst = True
+        If bAttivataPrimaVolta Then Return
+        bAttivataPrimaVolta = True
         RaiseEvent ActivatedFirst(Me, EventArgs.Empty)
     End Sub
 
@@ -72,7 +72,7 @@ Public Class FRM__CHIL
     End Function
 
     ''' <summary>Shows the help of the window.</summary>
-    Public Sub NTSGuida()
+    Public Overridable Sub NTSGuida()
         NTSHelpViewer.Mostra(Me)
     End Sub
 
@@ -81,24 +81,24 @@ Public Class FRM__CHIL
     ''' other an error. A window that was closed shows none: the messages go to the windows in use.
     ''' </summary>
     Public Overridable Sub GestisciEventiEntity(ByVal sender As Object, ByRef e As NTSEventArgs)
-        If bChiusa OrElse IsDisposed OrElse e.Message = "" Then Return
-        If e.TipoEvento.StartsWith("INFO") Then oApp.MsgBoxInfo(e.Message) Else oApp.MsgBoxErr(e.Message)
+        If bChiusa OrElse IsDisposed OrElse e.Messaggio = "" Then Return
+        If e.TipoEvento.StartsWith("INFO") Then oApp.MsgBoxInfo(e.Messaggio) Else oApp.MsgBoxErr(e.Messaggio)
     End Sub
 
     ''' <summary>True when this window handles the entity's events: it is not closed, and it is the topmost modal window, or none is open.</summary>
-    Public Function IsMyThrowRemoteEvent() As Boolean
+    Public Overridable Function IsMyThrowRemoteEvent() As Boolean
         If bChiusa OrElse IsDisposed Then Return False
         If oModali.Count = 0 Then Return True
         Return oModali(oModali.Count - 1) Is Me
     End Function
 
     ''' <summary>Runs the customization script of the window for strEvento.</summary>
-    Public Function NTSScriptExec(ByVal strEvento As String, ByVal oForm As Object, ByVal oParam As Object) As Object
+    Public Overridable Function NTSScriptExec(ByVal strEvento As String, ByVal oForm As Object, ByVal oParam As Object) As Object
         Return NTSScript.Exec(strEvento, oForm, oParam)
     End Function
 
     ''' <summary>Suspends the layout of ctrl while its fields are set up, and resumes it at the end.</summary>
-    Public Sub InitControlsBeginEndInit(ByVal ctrl As Control, ByVal bEnd As Boolean)
+    Public Overridable Sub InitControlsBeginEndInit(ByVal ctrl As Control, ByVal bEnd As Boolean)
         If bEnd Then ctrl.ResumeLayout(True) Else ctrl.SuspendLayout()
     End Sub
 
@@ -113,7 +113,7 @@ Public Class FRM__CHIL
     End Function
 
     ''' <summary>Takes the fields whose rules (label, required, length, range, default) were set up, for the checks and defaults.</summary>
-    Public Sub GctlSetRoules()
+    Public Overridable Sub GctlSetRoules()
         oRegole.Clear()
         For Each c As Control In NTSControlli(Me)
             If TypeOf c Is NTSTextBoxBase OrElse TypeOf c Is NTSComboBox OrElse TypeOf c Is NTSGrid Then oRegole.Add(c)
@@ -121,13 +121,13 @@ Public Class FRM__CHIL
     End Sub
 
     ''' <summary>Gives a control, toolbar item or grid column back its normal state: enabled, and visible too when bVisibile.</summary>
-    Public Sub GctlSetVisEnab(ByVal ctrl As Object, ByVal bVisibile As Boolean)
+    Public Overridable Sub GctlSetVisEnab(ByVal ctrl As Object, ByVal bVisibile As Boolean)
         If bVisibile Then ctrl.Visible = True
         ctrl.Enabled = True
     End Sub
 
     ''' <summary>Puts the default of each field that has one into the record; with bSoloVuoti, only into the empty fields.</summary>
-    Public Sub GctlApplicaDefaultValue(ByVal bSoloVuoti As Boolean)
+    Public Overridable Sub GctlApplicaDefaultValue(ByVal bSoloVuoti As Boolean)
         For Each c As Control In oRegole
             If TypeOf c Is NTSTextBoxBase Then CType(c, NTSTextBoxBase).NTSApplicaDefault(bSoloVuoti)
             If TypeOf c Is NTSComboBox Then CType(c, NTSComboBox).NTSApplicaDefault(bSoloVuoti)
@@ -135,7 +135,7 @@ Public Class FRM__CHIL
     End Sub
 
     ''' <summary>Checks every field, and the current row of every grid, against its rules; names the first wrong one and puts the focus on it.</summary>
-    Public Function GctlControllaOutNotEqual() As Boolean
+    Public Overridable Function GctlControllaOutNotEqual() As Boolean
         Dim strMsg As String = ""
         For Each c As Control In oRegole
             Dim bOk As Boolean
@@ -161,7 +161,7 @@ Public Class FRM__CHIL
     End Function
 
     ''' <summary>Ends the edit under way: the focused field writes its value, grids and bound records take their pending edits.</summary>
-    Public Sub ValidaLastControl()
+    Public Overridable Sub ValidaLastControl()
         If ActiveControl IsNot Nothing Then NTSScriviBinding(ActiveControl)
         For Each c As Control In NTSControlli(Me)
             If TypeOf c Is NTSGrid Then
@@ -169,18 +169,18 @@ Public Class FRM__CHIL
                 If TypeOf CType(c, NTSGrid).DataSource Is BindingSource Then CType(CType(c, NTSGrid).DataSource, BindingSource).EndEdit()
             End If
         Next
-        For Each bs As BindingSource In oBindingSources
+        For Each bs As BindingSource In oSorgenti
             bs.EndEdit()
         Next
     End Sub
 
     ''' <summary>The control that has the focus, which a lookup works on; Nothing when none has it.</summary>
-    Public Function NTSFindControlForZoom() As Control
+    Public Overridable Function NTSFindControlForZoom() As Control
         Return ActiveControl
     End Function
 
     ''' <summary>The lookup of the focused field's table, or of the focused grid column's zoom; the code picked goes into the field.</summary>
-    Public Sub NTSCallStandardZoom()
+    Public Overridable Sub NTSCallStandardZoom()
         Dim c As Control = NTSFindControlForZoom()
         If TypeOf c Is NTSTextBoxBase AndAlso CType(c, NTSTextBoxBase).NTSZoom <> "" Then
             Dim ed As NTSTextBoxBase = CType(c, NTSTextBoxBase)
@@ -193,7 +193,7 @@ Public Class FRM__CHIL
     End Sub
 
     ''' <summary>A new window of this program by its class name, to be shown modal by the caller.</summary>
-    Public Function NTSNewFormModal(ByVal strForm As String) As FRM__CHIL
+    Public Overridable Function NTSNewFormModal(ByVal strForm As String) As FRM__CHIL
         Return CType(Activator.CreateInstance(GetType(FRM__CHIL).Assembly.GetType("SytaVan." & strForm, True, True)), FRM__CHIL)
     End Function
 
@@ -203,9 +203,9 @@ Public Class FRM__CHIL
     ''' as DevExpress editors do, so that a value the entity refuses is gone before the window's own
     ''' Validated handlers run.
     ''' </summary>
-    Public Sub NTSFormAddDataBinding(ByVal bs As BindingSource, ByVal frm As Control)
-        If Not oBindingSources.Contains(bs) Then
-            oBindingSources.Add(bs)
+    Public Overridable Sub NTSFormAddDataBinding(ByVal bs As BindingSource, ByVal frm As Control)
+        If Not oSorgenti.Contains(bs) Then
+            oSorgenti.Add(bs)
             ' Any change of the records, by a field, the entity or a restore, shows them again.
             AddHandler bs.ListChanged, Sub(s, e) NTSRileggi(bs)
         End If
@@ -215,7 +215,7 @@ Public Class FRM__CHIL
             Dim strProp As String = "Text"
             If TypeOf c Is NTSCheckBox Then
                 strField = CType(c, NTSCheckBox).NTSText.NTSDbField
-                strProp = "NTSValue"
+                strProp = "NTSValore"
             ElseIf TypeOf c Is NTSComboBox Then
                 strField = CType(c, NTSComboBox).NTSDbField
                 strProp = "SelectedValue"
@@ -271,7 +271,7 @@ Public Class FRM__CHIL
     End Sub
 
     ''' <summary>Writes oValore into the column of the current record that ctrl is bound to; the change of the record shows it again.</summary>
-    Public Sub NTSScriviCampo(ByVal ctrl As Control, ByVal oValore As Object)
+    Public Overridable Sub NTSScriviCampo(ByVal ctrl As Control, ByVal oValore As Object)
         For Each b As Binding In ctrl.DataBindings
             Dim drv As DataRowView = TryCast(CType(b.DataSource, BindingSource).Current, DataRowView)
             If drv Is Nothing Then Continue For
@@ -282,7 +282,7 @@ Public Class FRM__CHIL
     End Sub
 
     ''' <summary>Unbinds every control of frm.</summary>
-    Public Sub NTSFormClearDataBinding(ByVal frm As Control)
+    Public Overridable Sub NTSFormClearDataBinding(ByVal frm As Control)
         For Each c As Control In NTSControlli(frm)
             c.DataBindings.Clear()
         Next

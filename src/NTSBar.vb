@@ -3,7 +3,7 @@ Public Class NTSBar
     Inherits DevExpress.XtraBars.Bar
 
     ''' <summary>Gives each button a tooltip with its caption and shortcut key.</summary>
-    Public Sub NTSSetToolTip()
+    Public Overridable Sub NTSSetToolTip()
         Dim kc As New KeysConverter
         For Each t As ToolStripItem In ToolStrip.Items
             Dim it As DevExpress.XtraBars.BarItem = TryCast(t.Tag, DevExpress.XtraBars.BarItem)

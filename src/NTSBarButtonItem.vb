@@ -3,7 +3,7 @@ Public Class NTSBarButtonItem
     Inherits DevExpress.XtraBars.BarButtonItem
 
     ''' <summary>The image file of the button.</summary>
-    Public WriteOnly Property GlyphPath As String
+    Public Overridable WriteOnly Property GlyphPath As String
         Set(ByVal value As String)
             Glyph = Image.FromFile(value)
         End Set

@@ -3,7 +3,7 @@ Public Class NTSBarSubItem
     Inherits DevExpress.XtraBars.BarSubItem
 
     ''' <summary>The image file of the menu.</summary>
-    Public WriteOnly Property GlyphPath As String
+    Public Overridable WriteOnly Property GlyphPath As String
         Set(ByVal value As String)
             Glyph = Image.FromFile(value)
         End Set

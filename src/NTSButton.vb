@@ -4,7 +4,7 @@ Public Class NTSButton
 
     Public ImageText As String = ""
 
-    Public Property NTSContextMenu As ContextMenuStrip
+    Public Overridable Property NTSContextMenu As ContextMenuStrip
         Get
             Return ContextMenuStrip
         End Get

@@ -9,9 +9,7 @@ Public Class NTSCheckBox
     Public NTSUnCheckValue As String = "N"
     Public ReadOnly NTSText As New NTSTextBoxStr
 
-    Public Event NTSValueChanged As EventHandler
-
-    Public Property NTSValue As String
+    Public Overridable Property NTSValore As String
         Get
             Return If(Checked, NTSCheckValue, NTSUnCheckValue)
         End Get
@@ -19,9 +17,4 @@ Public Class NTSCheckBox
             Checked = (NTSCStr(value) = NTSCheckValue)
         End Set
     End Property
-
-    Protected Overrides Sub OnCheckedChanged(ByVal e As EventArgs)
-        MyBase.OnCheckedChanged(e)
-        RaiseEvent NTSValueChanged(Me, e)
-    End Sub
 End Class

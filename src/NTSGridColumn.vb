@@ -16,7 +16,7 @@ Public Class NTSGridColumn
     Public NTSUnCheckValue As String = Nothing
 
     ''' <summary>False locks the column's cells.</summary>
-    Public Property Enabled As Boolean
+    Public Overridable Property Enabled As Boolean
         Get
             Return OptionsColumn.AllowEdit
         End Get
@@ -27,24 +27,24 @@ Public Class NTSGridColumn
     End Property
 
     ''' <summary>A text column: its label, its length, and whether it may stay empty.</summary>
-    Public Sub NTSSetParamSTR(ByVal oMenu As CLE__MENU, ByVal strEtichetta As String, ByVal nMaxLen As Integer, ByVal bAccettaVuoto As Boolean)
+    Public Overridable Sub NTSSetParamSTR(ByVal oMenu As CLE__MENU, ByVal strEtichetta As String, ByVal nMaxLen As Integer, ByVal bAccettaVuoto As Boolean)
         NTSEtichetta = strEtichetta
         NTSMaxLen = nMaxLen
         NTSRichiesto = Not bAccettaVuoto
     End Sub
 
     ''' <summary>A check column that stores strCheck when checked and strUnCheck when not.</summary>
-    Public Sub NTSSetParamCHK(ByVal oMenu As CLE__MENU, ByVal strEtichetta As String, ByVal strCheck As String, ByVal strUnCheck As String)
+    Public Overridable Sub NTSSetParamCHK(ByVal oMenu As CLE__MENU, ByVal strEtichetta As String, ByVal strCheck As String, ByVal strUnCheck As String)
         NTSEtichetta = strEtichetta
         NTSCheckValue = strCheck
         NTSUnCheckValue = strUnCheck
     End Sub
 
-    Public Sub NTSSetRichiesto()
+    Public Overridable Sub NTSSetRichiesto()
         NTSRichiesto = True
     End Sub
 
-    Public Sub NTSSetParamZoom(ByVal strZoom As String)
+    Public Overridable Sub NTSSetParamZoom(ByVal strZoom As String)
         NTSZoom = strZoom
     End Sub
 

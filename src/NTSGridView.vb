@@ -8,7 +8,7 @@ Public Class NTSGridView
     Inherits DevExpress.XtraGrid.Views.Grid.GridView
 
     Private oMenu As CLE__MENU
-    Private bAllowUpdate As Boolean = True
+    Private bConsentiModifica As Boolean = True
     Public NTSAllowInsert As Boolean = True
     Public NTSAllowDelete As Boolean = True
     Public NTSMenuContext As ContextMenuStrip
@@ -20,16 +20,16 @@ Public Class NTSGridView
 
     Public Sub New()
         AddHandler FocusedRowChanged, Sub(s, e) RaiseEvent NTSFocusedRowChanged(Me, e)
-        AddHandler BeforeLeaveRow, Sub(s, e) If RigaModificata(BindingSource) Then RaiseEvent NTSBeforeRowUpdate(Me, e)
+        AddHandler BeforeLeaveRow, Sub(s, e) If RigaModificata(Sorgente) Then RaiseEvent NTSBeforeRowUpdate(Me, e)
     End Sub
 
-    Private ReadOnly Property BindingSource As BindingSource
+    Private ReadOnly Property Sorgente As BindingSource
         Get
             Return TryCast(GridControl?.DataSource, BindingSource)
         End Get
     End Property
 
-    Public Property Enabled As Boolean
+    Public Overridable Property Enabled As Boolean
         Get
             Return GridControl Is Nothing OrElse GridControl.Enabled
         End Get
@@ -38,26 +38,26 @@ Public Class NTSGridView
         End Set
     End Property
 
-    Public Property NTSAllowUpdate As Boolean
+    Public Overridable Property NTSAllowUpdate As Boolean
         Get
-            Return bAllowUpdate
+            Return bConsentiModifica
         End Get
         Set(ByVal value As Boolean)
-            bAllowUpdate = value
+            bConsentiModifica = value
             If GridControl IsNot Nothing Then GridControl.Grid.ReadOnly = Not value
         End Set
     End Property
 
-    Public Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strEtichetta As String)
+    Public Overridable Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strEtichetta As String)
         Me.oMenu = oMenu
         NTSEtichetta = strEtichetta
     End Sub
 
     ''' <summary>The record of the current row, Nothing when there is none.</summary>
-    Public Function NTSGetCurrentDataRow() As DataRow
+    Public Overridable Function NTSGetCurrentDataRow() As DataRow
         Dim drv As DataRowView
-        If BindingSource IsNot Nothing Then
-            drv = TryCast(BindingSource.Current, DataRowView)
+        If Sorgente IsNot Nothing Then
+            drv = TryCast(Sorgente.Current, DataRowView)
         Else
             drv = TryCast(GridControl?.Grid.CurrentRow?.DataBoundItem, DataRowView)
         End If
@@ -70,9 +70,9 @@ Public Class NTSGridView
     End Function
 
     ''' <summary>Adds a row and puts the grid on it.</summary>
-    Public Function NTSNuovo(ByVal strColonna As String) As Boolean
-        If Not NTSAllowInsert OrElse BindingSource Is Nothing Then Return False
-        BindingSource.Position = BindingSource.IndexOf(BindingSource.AddNew())
+    Public Overridable Function NTSNuovo(ByVal strColonna As String) As Boolean
+        If Not NTSAllowInsert OrElse Sorgente Is Nothing Then Return False
+        Sorgente.Position = Sorgente.IndexOf(Sorgente.AddNew())
         GridControl.Grid.Focus()
         Return True
     End Function
@@ -81,14 +81,14 @@ Public Class NTSGridView
     ''' Abort when the current row has no changes; otherwise Yes, or the operator's answer to saving
     ''' them (Yes, No or Cancel) unless bSenzaDomanda.
     ''' </summary>
-    Public Function NTSSalvaRigaCorrente(ByVal dc As BindingSource, ByVal bModificato As Boolean, ByVal bSenzaDomanda As Boolean) As DialogResult
+    Public Overridable Function NTSSalvaRigaCorrente(ByVal dc As BindingSource, ByVal bModificato As Boolean, ByVal bSenzaDomanda As Boolean) As DialogResult
         If Not bModificato OrElse Not RigaModificata(dc) Then Return DialogResult.Abort
         If bSenzaDomanda Then Return DialogResult.Yes
         Return oMenu.App.MsgBoxInfoYesNoCancel_DefYes(oMenu.App.Tr(Me, 0, "Salvare le modifiche apportate alla riga?"))
     End Function
 
     ''' <summary>Deletes the current row, after asking when bChiedi; False when nothing was deleted.</summary>
-    Public Function NTSDeleteRigaCorrente(ByVal dc As BindingSource, ByVal bChiedi As Boolean, ByVal oRiga As Object) As Boolean
+    Public Overridable Function NTSDeleteRigaCorrente(ByVal dc As BindingSource, ByVal bChiedi As Boolean, ByVal oRiga As Object) As Boolean
         If Not NTSAllowDelete OrElse dc.Current Is Nothing Then Return False
         If bChiedi AndAlso oMenu.App.MsgBoxInfoYesNo_DefNo(oMenu.App.Tr(Me, 0, "Eliminare la riga corrente?")) <> DialogResult.Yes Then Return False
         dc.RemoveCurrent()
@@ -96,7 +96,7 @@ Public Class NTSGridView
     End Function
 
     ''' <summary>Drops the edit of the current row, after asking when bChiedi; False when the operator says no.</summary>
-    Public Function NTSRipristinaRigaCorrenteBefore(ByVal dc As BindingSource, ByVal bChiedi As Boolean) As Boolean
+    Public Overridable Function NTSRipristinaRigaCorrenteBefore(ByVal dc As BindingSource, ByVal bChiedi As Boolean) As Boolean
         If bChiedi AndAlso oMenu.App.MsgBoxInfoYesNo_DefYes(oMenu.App.Tr(Me, 0, "Ripristinare le modifiche apportate alla riga?")) <> DialogResult.Yes Then Return False
         GridControl.Grid.CancelEdit()
         dc.CancelEdit()
@@ -104,18 +104,18 @@ Public Class NTSGridView
     End Function
 
     ''' <summary>Shows the rows again after they were restored.</summary>
-    Public Sub NTSRipristinaRigaCorrenteAfter()
-        BindingSource?.ResetBindings(False)
+    Public Overridable Sub NTSRipristinaRigaCorrenteAfter()
+        Sorgente?.ResetBindings(False)
     End Sub
 
     ''' <summary>False, with the reason in strMsg, when a required column of the current row is empty.</summary>
-    Public Function NTSControllaRigaCorrente(ByRef strMsg As String) As Boolean
+    Public Overridable Function NTSControllaRigaCorrente(ByRef strMsg As String) As Boolean
         Dim dr As DataRow = NTSGetCurrentDataRow()
         If dr Is Nothing Then Return True
         For Each c As DevExpress.XtraGrid.Columns.GridColumn In Columns
             Dim col As NTSGridColumn = TryCast(c, NTSGridColumn)
             If col IsNot Nothing AndAlso col.NTSRichiesto AndAlso NTSCStr(dr(col.FieldName)).Trim = "" Then
-                strMsg = "Il campo '" & col.NTSEtichetta & "' è obbligatorio."
+                strMsg = oMenu.App.Tr(Me, 0, "Il campo '|" & col.NTSEtichetta & "|' è obbligatorio.")
                 Return False
             End If
         Next
@@ -123,7 +123,7 @@ Public Class NTSGridView
     End Function
 
     ''' <summary>The lookup of the current cell's column, when it has one and can be edited; the code picked goes into the cell.</summary>
-    Public Sub NTSZoomColonnaCorrente(ByVal strDitta As String)
+    Public Overridable Sub NTSZoomColonnaCorrente(ByVal strDitta As String)
         Dim cell As DataGridViewCell = GridControl.Grid.CurrentCell
         Dim dr As DataRow = NTSGetCurrentDataRow()
         If cell Is Nothing OrElse dr Is Nothing Then Return

@@ -2,7 +2,7 @@
 Public Class NTSTabPage
     Inherits DevExpress.XtraTab.XtraTabPage
 
-    Public Property Enable As Boolean
+    Public Overridable Property Enable As Boolean
         Get
             Return Enabled
         End Get

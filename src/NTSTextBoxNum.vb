@@ -10,7 +10,7 @@ Public Class NTSTextBoxNum
         TextAlign = HorizontalAlignment.Right
     End Sub
 
-    Public Property TextInt As Integer
+    Public Overridable Property TextInt As Integer
         Get
             Return NTSCInt(Text)
         End Get
@@ -19,7 +19,7 @@ Public Class NTSTextBoxNum
         End Set
     End Property
 
-    Public Property TextDec As Decimal
+    Public Overridable Property TextDec As Decimal
         Get
             Return If(IsNumeric(Text), CDec(Text), 0D)
         End Get
@@ -29,7 +29,7 @@ Public Class NTSTextBoxNum
     End Property
 
     ''' <summary>The field's label, its format, the range it must be in, and its default.</summary>
-    Public Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strEtichetta As String, ByVal strFormat As String, Optional ByVal dMin As Decimal = 0, Optional ByVal dMax As Decimal = 999999999, Optional ByVal oDefault As Object = Nothing)
+    Public Overridable Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strEtichetta As String, ByVal strFormat As String, Optional ByVal dMin As Decimal = 0, Optional ByVal dMax As Decimal = 999999999, Optional ByVal oDefault As Object = Nothing)
         NTSEtichetta = strEtichetta
         NTSFormat = strFormat
         NTSMin = dMin
@@ -43,11 +43,11 @@ Public Class NTSTextBoxNum
 
     Public Overrides Function NTSControllaValore(ByRef strMsg As String) As Boolean
         If Text.Trim <> "" AndAlso Not IsNumeric(Text) Then
-            strMsg = "Il campo '" & NTSEtichetta & "' deve essere un numero."
+            strMsg = NTSTr("Il campo '|" & NTSEtichetta & "|' deve essere un numero.")
             Return False
         End If
         If TextDec < NTSMin OrElse TextDec > NTSMax Then
-            strMsg = "Il campo '" & NTSEtichetta & "' deve essere compreso tra " & NTSMin & " e " & NTSMax & "."
+            strMsg = NTSTr("Il campo '|" & NTSEtichetta & "|' deve essere compreso tra |" & NTSMin & "| e |" & NTSMax & "|.")
             Return False
         End If
         Return MyBase.NTSControllaValore(strMsg)

@@ -2,7 +2,7 @@
 Public Class NTSTextBoxStr
     Inherits NTSTextBoxBase
 
-    Public Property TextStr As String
+    Public Overridable Property TextStr As String
         Get
             Return Text
         End Get
@@ -12,7 +12,7 @@ Public Class NTSTextBoxStr
     End Property
 
     ''' <summary>The field's label, its length (0 for no limit), whether it may stay empty, and its default.</summary>
-    Public Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strEtichetta As String, ByVal nMaxLen As Integer, Optional ByVal bAccettaVuoto As Boolean = True, Optional ByVal strDefault As String = Nothing)
+    Public Overridable Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strEtichetta As String, ByVal nMaxLen As Integer, Optional ByVal bAccettaVuoto As Boolean = True, Optional ByVal strDefault As String = Nothing)
         NTSEtichetta = strEtichetta
         Properties.MaxLength = nMaxLen
         NTSAccettaVuoto = bAccettaVuoto

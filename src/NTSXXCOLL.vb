@@ -17,7 +17,7 @@ Public Class NTSXXCOLL
     End Sub
 
     ''' <summary>Counts the posts of the record in oParam.ctlPar1 and shows the panel; strTitolo heads the count.</summary>
-    Public Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strTitolo As String, ByVal strNomProg As String, ByVal oParam As CLE__CLDP)
+    Public Overridable Sub NTSSetParam(ByVal oMenu As CLE__MENU, ByVal strTitolo As String, ByVal strNomProg As String, ByVal oParam As CLE__CLDP)
         Dim dtChiavi As DataTable = CType(oParam.ctlPar1, DataTable)
         Dim parti As New List(Of String)
         Dim valori As New List(Of Object)
@@ -25,7 +25,7 @@ Public Class NTSXXCOLL
             parti.Add("CAST(" & c.ColumnName & " AS varchar) = @p" & valori.Count)
             valori.Add(NTSCStr(dtChiavi.Rows(0)(c)))
         Next
-        nPost = NTSCInt(oMenu.oCleComm.Query("SELECT COUNT(*) FROM socpost WHERE " & String.Join(" AND ", parti), valori.ToArray).Rows(0)(0))
+        nPost = NTSCInt(oMenu.oCleComm.Leggi("SELECT COUNT(*) FROM socpost WHERE " & String.Join(" AND ", parti), valori.ToArray).Rows(0)(0))
         lbConta.Text = If(strTitolo = "", "Post", strTitolo) & ": " & nPost
         Visible = True
     End Sub

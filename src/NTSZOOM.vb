@@ -50,9 +50,9 @@ Public Class NTSZOOM
         Dim strSQL As String = "SELECT " & info(3) & " AS codice, " & info(4) & " AS descrizione FROM " & info(2) & " WHERE codditt = @p0"
         Dim dt As DataTable
         If info(5) <> "" AndAlso oParam IsNot Nothing AndAlso oParam.strTipo <> "" Then
-            dt = oCleComm.Query(strSQL & " AND " & info(5) & " = @p1 ORDER BY 1", strDitta, oParam.strTipo)
+            dt = oCleComm.Leggi(strSQL & " AND " & info(5) & " = @p1 ORDER BY 1", strDitta, oParam.strTipo)
         Else
-            dt = oCleComm.Query(strSQL & " ORDER BY 1", strDitta)
+            dt = oCleComm.Leggi(strSQL & " ORDER BY 1", strDitta)
         End If
         Using wnd As New NTSZOOM
             wnd.Text = "Zoom " & info(2)

@@ -10,7 +10,7 @@ Public Class AppDiProva
     Public ReadOnly Messaggi As New List(Of String)
     Public ReadOnly Risposte As New Queue(Of DialogResult)
 
-    Public Overrides Function MsgBoxShow(ByVal strText As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon, ByVal defaultButton As MessageBoxDefaultButton) As DialogResult
+    Public Overrides Function MsgBoxMostra(ByVal strText As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon, ByVal defaultButton As MessageBoxDefaultButton) As DialogResult
         Messaggi.Add(strText)
         If buttons = MessageBoxButtons.OK Then Return DialogResult.OK
         Return If(Risposte.Count > 0, Risposte.Dequeue(), DialogResult.Yes)
@@ -54,7 +54,7 @@ Public Module Aiuti
     End Sub
 
     Public Function Sql(ByVal strSQL As String, ByVal ParamArray valori() As Object) As DataTable
-        Return New CLE__COMM(strConnessione).Query(strSQL, valori)
+        Return New CLE__COMM(strConnessione).Leggi(strSQL, valori)
     End Function
 
     ''' <summary>Lets the windows handle what waits for them.</summary>

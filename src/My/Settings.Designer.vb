@@ -47,9 +47,9 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("Host=localhost;Port=5432;Database=sytavan;Username=sytavan;Password=sytavan")> _
-        Public ReadOnly Property ConnectionString() As String
+        Public ReadOnly Property Connessione() As String
             Get
-                Return CType(Me("ConnectionString"), String)
+                Return CType(Me("Connessione"), String)
             End Get
         End Property
 

@@ -182,20 +182,6 @@ Namespace DevExpress.XtraEditors
         End Property
     End Class
 
-    Public Class MemoEdit
-        Inherits TextEdit
-
-        Public Sub New()
-            Multiline = True
-            AcceptsReturn = True
-            ScrollBars = ScrollBars.Vertical
-        End Sub
-
-        Protected Overrides Function CreateProperties() As RepositoryItemTextEdit
-            Return New RepositoryItemMemoEdit
-        End Function
-    End Class
-
     Public Class ComboBoxEdit
         Inherits ComboBox
 
