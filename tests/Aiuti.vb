@@ -154,15 +154,25 @@ Public Module Esterni
         Return ""
     End Function
 
-    ''' <summary>What the stand-in module window T showed, opened modal by azione, which it then closes.</summary>
-    Public Function DatiDelModulo(Of T As NTSModulo)(ByVal azione As Action) As String
-        Dim strDati As String = ""
+    ''' <summary>What leggi reads in the window T that azione opens, which is then closed.</summary>
+    Public Function LettoNellaFinestra(Of T As Form)(ByVal azione As Action, ByVal leggi As Func(Of T, String)) As String
+        Dim strLetto As String = ""
         QuandoAperta(Of T)(Sub(w)
-                               strDati = w.txtDati.Text
+                               strLetto = leggi(w)
                                w.Close()
                            End Sub)
         azione()
         Attendi()
-        Return strDati
+        Return strLetto
+    End Function
+
+    ''' <summary>The help topic that azione shows.</summary>
+    Public Function ArgomentoDellaGuida(ByVal azione As Action) As String
+        Return LettoNellaFinestra(Of NTSHelpViewer)(azione, Function(h) h.lbArgomento.Text)
+    End Function
+
+    ''' <summary>What the stand-in module window T showed, opened modal by azione.</summary>
+    Public Function DatiDelModulo(Of T As NTSModulo)(ByVal azione As Action) As String
+        Return LettoNellaFinestra(Of T)(azione, Function(w) w.txtDati.Text)
     End Function
 End Module

@@ -200,11 +200,7 @@ Public Class FRMCRACCLTest
         Esegui(Sub()
                    Dim strGuida As String = ""
                    ConGliOperatori(New AppDiProva, Sub(w)
-                                                       QuandoAperta(Of NTSHelpViewer)(Sub(h)
-                                                                                          strGuida = h.lbArgomento.Text
-                                                                                          h.Close()
-                                                                                      End Sub)
-                                                       w.tlbGuida.PerformClick()
+                                                       strGuida = ArgomentoDellaGuida(Sub() w.tlbGuida.PerformClick())
                                                    End Sub)
                    Assert.StartsWith("Guida di FRMCRACCL", strGuida)
                End Sub)

@@ -179,14 +179,7 @@ Public Class FRMCRLEADAzioniTest
     Public Sub L21_LaGuidaDellaFinestra()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
-                   Dim strGuida As String = ""
-                   QuandoAperta(Of NTSHelpViewer)(Sub(w)
-                                                      strGuida = w.lbArgomento.Text
-                                                      w.Close()
-                                                  End Sub)
-                   wnd.tlbGuida.PerformClick()
-                   Attendi()
-                   Assert.Equal("Guida di FRMCRLEAD: GESTIONE LEADS", strGuida)
+                   Assert.Equal("Guida di FRMCRLEAD: GESTIONE LEADS", ArgomentoDellaGuida(Sub() wnd.tlbGuida.PerformClick()))
                End Sub)
     End Sub
 

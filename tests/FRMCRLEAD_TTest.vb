@@ -138,11 +138,7 @@ Public Class FRMCRLEAD_TTest
                                                               End Sub)
                    wnd.tlbStampaVideo.PerformClick()
                    Dim dlg As Form = DialogoChiuso(wnd, Sub() wnd.tlbImpostaStampante.PerformClick())
-                   QuandoAperta(Of NTSHelpViewer)(Sub(w)
-                                                      bGuida = w.lbArgomento.Text.StartsWith("Guida di FRMCRLEAD_T")
-                                                      w.Close()
-                                                  End Sub)
-                   wnd.tlbGuida.PerformClick()
+                   bGuida = ArgomentoDellaGuida(Sub() wnd.tlbGuida.PerformClick()).StartsWith("Guida di FRMCRLEAD_T")
                    QuandoAperta(Of FRMCRACCL)(Sub(w)
                                                   Attendi()
                                                   bOperatori = w.grAccl.Grid.Rows.Count = 1

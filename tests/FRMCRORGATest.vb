@@ -119,11 +119,7 @@ Public Class FRMCRORGATest
                                  Sub(w)
                                      strIndirizzo = IndirizzoAperto(Sub() w.tlbEmail.PerformClick())
                                      strRuoli = DatiDelModulo(Of FRM__ORRU)(Sub() w.tlbRuoliMultipli.PerformClick())
-                                     QuandoAperta(Of NTSHelpViewer)(Sub(h)
-                                                                        strGuida = h.lbArgomento.Text
-                                                                        h.Close()
-                                                                    End Sub)
-                                     w.tlbGuida.PerformClick()
+                                     strGuida = ArgomentoDellaGuida(Sub() w.tlbGuida.PerformClick())
                                  End Sub)
                    Assert.Equal("mailto:verdi@example.com", strIndirizzo)
                    Assert.Single(Application.OpenForms.OfType(Of FRMCRCRAC))
