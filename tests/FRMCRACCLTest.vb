@@ -1,10 +1,10 @@
 ''' <summary>The operators of a lead, in FRMCRACCL opened from the lead window.</summary>
 Public Class FRMCRACCLTest
 
-    ''' <summary>Opens lead 7 (operators Admin and Rossi, who may only see it) and its operators window, then runs azione on it.</summary>
-    Private Shared Sub ConGliOperatori(ByVal oApp As AppDiProva, ByVal azione As Action(Of FRMCRACCL), Optional ByVal bAccmod As Boolean = True)
+    ''' <summary>Opens lead 7 (operators Admin and Rossi, who may only see it, and strAltri) and its operators window, then runs azione on it.</summary>
+    Private Shared Sub ConGliOperatori(ByVal oApp As AppDiProva, ByVal azione As Action(Of FRMCRACCL), Optional ByVal bAccmod As Boolean = True, Optional ByVal strAltri As String = "")
         FRMCRLEADTest.LeadDiProva(7, "Beta Spa")
-        Sql("INSERT INTO acclead VALUES ('PROVA', 7, 'Rossi', 'S', 'N')")
+        Sql("INSERT INTO acclead VALUES ('PROVA', 7, 'Rossi', 'S', 'N')" & strAltri)
         Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
         FRMCRLEADTest.ApriLead(wnd, 7)
         wnd.oCleLead.bAccmod = bAccmod
@@ -120,6 +120,26 @@ Public Class FRMCRACCLTest
                    Assert.Contains("Eliminare la riga corrente?", oApp.Messaggi)
                    Assert.Contains("Impossibile eliminare l'ultima riga.", oApp.Messaggi)
                    Assert.Equal("Admin", Sql("SELECT opcr_opnome FROM acclead WHERE opcr_codlead = 7").Rows.Cast(Of DataRow).Single()(0))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A4_LaRigaCancellataLasciaIlPostoAllaSeguente()
+        Esegui(Sub()
+                   Dim oApp As New AppDiProva
+                   ConGliOperatori(oApp, Sub(w)
+                                             Riga(w, "Pippo")
+                                             w.tlbCancella.PerformClick()
+                                             Assert.Equal("Rossi", w.grvAccl.GetFocusedRowCellValue(w.opcr_opnome))
+                                             Riga(w, "Rossi")
+                                             w.tlbCancella.PerformClick()
+                                             Assert.Equal("ZZZ", w.grvAccl.GetFocusedRowCellValue(w.opcr_opnome))
+                                             Riga(w, "ZZZ")
+                                             w.tlbCancella.PerformClick()
+                                             Assert.Equal("Bianchi", w.grvAccl.GetFocusedRowCellValue(w.opcr_opnome))
+                                         End Sub, True, ", ('PROVA', 7, 'Bianchi', 'S', 'N'), ('PROVA', 7, 'Pippo', 'S', 'N'), ('PROVA', 7, 'ZZZ', 'S', 'N')")
+                   Assert.DoesNotContain(oApp.Messaggi, Function(m) m.StartsWith("FRMCRACCL:"))
+                   Assert.Equal(2, Sql("SELECT * FROM acclead WHERE opcr_codlead = 7").Rows.Count)
                End Sub)
     End Sub
 

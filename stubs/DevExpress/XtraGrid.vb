@@ -88,13 +88,15 @@ Namespace DevExpress.XtraGrid
     ''' The DataGridView of a GridControl. Mono raises no RowValidating when the current row changes,
     ''' and shows a new row of a DataView twice once that row is committed: this one raises
     ''' RigaInUscita before it leaves a row for another, and shows its rows again when it holds more
-    ''' than its list.
+    ''' than its list. While the grid takes away the row of a deleted record, the list keeps the
+    ''' position that the deletion gave it.
     ''' </summary>
     Friend Class GrigliaDati
         Inherits DataGridView
 
         Private bSpostamento As Boolean
         Private bRigheInPiu As Boolean
+        Private nPosizioneTenuta As Integer = -1
 
         ''' <summary>Raised before the current row is left for another one; Cancel keeps the current row.</summary>
         Public Event RigaInUscita As CancelEventHandler
@@ -110,7 +112,7 @@ Namespace DevExpress.XtraGrid
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
             Dim nRiga As Integer = CurrentCellAddress.Y
             ' A move that the list's position has not made yet: the grid's, by the operator or by code.
-            If nRiga >= 0 AndAlso rowIndex >= 0 AndAlso rowIndex <> nRiga AndAlso Gestore IsNot Nothing AndAlso Gestore.Position = nRiga Then
+            If Not InCancellazione AndAlso nRiga >= 0 AndAlso rowIndex >= 0 AndAlso rowIndex <> nRiga AndAlso Gestore IsNot Nothing AndAlso Gestore.Position = nRiga Then
                 If Not EndEdit() Then Return False
                 Dim e As New CancelEventArgs
                 RaiseEvent RigaInUscita(Me, e)
@@ -121,6 +123,7 @@ Namespace DevExpress.XtraGrid
                 Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
             Finally
                 bSpostamento = False
+                If InCancellazione Then Posiziona(Gestore, nPosizioneTenuta)
                 If bRigheInPiu Then MostraRighe()
             End Try
         End Function
@@ -139,11 +142,23 @@ Namespace DevExpress.XtraGrid
             DataSource = value
         End Sub
 
-        Private Shared Sub Gestore_ListaCambiata(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+        Private Sub Gestore_ListaCambiata(ByVal sender As Object, ByVal e As ListChangedEventArgs)
             Dim cm As CurrencyManager = CType(sender, CurrencyManager)
-            If cm.Position < cm.Count Then Return
-            GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(cm, cm.Count - 1)
+            If cm.Position >= cm.Count Then Posiziona(cm, cm.Count - 1)
+            If e.ListChangedType = ListChangedType.ItemDeleted AndAlso cm Is Gestore Then nPosizioneTenuta = cm.Position
         End Sub
+
+        ''' <summary>Puts the list on row nPosizione without telling its bound controls, which still show the rows before the change.</summary>
+        Private Shared Sub Posiziona(ByVal cm As CurrencyManager, ByVal nPosizione As Integer)
+            GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(cm, nPosizione)
+        End Sub
+
+        ''' <summary>True while the grid takes away the row of a record deleted from its list.</summary>
+        Friend ReadOnly Property InCancellazione As Boolean
+            Get
+                Return nPosizioneTenuta >= 0
+            End Get
+        End Property
 
         ''' <summary>Bound to a list: its changes come here after the grid has shown them.</summary>
 
@@ -155,6 +170,10 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Private Sub Gestore_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            If sender Is Gestore AndAlso InCancellazione Then
+                nPosizioneTenuta = -1
+                OnCurrentCellChanged(EventArgs.Empty)
+            End If
             If sender IsNot Gestore OrElse e.ListChangedType <> ListChangedType.ItemAdded OrElse RowCount <= Gestore.Count Then Return
             bRigheInPiu = True
             If Not bSpostamento Then MostraRighe()
@@ -353,11 +372,14 @@ Namespace DevExpress.XtraGrid.Views.Base
             Next
         End Sub
 
-        ''' <summary>The focused row changes; as in DevExpress, a list that has rows always has one focused, also while the grid shows them again.</summary>
+        ''' <summary>
+        ''' The focused row changes; as in DevExpress, a list that has rows always has one focused, also
+        ''' while the grid shows them again, and a deleted row's place goes to the next row of the list.
+        ''' </summary>
         Private Sub Grid_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs)
             Dim n As Integer = FocusedRowHandle
             Dim cm As CurrencyManager = CType(GridControl.Grid, GrigliaDati).Gestore
-            If n = nFocusedRow OrElse (n < 0 AndAlso cm IsNot Nothing AndAlso cm.Count > 0) Then Return
+            If CType(GridControl.Grid, GrigliaDati).InCancellazione OrElse n = nFocusedRow OrElse (n < 0 AndAlso cm IsNot Nothing AndAlso cm.Count > 0) Then Return
             Dim nPrev As Integer = nFocusedRow
             nFocusedRow = n
             RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(nPrev, n))
