@@ -233,6 +233,8 @@ Public Class FRM__CHIL
             If col.DataType Is GetType(Date) Then
                 AddHandler b.Format, Sub(s, e) If TypeOf e.Value Is Date Then e.Value = CDate(e.Value).ToString("dd/MM/yyyy")
                 AddHandler b.Parse, Sub(s, e) e.Value = NTSCDate(e.Value)
+            ElseIf col.DataType IsNot GetType(String) Then
+                AddHandler b.Parse, Sub(s, e) If NTSCStr(e.Value).Trim = "" Then e.Value = 0
             End If
             c.DataBindings.Add(b)
             RemoveHandler c.Validating, AddressOf Campo_Validating
@@ -247,7 +249,8 @@ Public Class FRM__CHIL
     ''' <summary>
     ''' Writes the value of ctrl into the record when it differs from the record's, and commits it; the
     ''' change of the record shows it again (see NTSFormAddDataBinding), as the entity may have refused
-    ''' the value or filled a description.
+    ''' the value or filled a description. As on .NET, text that the column can't take leaves the
+    ''' record as it was: the field says why and shows the record's value again.
     ''' </summary>
     Private Sub NTSScriviBinding(ByVal ctrl As Control)
         For Each b As Binding In ctrl.DataBindings
@@ -256,7 +259,15 @@ Public Class FRM__CHIL
             Dim oValore As Object = drv(b.BindingMemberInfo.BindingField)
             Dim strValore As String = If(TypeOf oValore Is Date, CDate(oValore).ToString("dd/MM/yyyy"), NTSCStr(oValore))
             If NTSCStr(CallByName(ctrl, b.PropertyName, CallType.Get)) = strValore Then Continue For
-            b.WriteValue()
+            Try
+                b.WriteValue()
+            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException
+                Dim strMsg As String = ex.Message
+                If TypeOf ctrl Is NTSTextBoxBase Then CType(ctrl, NTSTextBoxBase).NTSControllaValore(strMsg)
+                oApp.MsgBoxErr(strMsg)
+                b.ReadValue()
+                Continue For
+            End Try
             CType(b.DataSource, BindingSource).EndEdit()
         Next
     End Sub

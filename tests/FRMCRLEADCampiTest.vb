@@ -60,7 +60,7 @@ Public Class FRMCRLEADCampiTest
     End Sub
 
     <Fact>
-    Public Sub UnCodiceSconosciutoERifiutatoETornaIlVecchio()
+    Public Sub UnCodiceSconosciutoOLettereSonoRifiutatiETornaIlVecchio_VuotoScriveZero()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD = LeadAperto(oApp)
@@ -70,6 +70,13 @@ Public Class FRMCRLEADCampiTest
                    Scrivi(wnd.edLe_zona, "99", wnd.edLe_categ)
                    Assert.Contains("Codice '99' inesistente.", oApp.Messaggi)
                    Assert.Equal("2", wnd.edLe_zona.Text)
+                   Scrivi(wnd.edLe_zona, "abc", wnd.edLe_categ)
+                   Assert.Single(oApp.Messaggi, "Il campo 'Zona' deve essere un numero.")
+                   Assert.Equal("2", wnd.edLe_zona.Text)
+                   Scrivi(wnd.edLe_zona, "", wnd.edLe_categ)
+                   Assert.Equal("0", wnd.edLe_zona.Text)
+                   Assert.True(wnd.Salva(False))
+                   Assert.Equal(0, Sql("SELECT le_zona FROM leads WHERE le_codlead = 7").Rows(0)(0))
                End Sub)
     End Sub
 
