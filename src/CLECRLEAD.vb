@@ -98,6 +98,7 @@ Public Class CLECRLEAD
         dt.AcceptChanges()
         AddHandler dt.ColumnChanging, AddressOf Tabella_ColumnChanging
         AddHandler dt.ColumnChanged, AddressOf Tabella_ColumnChanged
+        AddHandler dt.RowChanged, AddressOf Tabella_RowChanged
         AddHandler dt.TableNewRow, AddressOf Tabella_TableNewRow
         Return ds
     End Function
@@ -133,17 +134,30 @@ Public Class CLECRLEAD
         End If
     End Sub
 
-    ''' <summary>Marks the changes, and proposes the search key of a lead from its name unless bNonProporreSiglaRic.</summary>
+    ''' <summary>
+    ''' Marks a new value of a contact, or of the lead (its operators count through their own rows),
+    ''' and proposes the search key of a lead from its name unless bNonProporreSiglaRic.
+    ''' </summary>
     Private Sub Tabella_ColumnChanged(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs)
         If bCaricamento OrElse e.Column.ColumnName.StartsWith("xx_") Then Return
+        If e.Row.HasVersion(DataRowVersion.Current) AndAlso Equals(e.ProposedValue, e.Row(e.Column, DataRowVersion.Current)) Then Return
         If e.Column.Table.TableName = "ORGANIG" Then
             bHasChangesOrga = True
-        Else
+        ElseIf e.Column.Table.TableName <> "ACCLEAD" Then
             bHasChanges = True
         End If
         If e.Column.ColumnName = "le_descr1" AndAlso Not bNonProporreSiglaRic AndAlso NTSCStr(e.Row!le_siglaric).Trim = "" Then
             e.Row!le_siglaric = Left(NTSCStr(e.Row!le_descr1).Trim.ToUpper, 15)
         End If
+    End Sub
+
+    ''' <summary>A row whose values are all the ones it was read with, as after a refused code, has no changes.</summary>
+    Private Sub Tabella_RowChanged(ByVal sender As Object, ByVal e As DataRowChangeEventArgs)
+        If e.Action <> DataRowAction.Change OrElse e.Row.RowState <> DataRowState.Modified Then Return
+        For Each c As DataColumn In e.Row.Table.Columns
+            If Not Equals(e.Row(c, DataRowVersion.Original), e.Row(c)) Then Return
+        Next
+        e.Row.AcceptChanges()
     End Sub
 
     ''' <summary>A new row gets empty values, the keys of the current lead, and a lead privacy not defined and not contacted.</summary>

@@ -352,6 +352,7 @@ Partial Public Class FRMCRLEAD
             ElseIf edLe_codstco.Focused Then
                 '
                 myParam.strTipo = "L"
+                NTSZOOM.strIn = NTSCStr(edLe_codstco.Text)
                 NTSZOOM.ZoomStrIn("ZOOMTABSTCO", DittaCorrente, myParam)
                 If NTSZOOM.strIn <> NTSCStr(edLe_codstco.Text) Then
                     edLe_codstco.NTSTextDB = NTSZOOM.strIn

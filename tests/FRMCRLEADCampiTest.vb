@@ -43,6 +43,18 @@ Public Class FRMCRLEADCampiTest
                    wnd.tlbZoom.PerformClick()
                    Assert.Equal({"1", "2"}, offerti)
                    Assert.Equal("Offerta inviata", wnd.lbXx_codstco.Text)
+                   wnd.edLe_zona.Focus()
+                   ScegliNelloZoom("3")
+                   wnd.tlbZoom.PerformClick()
+                   wnd.edLe_codstco.Focus()
+                   Dim strAperto As String = ""
+                   QuandoAperta(Of NTSZOOM)(Sub(z)
+                                                strAperto = CStr(z.grZoom.CurrentRow.Cells(0).Value)
+                                                z.cmdAnnulla.PerformClick()
+                                            End Sub)
+                   wnd.tlbZoom.PerformClick()
+                   Assert.Equal("2", strAperto)
+                   Assert.Equal(2, wnd.dsLead.Tables("LEADS").Rows(0)!le_codstco)
                End Sub)
     End Sub
 
@@ -60,16 +72,13 @@ Public Class FRMCRLEADCampiTest
     End Sub
 
     <Fact>
-    Public Sub UnCodiceSconosciutoOLettereSonoRifiutatiETornaIlVecchio_VuotoScriveZero()
+    Public Sub UnValoreRifiutatoTornaIlVecchioELasciaIlLeadComEra_VuotoScriveZero()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD = LeadAperto(oApp)
                    wnd.tsLead.SelectedTabPageIndex = 1
                    Scrivi(wnd.edLe_zona, "2", wnd.edLe_categ)
                    Assert.Equal("Centro", wnd.lbXx_zona.Text)
-                   Scrivi(wnd.edLe_zona, "99", wnd.edLe_categ)
-                   Assert.Contains("Codice '99' inesistente.", oApp.Messaggi)
-                   Assert.Equal("2", wnd.edLe_zona.Text)
                    Scrivi(wnd.edLe_zona, "abc", wnd.edLe_categ)
                    Assert.Single(oApp.Messaggi, "Il campo 'Zona' deve essere un numero.")
                    Assert.Equal("2", wnd.edLe_zona.Text)
@@ -77,6 +86,20 @@ Public Class FRMCRLEADCampiTest
                    Assert.Equal("0", wnd.edLe_zona.Text)
                    Assert.True(wnd.Salva(False))
                    Assert.Equal(0, Sql("SELECT le_zona FROM leads WHERE le_codlead = 7").Rows(0)(0))
+                   oApp.Messaggi.Clear()
+                   wnd.tsLead.SelectedTabPageIndex = 1
+                   Scrivi(wnd.edLe_zona, "99", wnd.edLe_categ)
+                   Assert.Equal("0", wnd.edLe_zona.Text)
+                   wnd.tsLead.SelectedTabPageIndex = 0
+                   NellaFinestra(Of FRMCRACCL)(Sub() wnd.cmdAcclead.PerformClick(), Sub(w)
+                                                                                       w.dsAccl.Tables("ACCLEAD").Rows(0)!opcr_crmmod = "N"
+                                                                                       w.tlbSalva.PerformClick()
+                                                                                       w.tlbEsci.PerformClick()
+                                                                                   End Sub)
+                   wnd.tlbSalva.PerformClick()
+                   wnd.tlbRipristina.PerformClick()
+                   Assert.Equal({"Codice '99' inesistente.", "Salvare le modifiche apportate alla riga?"}, oApp.Messaggi)
+                   Assert.Equal("N", Sql("SELECT opcr_crmmod FROM acclead WHERE opcr_codlead = 7").Rows(0)(0))
                End Sub)
     End Sub
 
