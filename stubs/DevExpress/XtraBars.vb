@@ -129,12 +129,22 @@ Namespace DevExpress.XtraBars
             t.Name = Name
             t.Tag = Me
             AddHandler t.Click, Sub(s, e)
+                                    If Not TypeOf Me Is BarSubItem Then ChiudiMenu(t)
                                     RipristinaFuoco(t)
                                     PerformClick()
                                 End Sub
             oLinks.Add(t)
             Return t
         End Function
+
+        ''' <summary>As in DevExpress, an item chosen closes every menu and list it was chosen from, the toolbar's overflow list too.</summary>
+        Private Shared Sub ChiudiMenu(ByVal t As ToolStripItem)
+            Dim ts As ToolStrip = t.GetCurrentParent()
+            While TypeOf ts Is ToolStripDropDown
+                CType(ts, ToolStripDropDown).Close(ToolStripDropDownCloseReason.ItemClicked)
+                ts = CType(ts, ToolStripDropDown).OwnerItem?.GetCurrentParent()
+            End While
+        End Sub
 
         ''' <summary>
         ''' DevExpress bar items and their menus take no focus, while a WinForms menu may: the control

@@ -60,6 +60,7 @@ Public Class NTSModulo
         Dim dt As DataTable = CType(grDati.DataSource, DataTable)
         dt.Rows.Add(dt.NewRow())
         grDati.CurrentCell = grDati.Rows(grDati.Rows.Count - 1).Cells(0)
+        grDati.Focus()
     End Sub
 
     ''' <summary>Deletes the grid's current row from the table.</summary>
@@ -68,6 +69,7 @@ Public Class NTSModulo
         grDati.EndEdit()
         Righe.EndCurrentEdit()
         Righe.RemoveAt(Righe.Position)
+        grDati.Focus()
     End Sub
 
     ''' <summary>Shows what the window was handed, once its title is set.</summary>
