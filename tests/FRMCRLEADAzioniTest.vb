@@ -1,14 +1,6 @@
 ''' <summary>The lead window's actions: other modules, web, e-mail, map, Skype, print, printer setup, help.</summary>
 Public Class FRMCRLEADAzioniTest
 
-    Private Shared Function LeadAperto(ByVal oApp As AppDiProva, Optional ByVal lConto As Integer = 0) As FRMCRLEAD
-        FRMCRLEADTest.LeadDiProva(7, "Beta Spa", lConto)
-        Sql("UPDATE leads SET le_email = 'info@beta.example', le_website = 'www.beta.example', le_indir = 'Via Roma 1' WHERE le_codlead = 7")
-        Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
-        FRMCRLEADTest.ApriLead(wnd, 7)
-        Return wnd
-    End Function
-
     Private Shared Sub Opzione(ByVal strProgramma As String, ByVal strSezione As String, ByVal strChiave As String, ByVal strValore As String)
         Sql("INSERT INTO registro VALUES (@p0, @p1, '.', @p2, @p3)", strProgramma, strSezione, strChiave, strValore)
     End Sub
@@ -17,7 +9,7 @@ Public Class FRMCRLEADAzioniTest
     Public Sub L9_LeEstensioniSiModificanoESiSalvanoColLead()
         Esegui(Sub()
                    Opzione("BS--CLIE", "OPZIONI", "GestAnaExt", "1")
-                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    Assert.True(wnd.tlbEstensioni.Enabled)
                    QuandoAperta(Of FRM__ANEX)(Sub(w)
                                                   w.cmdNuovaRiga.PerformClick()
@@ -41,7 +33,7 @@ Public Class FRMCRLEADAzioniTest
     <Fact>
     Public Sub L9_SenzaLOpzioneLeEstensioniSonoSpente()
         Esegui(Sub()
-                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    Assert.False(wnd.tlbEstensioni.Enabled)
                    Assert.Null(wnd.tlbEstensioni.ItemShortcut)
                End Sub)
@@ -51,7 +43,7 @@ Public Class FRMCRLEADAzioniTest
     Public Sub L10_L11_OggettiEDatiAssistenzaColLead_RifiutatiSuUnLeadNuovo()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
-                   Dim wnd As FRMCRLEAD = LeadAperto(oApp)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(oApp)
                    Assert.Contains("strParam: APRI§R§0§7", DatiDelModulo(Of CLS__AOLE)(Sub() wnd.tlbOle.PerformClick()))
                    Assert.Contains("strParam: 04;000000007;000000000;", DatiDelModulo(Of CLSCSSTAA)(Sub() wnd.tlbDatiAssistenza.PerformClick()))
                    wnd.tlbRipristina.PerformClick()
@@ -67,7 +59,7 @@ Public Class FRMCRLEADAzioniTest
     Public Sub L13_RuoliCollegatiDelContattoSoloConLOpzione()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
-                   Dim wnd As FRMCRLEAD = LeadAperto(oApp)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(oApp)
                    wnd.tlbRuoliMultipli.PerformClick()
                    Assert.Contains("Funzionalità disponibile attivando l'opzione di registro 'OPZIONI\AttivaRuoliMultipli'", oApp.Messaggi)
                    Opzione("OPZIONI", ".", "AttivaRuoliMultipli", "1")
@@ -79,7 +71,7 @@ Public Class FRMCRLEADAzioniTest
     Public Sub L14_IlSitoWebSiApreConHttp()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
-                   Dim wnd As FRMCRLEAD = LeadAperto(oApp)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(oApp)
                    Assert.Equal("http://www.beta.example", IndirizzoAperto(Sub() wnd.tlbInternetWeb.PerformClick()))
                    wnd.tsLead.SelectedTabPageIndex = 1
                    Scrivi(wnd.edLe_website, "ab", wnd.edLe_webuid)
@@ -91,7 +83,7 @@ Public Class FRMCRLEADAzioniTest
     <Fact>
     Public Sub L15_EmailAlLeadConAttivitaEAlContattoDellaGriglia()
         Esegui(Sub()
-                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    Assert.Equal("mailto:info@beta.example", IndirizzoAperto(Sub() wnd.tlbEmail.PerformClick()))
                    Dim att As FRMCRCRAC = Application.OpenForms.OfType(Of FRMCRCRAC).Single
                    Assert.StartsWith("000000001;000000000;000000000;", att.oCallParams.strParam)
@@ -105,7 +97,7 @@ Public Class FRMCRLEADAzioniTest
     Public Sub L15_L16_ConLaMailIntegrataSiComponeESiVedonoLeEmailScambiate()
         Esegui(Sub()
                    Opzione("OPZIONI", ".", "UsaEmailIntegrata", "1")
-                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    Assert.True(wnd.tlbEmailScambiate.Visible)
                    wnd.tlbEmail.PerformClick()
                    Assert.Equal("info@beta.example", Application.OpenForms.OfType(Of FRMEMWMAI).Single.oCallParams.strPar3)
@@ -120,7 +112,7 @@ Public Class FRMCRLEADAzioniTest
     Public Sub L17_LaMappaDaCoordinateODaCittaStatoEIndirizzo()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
-                   Dim wnd As FRMCRLEAD = LeadAperto(oApp)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(oApp)
                    Assert.Equal("http://maps.google.it/maps?q=%20Milano%20Italia%20Via Roma 1", IndirizzoAperto(Sub() wnd.tlbGoogleMaps.PerformClick()))
                    wnd.tsLead.SelectedTabPageIndex = 1
                    Scrivi(wnd.edLe_latitud, "45,07", wnd.edLe_longitud)
@@ -137,7 +129,7 @@ Public Class FRMCRLEADAzioniTest
     <Fact>
     Public Sub L18_SkypeDelLeadSalvato()
         Esegui(Sub()
-                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    wnd.tlbSkype.PerformClick()
                    Dim sk As FRM__SKYP = Application.OpenForms.OfType(Of FRM__SKYP).Single
                    Assert.Equal(7, sk.oCallParams.dPar1)
@@ -148,7 +140,7 @@ Public Class FRMCRLEADAzioniTest
     <Fact>
     Public Sub L19_StampaEStampaAVideoDelLead()
         Esegui(Sub()
-                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    NTSReportEngine.CartellaStampa = IO.Path.GetTempPath()
                    Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "BSCRLEAD.txt")
                    IO.File.Delete(strFile)
@@ -178,7 +170,7 @@ Public Class FRMCRLEADAzioniTest
     <Fact>
     Public Sub L21_LaGuidaDellaFinestra()
         Esegui(Sub()
-                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    Assert.Equal("Guida di FRMCRLEAD: GESTIONE LEADS", ArgomentoDellaGuida(Sub() wnd.tlbGuida.PerformClick()))
                End Sub)
     End Sub
@@ -187,7 +179,7 @@ Public Class FRMCRLEADAzioniTest
     Public Sub L24_IlBottoneContoApreIlCliente()
         Esegui(Sub()
                    Opzione("BSCRLEAD", "OPZIONI", "VisLeadConto", "1")
-                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva, 1001)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva, 1001)
                    wnd.tsLead.SelectedTabPageIndex = 1
                    Assert.True(wnd.cmdConto.Visible)
                    Assert.Contains("strParam: APRI;C;1001", DatiDelModulo(Of FRM__CLIE)(Sub() wnd.cmdConto.PerformClick()))

@@ -12,17 +12,10 @@ Public Class FRMCRLEADCampiTest
                                  End Sub)
     End Sub
 
-    Private Shared Function LeadAperto(ByVal oApp As AppDiProva, Optional ByVal lConto As Integer = 0) As FRMCRLEAD
-        FRMCRLEADTest.LeadDiProva(7, "Beta Spa", lConto)
-        Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
-        FRMCRLEADTest.ApriLead(wnd, 7)
-        Return wnd
-    End Function
-
     <Fact>
     Public Sub L8_ZoomDelComuneRiempieCapCittaEProvincia()
         Esegui(Sub()
-                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    wnd.edLe_citta.Focus()
                    ScegliNelloZoom("L219")
                    wnd.tlbZoom.PerformClick()
@@ -35,7 +28,7 @@ Public Class FRMCRLEADCampiTest
     <Fact>
     Public Sub L8_ZoomDelloStatusCommercialeOffreQuelliDeiLead()
         Esegui(Sub()
-                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    wnd.tsLead.SelectedTabPageIndex = 1
                    wnd.edLe_codstco.Focus()
                    Dim offerti As New List(Of String)
@@ -61,7 +54,7 @@ Public Class FRMCRLEADCampiTest
     <Fact>
     Public Sub L8_ZoomStandardDiUnCampoCodificato()
         Esegui(Sub()
-                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    wnd.tsLead.SelectedTabPageIndex = 1
                    wnd.edLe_zona.Focus()
                    ScegliNelloZoom("3")
@@ -75,7 +68,7 @@ Public Class FRMCRLEADCampiTest
     Public Sub UnValoreRifiutatoTornaIlVecchioELasciaIlLeadComEra_VuotoScriveZero()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
-                   Dim wnd As FRMCRLEAD = LeadAperto(oApp)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(oApp)
                    wnd.tsLead.SelectedTabPageIndex = 1
                    Scrivi(wnd.edLe_zona, "2", wnd.edLe_categ)
                    Assert.Equal("Centro", wnd.lbXx_zona.Text)
@@ -107,7 +100,7 @@ Public Class FRMCRLEADCampiTest
     Public Sub SalvaRifiutaUnValoreFuoriIntervalloNominandoIlCampo()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
-                   Dim wnd As FRMCRLEAD = LeadAperto(oApp)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(oApp)
                    wnd.tsLead.SelectedTabPageIndex = 1
                    Scrivi(wnd.edLe_abi, "123456", wnd.edLe_cab)
                    Assert.False(wnd.Salva(False))
@@ -119,7 +112,7 @@ Public Class FRMCRLEADCampiTest
     <Fact>
     Public Sub L24_L26_UnLeadCollegatoAUnContoMostraPagamentoEPortoEBloccaLAnagrafica()
         Esegui(Sub()
-                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva, 1001)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva, 1001)
                    Assert.Equal("2", wnd.edPagaConto.Text)
                    Assert.Equal("Bonifico 30 gg", wnd.lbXxPagaConto.Text)
                    Assert.Equal("Franco", wnd.lbXxPortoConto.Text)
@@ -184,7 +177,7 @@ Public Class FRMCRLEADCampiTest
     <Fact>
     Public Sub L26_SenzaDirittiDiModificaIlLeadESoloInLettura()
         Esegui(Sub()
-                   Dim wnd As FRMCRLEAD = LeadAperto(New AppDiProva)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    wnd.oCleLead.bAccmod = False
                    wnd.SetStato(NTSStateChild.InEdit)
                    Assert.False(wnd.edLe_descr1.Enabled)
@@ -199,7 +192,7 @@ Public Class FRMCRLEADCampiTest
                    Sql("INSERT INTO socpost (codditt, spd_tipo, spd_int1, spd_testo) VALUES ('PROVA', 'L', 7, 'uno'), ('PROVA', 'L', 7, 'due'), ('PROVA', 'L', 8, 'altro')")
                    Dim oApp As New AppDiProva
                    oApp.User.SocialUser = "I"
-                   Dim wnd As FRMCRLEAD = LeadAperto(oApp)
+                   Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(oApp)
                    Assert.True(wnd.ceColl.Visible)
                    Assert.Equal(2, wnd.ceColl.nPost)
                End Sub)

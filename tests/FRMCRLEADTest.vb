@@ -47,10 +47,18 @@ Public Class FRMCRLEADTest
 
     ''' <summary>A saved lead, with a contact and an operator, as the window writes them.</summary>
     Public Shared Sub LeadDiProva(ByVal lCodlead As Integer, ByVal strDescr As String, Optional ByVal lConto As Integer = 0)
-        Sql("INSERT INTO leads (codditt, le_codlead, le_descr1, le_citta, le_conto, le_stato) VALUES ('PROVA', @p0, @p1, 'Milano', @p2, 'I')", lCodlead, strDescr, lConto)
+        Sql("INSERT INTO leads (codditt, le_codlead, le_descr1, le_citta, le_conto, le_stato, le_indir, le_email, le_website) VALUES ('PROVA', @p0, @p1, 'Milano', @p2, 'I', 'Via Roma 1', 'info@beta.example', 'www.beta.example')", lCodlead, strDescr, lConto)
         Sql("INSERT INTO organig (codditt, og_progr, og_codlead, og_descont, og_email) VALUES ('PROVA', @p0, @p1, 'Verdi', 'verdi@example.com')", lCodlead * 10, lCodlead)
         Sql("INSERT INTO acclead (codditt, opcr_codlead, opcr_opnome) VALUES ('PROVA', @p0, 'Admin')", lCodlead)
     End Sub
+
+    ''' <summary>Lead 7 of LeadDiProva, linked to the account lConto, opened with Apri in the window strForm started as the program starts it.</summary>
+    Public Shared Function LeadAperto(ByVal oApp As AppDiProva, Optional ByVal lConto As Integer = 0, Optional ByVal strForm As String = "FRMCRLEAD") As Object
+        LeadDiProva(7, "Beta Spa", lConto)
+        Dim wnd As Object = ApriFinestra(oApp, strForm)
+        ApriLead(wnd, 7)
+        Return wnd
+    End Function
 
     ''' <summary>Opens the lead lCodlead with Apri, through the selection dialog.</summary>
     Public Shared Sub ApriLead(ByVal wnd As Object, ByVal lCodlead As Integer)
@@ -126,10 +134,8 @@ Public Class FRMCRLEADTest
     <Fact>
     Public Sub L6_RipristinaChiedeEScartaLeModifiche()
         Esegui(Sub()
-                   LeadDiProva(7, "Beta Spa")
                    Dim oApp As New AppDiProva
-                   Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
-                   ApriLead(wnd, 7)
+                   Dim wnd As FRMCRLEAD = LeadAperto(oApp)
                    Scrivi(wnd.edLe_descr1, "Cambiato", wnd.edLe_titolo)
                    wnd.tlbRipristina.PerformClick()
                    Assert.Contains("Ripristinare le modifiche apportate?", oApp.Messaggi)
@@ -142,10 +148,8 @@ Public Class FRMCRLEADTest
     <Fact>
     Public Sub L7_CancellaChiedeEEliminaIlLeadEISuoiContatti()
         Esegui(Sub()
-                   LeadDiProva(7, "Beta Spa")
                    Dim oApp As New AppDiProva
-                   Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
-                   ApriLead(wnd, 7)
+                   Dim wnd As FRMCRLEAD = LeadAperto(oApp)
                    wnd.tlbCancella.PerformClick()
                    Assert.Contains("Confermare la cancellazione del Lead e degli eventuali contatti collegati?", oApp.Messaggi)
                    Assert.Equal(0, Sql("SELECT * FROM leads WHERE le_codlead = 7").Rows.Count)
@@ -169,10 +173,8 @@ Public Class FRMCRLEADTest
     <Fact>
     Public Sub D1_L5_OgniMessaggioDellEntitaSiVedeUnaVoltaSola()
         Esegui(Sub()
-                   LeadDiProva(7, "Beta Spa")
                    Dim oApp As New AppDiProva
-                   Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
-                   ApriLead(wnd, 7)
+                   Dim wnd As FRMCRLEAD = LeadAperto(oApp)
                    Scrivi(wnd.edLe_telef, "011 555", wnd.edLe_faxtlx)
                    Assert.True(wnd.Salva(False))
                    wnd.tlbRipristina.PerformClick()
@@ -189,10 +191,8 @@ Public Class FRMCRLEADTest
     <Fact>
     Public Sub L22_EsciSalvaEChiude()
         Esegui(Sub()
-                   LeadDiProva(7, "Beta Spa")
                    Dim oApp As New AppDiProva
-                   Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
-                   ApriLead(wnd, 7)
+                   Dim wnd As FRMCRLEAD = LeadAperto(oApp)
                    Scrivi(wnd.edLe_telef, "011 555")
                    wnd.tlbEsci.PerformClick()
                    Attendi()

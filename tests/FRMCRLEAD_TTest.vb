@@ -2,11 +2,7 @@
 Public Class FRMCRLEAD_TTest
 
     Private Shared Function LeadAperto(ByVal oApp As AppDiProva) As FRMCRLEAD_T
-        FRMCRLEADTest.LeadDiProva(7, "Beta Spa", 1001)
-        Sql("UPDATE leads SET le_website = 'www.beta.example', le_email = 'info@beta.example' WHERE le_codlead = 7")
-        Dim wnd As FRMCRLEAD_T = ApriFinestra(oApp, "FRMCRLEAD_T")
-        FRMCRLEADTest.ApriLead(wnd, 7)
-        Return wnd
+        Return FRMCRLEADTest.LeadAperto(oApp, 1001, "FRMCRLEAD_T")
     End Function
 
     <Fact>

@@ -3,9 +3,7 @@ Public Class FRMCRORGATest
 
     ''' <summary>Opens lead 7 (contact 70, Verdi) and runs azione on the contact window that comando opens from it.</summary>
     Private Shared Function ConIlContatto(ByVal oApp As AppDiProva, ByVal comando As Action(Of FRMCRLEAD), ByVal azione As Action(Of FRMCRORGA)) As FRMCRLEAD
-        FRMCRLEADTest.LeadDiProva(7, "Beta Spa")
-        Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
-        FRMCRLEADTest.ApriLead(wnd, 7)
+        Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(oApp)
         NellaFinestra(Of FRMCRORGA)(Sub() comando(wnd), azione)
         Return wnd
     End Function
