@@ -161,7 +161,6 @@ Namespace DevExpress.XtraGrid
         End Property
 
         ''' <summary>Bound to a list: its changes come here after the grid has shown them.</summary>
-
         Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
             MyBase.OnDataBindingComplete(e)
             If Gestore Is Nothing Then Return
@@ -378,8 +377,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         ''' </summary>
         Private Sub Grid_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs)
             Dim n As Integer = FocusedRowHandle
-            Dim cm As CurrencyManager = CType(GridControl.Grid, GrigliaDati).Gestore
-            If CType(GridControl.Grid, GrigliaDati).InCancellazione OrElse n = nFocusedRow OrElse (n < 0 AndAlso cm IsNot Nothing AndAlso cm.Count > 0) Then Return
+            Dim g As GrigliaDati = CType(GridControl.Grid, GrigliaDati)
+            If g.InCancellazione OrElse n = nFocusedRow OrElse (n < 0 AndAlso g.Gestore IsNot Nothing AndAlso g.Gestore.Count > 0) Then Return
             Dim nPrev As Integer = nFocusedRow
             nFocusedRow = n
             RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(nPrev, n))
