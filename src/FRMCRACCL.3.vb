@@ -51,12 +51,13 @@ Partial Public Class FRMCRACCL
    End Sub
 
    ''' <summary>
-   ''' Closing saves any pending edits; if that save fails, the form stays open.
+   ''' Closing saves any pending edits as Salva does; if that save fails or is cancelled, the form
+   ''' stays open.
    ''' </summary>
    Public Overridable Sub FRMCRACCL_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
       '-------------------------------------------------------------
       Try
-         If Not oCleLead.SalvaAcclead(False) Then
+         If Not Salva() Then
             e.Cancel = True
          End If
 
@@ -199,7 +200,7 @@ Partial Public Class FRMCRACCL
       Try
          ' Once a row has an operator, that cell is locked; an empty row goes through
          ' GctlSetVisEnab, so the operator can still be chosen there.
-         If grvAccl.GetFocusedRowCellValue(opcr_opnome).ToString.Trim <> "" Then
+         If NTSCStr(grvAccl.GetFocusedRowCellValue(opcr_opnome)).Trim <> "" Then
             opcr_opnome.Enabled = False
          Else
             GctlSetVisEnab(opcr_opnome, False)

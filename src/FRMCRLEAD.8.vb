@@ -10,8 +10,8 @@ Partial Public Class FRMCRLEAD
 #Region " Metodi Eventi Toolbar di Default"
 
     ''' <summary>
-    ''' Sends e-mail to the focused contact's address when the contacts grid has focus, otherwise to
-    ''' the lead's own address.
+    ''' Sends e-mail to the focused contact's address when the contacts grid has focus on a contact,
+    ''' otherwise to the lead's own address.
     ''' </summary>
     Public Overridable Sub tlbEmail_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbEmail.ItemClick
         ' Stays 0 in this method, so both the integrated mail form and the activity string always
@@ -28,7 +28,7 @@ Partial Public Class FRMCRLEAD
 
         Try
             Dim bFocused As Boolean = Me.grvOrga.Focused
-            If bFocused = True Then
+            If bFocused = True AndAlso Me.grvOrga.NTSGetCurrentDataRow() IsNot Nothing Then
                 ch1 = NTSCStr(Me.grvOrga.NTSGetCurrentDataRow().Item("og_email"))
             Else
                 ch1 = Me.edLe_email.Text

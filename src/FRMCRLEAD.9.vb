@@ -453,8 +453,7 @@ Partial Public Class FRMCRLEAD
         MyBase.GestisciEventiEntity(sender, e)
 
         Try
-            ' Each event code is its first 10 characters. Shorter strings are ignored, since
-            ' Substring(0, 10) would throw on them.
+            ' Each event code is its first 10 characters. Shorter strings are ignored.
             If e.TipoEvento.Length < 10 Then
                 Exit Sub
             End If
@@ -462,7 +461,7 @@ Partial Public Class FRMCRLEAD
             ' Several events can arrive in one string, separated by "|".
             eventi = e.TipoEvento.Split("|"c)
             For index = 0 To eventi.Length - 1
-                myevent = (eventi(index).Substring(0, 10))
+                myevent = Strings.Left(eventi(index), 10)
             Next
         Catch Err As Exception
             Dim strErr As String = CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)

@@ -508,7 +508,7 @@ Partial Public Class FRMCRLEAD_T
 
         Try
             Dim bFocused As Boolean = Me.grvOrga.Focused
-            If bFocused = True Then
+            If bFocused = True AndAlso Me.grvOrga.NTSGetCurrentDataRow() IsNot Nothing Then
                 ch1 = NTSCStr(Me.grvOrga.NTSGetCurrentDataRow().Item("og_email"))
             Else
                 ch1 = Me.edLe_email.Text
@@ -1211,7 +1211,7 @@ Partial Public Class FRMCRLEAD_T
 
             eventi = e.TipoEvento.Split("|"c)
             For index = 0 To eventi.Length - 1
-                myevent = (eventi(index).Substring(0, 10))
+                myevent = Strings.Left(eventi(index), 10)
             Next
         Catch Err As Exception
             Dim strErr As String = CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)

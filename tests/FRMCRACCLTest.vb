@@ -159,7 +159,7 @@ Public Class FRMCRACCLTest
                                              w.tlbEsci.PerformClick()
                                          End Sub)
                    Assert.True(bAperta)
-                   Assert.Contains("Indicare l'operatore.", oApp.Messaggi)
+                   Assert.Contains("Il campo 'Operatore' è obbligatorio.", oApp.Messaggi)
                    Assert.Equal("S", Sql("SELECT opcr_crmmod FROM acclead WHERE opcr_opnome = 'Rossi'").Rows(0)(0))
                End Sub)
     End Sub
@@ -204,13 +204,20 @@ Public Class FRMCRACCLTest
     End Sub
 
     <Fact>
-    Public Sub A8_EsciSalvaLaCellaInModifica()
+    Public Sub A8_EsciChiedeESalvaLaCellaInModifica()
         Esegui(Sub()
-                   ConGliOperatori(New AppDiProva, Sub(w)
-                                                       Riga(w, "Rossi")
-                                                       Spunta(w, 1, False)
-                                                       w.tlbEsci.PerformClick()
-                                                   End Sub)
+                   Dim oApp As New AppDiProva
+                   Dim bAperta As Boolean
+                   ConGliOperatori(oApp, Sub(w)
+                                             Riga(w, "Rossi")
+                                             Spunta(w, 1, False)
+                                             oApp.Risposte.Enqueue(DialogResult.Cancel)
+                                             w.tlbEsci.PerformClick()
+                                             bAperta = w.Visible
+                                             w.tlbEsci.PerformClick()
+                                         End Sub)
+                   Assert.True(bAperta)
+                   Assert.Contains("Salvare le modifiche apportate alla riga?", oApp.Messaggi)
                    Assert.Equal("N", Sql("SELECT opcr_crmvis FROM acclead WHERE opcr_opnome = 'Rossi'").Rows(0)(0))
                End Sub)
     End Sub

@@ -90,6 +90,11 @@ Public Class FRMCRLEADAzioniTest
                    Assert.Equal(1, Sql("SELECT nu_valore FROM numeraz WHERE nu_tipo = 'C7'").Rows(0)(0))
                    wnd.grOrga.Grid.Focus()
                    Assert.Equal("mailto:verdi@example.com", IndirizzoAperto(Sub() wnd.tlbEmail.PerformClick()))
+                   Sql("DELETE FROM organig")
+                   wnd.tlbRipristina.PerformClick()
+                   FRMCRLEADTest.ApriLead(wnd, 7)
+                   wnd.grOrga.Grid.Focus()
+                   Assert.Equal("mailto:info@beta.example", IndirizzoAperto(Sub() wnd.tlbEmail.PerformClick()))
                End Sub)
     End Sub
 
