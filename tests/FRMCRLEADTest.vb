@@ -160,13 +160,11 @@ Public Class FRMCRLEADTest
     <Fact>
     Public Sub L7_CancellaRifiutaUnLeadCollegatoAUnConto()
         Esegui(Sub()
-                   LeadDiProva(8, "Cliente Srl", 1001)
                    Dim oApp As New AppDiProva
-                   Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
-                   ApriLead(wnd, 8)
+                   Dim wnd As FRMCRLEAD = LeadAperto(oApp, 1001)
                    wnd.tlbCancella.PerformClick()
                    Assert.Contains("collegato all'Anagrafica Clienti", String.Join("|", oApp.Messaggi))
-                   Assert.Equal(1, Sql("SELECT * FROM leads WHERE le_codlead = 8").Rows.Count)
+                   Assert.Equal(1, Sql("SELECT * FROM leads WHERE le_codlead = 7").Rows.Count)
                End Sub)
     End Sub
 
