@@ -70,7 +70,7 @@ Partial Public Class FRMCRACCL
    ''' <summary>
    ''' Runs only after closing was allowed; errors while disposing are ignored.
    ''' </summary>
-   Public Overridable Sub FRMCRORGA_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+   Public Overridable Sub FRMCRACCL_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
       '-------------------------------------------------------------
       Try
          dcAccl.Dispose()

@@ -102,7 +102,7 @@ Partial Public Class FRMCRLEAD
             Call CaricaCombo()
             '
             bUsaMailIntegrata = CBool(oMenu.GetSettingBus("OPZIONI", ".", ".", "UsaEmailIntegrata", "0", "", "0"))
-            strCreaAttivitInvioEmail = NTSCStr(oMenu.GetSettingBus("OPZIONI", ".", ".", "CreaAttivitàInvioEmail", "P", "", "P"))
+            strCreaAttivitàInvioEmail = NTSCStr(oMenu.GetSettingBus("OPZIONI", ".", ".", "CreaAttivitàInvioEmail", "P", "", "P"))
             '
             If bUsaMailIntegrata Then
                 ' The exchanged-emails button is only available when the integrated email option
@@ -321,16 +321,16 @@ Partial Public Class FRMCRLEAD
         '
         Dim dtRet As New DataTable
         Dim myParam As New CLE__PATB
-        Dim x As Control
+        Dim cFind As Control
         Dim strReturnValue As String = ""
 
         '
         Try
             '
-            x = Me.NTSFindControlForZoom
+            cFind = Me.NTSFindControlForZoom
             ' This is the control that had focus when the zoom started. Focus goes back to it
             ' after the lookup.
-            If x Is Nothing Then Exit Sub
+            If cFind Is Nothing Then Exit Sub
             '
             If edLe_citta.ContainsFocus Or edLe_cap.ContainsFocus Then
                 '
@@ -364,7 +364,7 @@ Partial Public Class FRMCRLEAD
 
             End If
             '
-            x.Focus()
+            cFind.Focus()
             '
         Catch ex As Exception
             Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)

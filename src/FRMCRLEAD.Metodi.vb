@@ -19,19 +19,19 @@ Partial Public Class FRMCRLEAD
         Dim iNumeroAttivitaCrmDaEmail As Integer = 0
         Dim dt As New DataTable
         Dim oParams As New CLE__CLDP
-        Dim ch1 As String
+        Dim strEmailAddress As String
         Dim strOggetto As String = ""
         Dim strData As String = "01011900"
         Dim strOrario As String = "0000"
         Dim strDitta As String = ""
-        Dim lNumeroAttivit As Integer = 0
+        Dim lNumeroAttivita As Integer = 0
 
         Try
             Dim bFocused As Boolean = Me.grvOrga.Focused
             If bFocused = True AndAlso Me.grvOrga.NTSGetCurrentDataRow() IsNot Nothing Then
-                ch1 = NTSCStr(Me.grvOrga.NTSGetCurrentDataRow().Item("og_email"))
+                strEmailAddress = NTSCStr(Me.grvOrga.NTSGetCurrentDataRow().Item("og_email"))
             Else
-                ch1 = Me.edLe_email.Text
+                strEmailAddress = Me.edLe_email.Text
             End If
             If Me.bUsaMailIntegrata Then
                 oParams.bPar1 = True
@@ -42,25 +42,25 @@ Partial Public Class FRMCRLEAD
                 oParams.dPar3 = iNumeroAttivitaCrmDaEmail
                 ' A blank address is replaced by this placeholder so the mail form still opens
                 ' with a recipient to edit.
-                If ch1.Trim = "" Then ch1 = "nome_utente@dominio..."
-                oParams.strPar3 = ch1
+                If strEmailAddress.Trim = "" Then strEmailAddress = "nome_utente@dominio..."
+                oParams.strPar3 = strEmailAddress
                 ' strDitta is still "" on this path, so the mail form is started with an empty
                 ' company code, unlike the activity form below.
                 oMenu.RunChild("SytaVan", "FRMEMWMAI", oApp.Tr(Me, 128992049516638268, "Composizione e-mail"), strDitta, "", "BNEMWMAI", oParams, "", False, True)
             Else
                 ' posso anche non inserire automaticamente l'attività perchè posso chiederlo dall'apposita console
-                If strCreaAttivitInvioEmail = "P" Or strCreaAttivitInvioEmail = "S" Then
+                If strCreaAttivitàInvioEmail = "P" Or strCreaAttivitàInvioEmail = "S" Then
                     If strDitta = "" Then strDitta = DittaCorrente
                     strData = Now.ToString("ddMMyyyy")
                     strOrario = Now.ToString("HHmm")
                     ' Reads the "C7" counter and then writes it back through AggNuma, and the
                     ' returned value is used as the new activity number.
-                    lNumeroAttivit = oCleLead.LegNuma("C7", " ", 0)
-                    lNumeroAttivit = oCleLead.AggNuma("C7", " ", 0, lNumeroAttivit)
+                    lNumeroAttivita = oCleLead.LegNuma("C7", " ", 0)
+                    lNumeroAttivita = oCleLead.AggNuma("C7", " ", 0, lNumeroAttivita)
                     ' Fields are ';'-terminated: 9-digit activity number, 9-digit e-mail activity
                     ' number, nine zeros, ddMMyyyy date, HHmm time. For activity 123 it starts
                     ' "000000123;000000000;000000000;".
-                    oParams.strParam = lNumeroAttivit.ToString("000000000") + ";" + iNumeroAttivitaCrmDaEmail.ToString().PadLeft(9, "0"c) + ";" + "".ToString().PadLeft(9, "0"c) + ";" + strData + ";" + strOrario + ";"
+                    oParams.strParam = lNumeroAttivita.ToString("000000000") + ";" + iNumeroAttivitaCrmDaEmail.ToString().PadLeft(9, "0"c) + ";" + "".ToString().PadLeft(9, "0"c) + ";" + strData + ";" + strOrario + ";"
                     ' The activity form opens before the mail client starts, so the activity is
                     ' logged even if no mail is then sent.
                     oMenu.RunChild("SytaVan", "FRMCRCRAC", oApp.Tr(Me, 128989741303364215, "Gestione Attività"), strDitta, "", "BNCRCRAC", oParams, "", False, True)
@@ -68,11 +68,11 @@ Partial Public Class FRMCRLEAD
 
                 ' Same placeholder as the integrated path, so the OS "mailto:" never gets an empty
                 ' address.
-                If ch1.Trim = "" Then ch1 = "nome_utente@dominio..."
+                If strEmailAddress.Trim = "" Then strEmailAddress = "nome_utente@dominio..."
                 If IsBis() Then
-                    IS_ExecOnSbc("", "mailto:" + ch1)
+                    IS_ExecOnSbc("", "mailto:" + strEmailAddress)
                 Else
-                    NTSProcessStart("mailto:" + ch1, "")
+                    NTSProcessStart("mailto:" + strEmailAddress, "")
                 End If
             End If
         Catch ex As Exception
@@ -104,8 +104,8 @@ Partial Public Class FRMCRLEAD
 
             ' Off unless the registry option is set. The default is "0", so a missing entry means
             ' disabled.
-            Dim b As Boolean = CType(oMenu.GetSettingBus("OPZIONI", ".", ".", "AttivaRuoliMultipli", "0", ".", "0"), Boolean)
-            If b Then
+            Dim bAttivaRuoliMultipli As Boolean = CType(oMenu.GetSettingBus("OPZIONI", ".", ".", "AttivaRuoliMultipli", "0", ".", "0"), Boolean)
+            If bAttivaRuoliMultipli Then
                 oParams.dPar1 = NTSCInt(Me.grvOrga.NTSGetCurrentDataRow().Item("og_progr"))
                 oMenu.RunChild("SytaVan", "FRM__ORRU", "", DittaCorrente, "", "BN__ORRU", oParams, "", True, True)
             Else
@@ -232,13 +232,13 @@ Partial Public Class FRMCRLEAD
                 ' Only when bit 32 is set in the company's extension modules. Otherwise access is
                 ' unrestricted.
                 If (oMenu.ModuliExtDittaDitt(DittaCorrente) And 32) <> 0 Then
-                    Dim b As Boolean = False
-                    Dim strPassword As String = ""
-                    Dim strOperatore As String = ""
-                    Dim strItem As String = ""
-                    Dim strCategory As String = ""
+                    Dim bIsUtenteCrm As Boolean = False
+                    Dim sDefaultCrmUser As String = ""
+                    Dim sDefaultQuoUser As String = ""
+                    Dim sIdProfiloCrm As String = ""
+                    Dim sProfiloQuo As String = ""
                     ' controlliamo se l'utilizzatore è abilitato al CRM
-                    If oMenu.IsCrmUser(DittaCorrente, b, strPassword, strOperatore, strItem, strCategory) = True Then
+                    If oMenu.IsCrmUser(DittaCorrente, bIsUtenteCrm, sDefaultCrmUser, sDefaultQuoUser, sIdProfiloCrm, sProfiloQuo) = True Then
                         ' Built once here because both refusal paths below show the same text.
                         Me.strMsg = oApp.Tr(Me, 128920315706999275, "Accesso non consentito : operatore non autorizzato ad operare in modifica con il lead '|" + Me.edLe_codlead.Text + "|'")
                         ' If no access is found, the lead is not opened at all.

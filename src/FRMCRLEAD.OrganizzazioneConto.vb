@@ -198,7 +198,7 @@ Partial Public Class FRMCRLEAD
 
     Public Overridable Sub cmdConto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdConto.Click
 
-        Dim cPar As String = ""
+        Dim strParam As String = ""
         Dim ErrMsg As String
 
         Try
@@ -207,9 +207,9 @@ Partial Public Class FRMCRLEAD
 
 
             ' For example, conto 1001 gives "APRI;C;1001".
-            cPar = "APRI;C;" & NTSCStr(edLe_conto.Text)
+            strParam = "APRI;C;" & NTSCStr(edLe_conto.Text)
 
-            oMenu.RunChild("SytaVan", "FRM__CLIE", "", DittaCorrente, "", "BN__CLIE", Nothing, cPar, True, False)
+            oMenu.RunChild("SytaVan", "FRM__CLIE", "", DittaCorrente, "", "BN__CLIE", Nothing, strParam, True, False)
 
         Catch Err As Exception
 
@@ -226,13 +226,13 @@ Partial Public Class FRMCRLEAD
             ceColl.Visible = False
             If oApp.User.SocialUser = "I" Then
                 Dim cPar As New CLE__CLDP
-                Dim dtOrga As New DataTable
-                dtOrga.Columns.Add("codditt")
-                dtOrga.Columns.Add("spd_tipo")
-                dtOrga.Columns.Add("spd_int1")
+                Dim dtPar As New DataTable
+                dtPar.Columns.Add("codditt")
+                dtPar.Columns.Add("spd_tipo")
+                dtPar.Columns.Add("spd_int1")
                 ' The lead code is taken from the row at the binding source's current position.
-                dtOrga.Rows.Add(DittaCorrente, "L", NTSCInt(dsLead.Tables("LEADS").Rows(dcLead.Position)("le_codlead")))
-                cPar.ctlPar1 = dtOrga
+                dtPar.Rows.Add(DittaCorrente, "L", NTSCInt(dsLead.Tables("LEADS").Rows(dcLead.Position)("le_codlead")))
+                cPar.ctlPar1 = dtPar
                 ceColl.NTSSetParam(oMenu, "", "BNCRLEAD", cPar)
             End If
         Catch Err As Exception

@@ -38,7 +38,7 @@ Partial Public Class FRMCRLEAD
     ''' operator treats the two as equal, but calling a String method on it throws until it is
     ''' assigned.
     ''' </summary>
-    Public strCreaAttivitInvioEmail As String
+    Public strCreaAttivitàInvioEmail As String
 
     ''' <summary>
     ''' DebuggerNonUserCode makes the debugger step over this constructor. Its body creates nothing,

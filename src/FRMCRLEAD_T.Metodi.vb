@@ -119,7 +119,7 @@ Partial Public Class FRMCRLEAD_T
             Call InitControls()
             Call CaricaCombo()
             bUsaMailIntegrata = CBool(oMenu.GetSettingBus("OPZIONI", ".", ".", "UsaEmailIntegrata", "0", "", "0"))
-            strCreaAttivitInvioEmail = NTSCStr(oMenu.GetSettingBus("OPZIONI", ".", ".", "CreaAttivitàInvioEmail", "P", "", "P"))
+            strCreaAttivitàInvioEmail = NTSCStr(oMenu.GetSettingBus("OPZIONI", ".", ".", "CreaAttivitàInvioEmail", "P", "", "P"))
             If bUsaMailIntegrata Then
                 tlbEmailScambiate.Enabled = True
                 tlbEmailScambiate.Visible = True
@@ -291,12 +291,12 @@ Partial Public Class FRMCRLEAD_T
     Public Overridable Sub tlbZoom_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbZoom.ItemClick
         Dim dtRet As New DataTable
         Dim myParam As New CLE__PATB
-        Dim x As Control
+        Dim cFind As Control
         Dim strReturnValue As String = ""
 
         Try
-            x = Me.NTSFindControlForZoom
-            If x Is Nothing Then Exit Sub
+            cFind = Me.NTSFindControlForZoom
+            If cFind Is Nothing Then Exit Sub
             If edLe_citta.ContainsFocus Or edLe_cap.ContainsFocus Then
                 NTSZOOM.strIn = ""
                 NTSZOOM.ZoomStrIn("ZOOMCOMUNI", DittaCorrente, myParam)
@@ -319,7 +319,7 @@ Partial Public Class FRMCRLEAD_T
                 Call Me.NTSCallStandardZoom()
 
             End If
-            x.Focus()
+            cFind.Focus()
         Catch ex As Exception
             Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
@@ -499,19 +499,19 @@ Partial Public Class FRMCRLEAD_T
         Dim iNumeroAttivitaCrmDaEmail As Integer = 0
         Dim dt As New DataTable
         Dim oParams As New CLE__CLDP
-        Dim ch1 As String
+        Dim strEmailAddress As String
         Dim strOggetto As String = ""
         Dim strData As String = "01011900"
         Dim strOrario As String = "0000"
         Dim strDitta As String = ""
-        Dim lNumeroAttivit As Integer = 0
+        Dim lNumeroAttivita As Integer = 0
 
         Try
             Dim bFocused As Boolean = Me.grvOrga.Focused
             If bFocused = True AndAlso Me.grvOrga.NTSGetCurrentDataRow() IsNot Nothing Then
-                ch1 = NTSCStr(Me.grvOrga.NTSGetCurrentDataRow().Item("og_email"))
+                strEmailAddress = NTSCStr(Me.grvOrga.NTSGetCurrentDataRow().Item("og_email"))
             Else
-                ch1 = Me.edLe_email.Text
+                strEmailAddress = Me.edLe_email.Text
             End If
             If Me.bUsaMailIntegrata Then
                 oParams.bPar1 = True
@@ -520,25 +520,25 @@ Partial Public Class FRMCRLEAD_T
                 oParams.bPar4 = True
                 oParams.bPar5 = True
                 oParams.dPar3 = iNumeroAttivitaCrmDaEmail
-                If ch1.Trim = "" Then ch1 = "nome_utente@dominio..."
-                oParams.strPar3 = ch1
+                If strEmailAddress.Trim = "" Then strEmailAddress = "nome_utente@dominio..."
+                oParams.strPar3 = strEmailAddress
                 oMenu.RunChild("SytaVan", "FRMEMWMAI", oApp.Tr(Me, 128992049516638268, "Composizione e-mail"), strDitta, "", "BNEMWMAI", oParams, "", False, True)
             Else
-                If strCreaAttivitInvioEmail = "P" Or strCreaAttivitInvioEmail = "S" Then
+                If strCreaAttivitàInvioEmail = "P" Or strCreaAttivitàInvioEmail = "S" Then
                     If strDitta = "" Then strDitta = DittaCorrente
                     strData = Now.ToString("ddMMyyyy")
                     strOrario = Now.ToString("HHmm")
-                    lNumeroAttivit = oCleLead.LegNuma("C7", " ", 0)
-                    lNumeroAttivit = oCleLead.AggNuma("C7", " ", 0, lNumeroAttivit)
-                    oParams.strParam = lNumeroAttivit.ToString("000000000") + ";" + iNumeroAttivitaCrmDaEmail.ToString().PadLeft(9, "0"c) + ";" + "".ToString().PadLeft(9, "0"c) + ";" + strData + ";" + strOrario + ";"
+                    lNumeroAttivita = oCleLead.LegNuma("C7", " ", 0)
+                    lNumeroAttivita = oCleLead.AggNuma("C7", " ", 0, lNumeroAttivita)
+                    oParams.strParam = lNumeroAttivita.ToString("000000000") + ";" + iNumeroAttivitaCrmDaEmail.ToString().PadLeft(9, "0"c) + ";" + "".ToString().PadLeft(9, "0"c) + ";" + strData + ";" + strOrario + ";"
                     oMenu.RunChild("SytaVan", "FRMCRCRAC", oApp.Tr(Me, 128989741303364215, "Gestione Attività"), strDitta, "", "BNCRCRAC", oParams, "", False, True)
                 End If
 
-                If ch1.Trim = "" Then ch1 = "nome_utente@dominio..."
+                If strEmailAddress.Trim = "" Then strEmailAddress = "nome_utente@dominio..."
                 If IsBis() Then
-                    IS_ExecOnSbc("", "mailto:" + ch1)
+                    IS_ExecOnSbc("", "mailto:" + strEmailAddress)
                 Else
-                    NTSProcessStart("mailto:" + ch1, "")
+                    NTSProcessStart("mailto:" + strEmailAddress, "")
                 End If
             End If
         Catch ex As Exception
@@ -565,8 +565,8 @@ Partial Public Class FRMCRLEAD_T
 
             If Me.grvOrga.NTSGetCurrentDataRow Is Nothing Then Exit Sub
 
-            Dim b As Boolean = CType(oMenu.GetSettingBus("OPZIONI", ".", ".", "AttivaRuoliMultipli", "0", ".", "0"), Boolean)
-            If b Then
+            Dim bAttivaRuoliMultipli As Boolean = CType(oMenu.GetSettingBus("OPZIONI", ".", ".", "AttivaRuoliMultipli", "0", ".", "0"), Boolean)
+            If bAttivaRuoliMultipli Then
                 oParams.dPar1 = NTSCInt(Me.grvOrga.NTSGetCurrentDataRow().Item("og_progr"))
                 oMenu.RunChild("SytaVan", "FRM__ORRU", "", DittaCorrente, "", "BN__ORRU", oParams, "", True, True)
             Else
@@ -664,12 +664,12 @@ Partial Public Class FRMCRLEAD_T
             Bindcontrols()
             If bNuovo = False And bDaModale = False AndAlso lCodlead > 0 Then
                 If (oMenu.ModuliExtDittaDitt(DittaCorrente) And 32) <> 0 Then
-                    Dim b As Boolean = False
-                    Dim strPassword As String = ""
-                    Dim strOperatore As String = ""
-                    Dim strItem As String = ""
-                    Dim strCategory As String = ""
-                    If oMenu.IsCrmUser(DittaCorrente, b, strPassword, strOperatore, strItem, strCategory) = True Then
+                    Dim bIsUtenteCrm As Boolean = False
+                    Dim sDefaultCrmUser As String = ""
+                    Dim sDefaultQuoUser As String = ""
+                    Dim sIdProfiloCrm As String = ""
+                    Dim sProfiloQuo As String = ""
+                    If oMenu.IsCrmUser(DittaCorrente, bIsUtenteCrm, sDefaultCrmUser, sDefaultQuoUser, sIdProfiloCrm, sProfiloQuo) = True Then
                         Me.strMsg = oApp.Tr(Me, 128920315706999275, "Accesso non consentito : operatore non autorizzato ad operare in modifica con il lead '|" + Me.edLe_codlead.Text + "|'")
                         If Not oMenu.CercaAccessiCrmDaLead(DittaCorrente, NTSCInt(Me.edLe_codlead.Text), oCleLead.bAccmod) Then
                             oApp.MsgBoxErr(Me.strMsg)
@@ -1461,16 +1461,16 @@ Partial Public Class FRMCRLEAD_T
 
     Public Overridable Sub cmdConto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdConto.Click
 
-        Dim cPar As String = ""
+        Dim strParam As String = ""
         Dim ErrMsg As String
 
         Try
 
             If NTSCInt(edLe_conto.Text) = 0 Then Exit Sub
 
-            cPar = "APRI;C;" & NTSCStr(edLe_conto.Text)
+            strParam = "APRI;C;" & NTSCStr(edLe_conto.Text)
 
-            oMenu.RunChild("SytaVan", "FRM__CLIE", "", DittaCorrente, "", "BN__CLIE", Nothing, cPar, True, False)
+            oMenu.RunChild("SytaVan", "FRM__CLIE", "", DittaCorrente, "", "BN__CLIE", Nothing, strParam, True, False)
 
         Catch Err As Exception
 

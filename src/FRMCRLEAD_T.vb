@@ -54,7 +54,7 @@ Partial Public Class FRMCRLEAD_T
     ''' Unlike strMsg, this string has no initializer, so it is Nothing rather than empty until set.
     ''' Calling instance members on it before then throws.
     ''' </summary>
-    Public strCreaAttivitInvioEmail As String
+    Public strCreaAttivitàInvioEmail As String
 
     ''' <summary>
     ''' WithEvents lets Handles clauses attach to these fields. Assigning a new object to a field

@@ -283,18 +283,18 @@ Partial Public Class FRMCRORGA
     End Sub
 
     Public Overridable Sub tlbEmail_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbEmail.ItemClick
-        Dim i As Integer = 0
+        Dim iNumeroAttivitaCrmDaEmail As Integer = 0
         Dim dtAppoggio As New DataTable
         Dim bUsaEmailIntegrata As Boolean
-        Dim strCreaAttivitàInvioEmail, strDtAdsc As String
+        Dim strCreaAttivitàInvioEmail, strData As String
         Dim strUtentiAssegnatari As String = ""
         Dim cCldp As New CLE__CLDP
         ' These placeholders are replaced by the current date and time only when an activity is
         ' created.
-        Dim strDaEmail As String = "0000"
+        Dim strOrario As String = "0000"
         Dim strAzienda As String
         Dim strEmailAddress As String
-        strDtAdsc = "01011900"
+        strData = "01011900"
         strEmailAddress = Me.edOg_email.Text
         strAzienda = ""
 
@@ -310,7 +310,7 @@ Partial Public Class FRMCRORGA
                 cCldp.bPar3 = True
                 cCldp.bPar4 = True
                 cCldp.bPar5 = True
-                cCldp.dPar3 = i
+                cCldp.dPar3 = iNumeroAttivitaCrmDaEmail
 
                 If Me.edOg_email.Text.Trim = "" Then
                     strEmailAddress = "nome_utente@dominio..."
@@ -324,16 +324,16 @@ Partial Public Class FRMCRORGA
                     If strCreaAttivitàInvioEmail = "P" Or strCreaAttivitàInvioEmail = "S" Then
                         If strAzienda = "" Then strAzienda = Me.DittaCorrente
 
-                        strDtAdsc = CDate(Now).ToString("ddMMyyyy")
-                        strDaEmail = CDate(Now).ToString("HHmm")
+                        strData = CDate(Now).ToString("ddMMyyyy")
+                        strOrario = CDate(Now).ToString("HHmm")
 
                         lId = Me.oCleLead.LegNuma("C7", " ", 0)
                         lId = Me.oCleLead.AggNuma("C7", " ", 0, lId)
 
-                        ' The fields are the activity ID, the counter i and zeros, each padded to
-                        ' nine digits, then the date and time. For example, lId 42 gives
+                        ' The fields are the activity ID, the e-mail activity number and zeros, each padded
+                        ' to nine digits, then the date and time. For example, lId 42 gives
                         ' "000000042;000000000;000000000;ddMMyyyy;HHmm;".
-                        cCldp.strParam = lId.ToString("000000000") & ";" & i.ToString.PadLeft(9, "0"c) & ";" & "".ToString.PadLeft(9, "0"c) & ";" & strDtAdsc & ";" & strDaEmail & ";"
+                        cCldp.strParam = lId.ToString("000000000") & ";" & iNumeroAttivitaCrmDaEmail.ToString.PadLeft(9, "0"c) & ";" & "".ToString.PadLeft(9, "0"c) & ";" & strData & ";" & strOrario & ";"
 
                         Me.oMenu.RunChild("SytaVan", "FRMCRCRAC", Me.oApp.Tr(Me, 128989741303364215, "Gestione Attività"), strAzienda, "", "BNCRCRAC", cCldp, "", False, True)
                     End If

@@ -171,17 +171,17 @@ Partial Public Class FRMCRORGA
 #Region " Metodi Personalizzati "
 
     Public Overridable Sub tlbRuoliMultipli_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbRuoliMultipli.ItemClick
-        Dim ocleorru As New CLE__CLDP
+        Dim oParams As New CLE__CLDP
         Try
             ' The setting defaults to "0", which CBool reads as False, so the window opens only
             ' when the registry option is set to a true value.
             If CBool(oMenu.GetSettingBus("OPZIONI", ".", ".", "AttivaRuoliMultipli", "0", ".", "0")) Then
                 ' The contact's progressive number, read from the text box, is the parameter the
                 ' child window receives.
-                ocleorru.dPar1 = CLN__STD.NTSCInt(edOg_progr.Text)
-                ' The multi-role window opens for the current company with ocleorru as its
+                oParams.dPar1 = CLN__STD.NTSCInt(edOg_progr.Text)
+                ' The multi-role window opens for the current company with oParams as its
                 ' argument object.
-                oMenu.RunChild("SytaVan", "FRM__ORRU", "", DittaCorrente, "", "BN__ORRU", ocleorru, "", True, True)
+                oMenu.RunChild("SytaVan", "FRM__ORRU", "", DittaCorrente, "", "BN__ORRU", oParams, "", True, True)
             Else
                 oApp.MsgBoxErr(oApp.Tr(Me, 129375725652977265, "Funzionalità disponibile attivando l'opzione di registro 'OPZIONI\AttivaRuoliMultipli'"))
             End If
