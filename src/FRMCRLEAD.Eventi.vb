@@ -102,7 +102,7 @@ Partial Public Class FRMCRLEAD
             Call CaricaCombo()
             '
             bUsaMailIntegrata = CBool(oMenu.GetSettingBus("OPZIONI", ".", ".", "UsaEmailIntegrata", "0", "", "0"))
-            strCreaAttivitàInvioEmail = NTSCStr(oMenu.GetSettingBus("OPZIONI", ".", ".", "CreaAttivitàInvioEmail", "P", "", "P"))
+            strCreaAttivitàInvioEmail = oMenu.GetSettingBus("OPZIONI", ".", ".", "CreaAttivitàInvioEmail", "P", "", "P")
             '
             If bUsaMailIntegrata Then
                 ' The exchanged-emails button is only available when the integrated email option
@@ -337,9 +337,9 @@ Partial Public Class FRMCRLEAD
                 NTSZOOM.strIn = ""
                 NTSZOOM.ZoomStrIn("ZOOMCOMUNI", DittaCorrente, myParam)
                 ' An empty selection, such as a cancelled zoom, leaves the fields as they are.
-                If NTSZOOM.strIn.ToString.Trim = "" Then Exit Sub
+                If NTSZOOM.strIn.Trim = "" Then Exit Sub
                 '
-                If Not oMenu.ValCodiceDb(NTSZOOM.strIn.ToString, DittaCorrente, "COMUNI", "S", strReturnValue, dtRet, "", "", "") Then
+                If Not oMenu.ValCodiceDb(NTSZOOM.strIn, DittaCorrente, "COMUNI", "S", strReturnValue, dtRet, "", "", "") Then
                     oApp.MsgBoxErr(oApp.Tr(Me, 129313465215323626, "Codice comune inesistente"))
                 Else
                     ' Postcode, town and province are all taken from the first row returned for
@@ -352,9 +352,9 @@ Partial Public Class FRMCRLEAD
             ElseIf edLe_codstco.Focused Then
                 '
                 myParam.strTipo = "L"
-                NTSZOOM.strIn = NTSCStr(edLe_codstco.Text)
+                NTSZOOM.strIn = edLe_codstco.Text
                 NTSZOOM.ZoomStrIn("ZOOMTABSTCO", DittaCorrente, myParam)
-                If NTSZOOM.strIn <> NTSCStr(edLe_codstco.Text) Then
+                If NTSZOOM.strIn <> edLe_codstco.Text Then
                     edLe_codstco.NTSTextDB = NTSZOOM.strIn
                 End If
                 '
@@ -383,7 +383,7 @@ Partial Public Class FRMCRLEAD
             oCallPar.dPar1 = 0
             oCallPar.ctlPar1 = dsAnaext.Tables("ANAEXT")
             ' True only when the lead is linked to a non-zero account.
-            oCallPar.bPar1 = If(NTSCInt(edLe_conto.Text) = 0, False, True)
+            oCallPar.bPar1 = NTSCInt(edLe_conto.Text) <> 0
             oMenu.RunChild("SytaVan", "FRM__ANEX", "", DittaCorrente, "", "BN__ANEX", oCallPar, "", True, True)
             bEntratoInAnaext = True
             ' The lead is flagged as changed whether or not anything was edited in the extension

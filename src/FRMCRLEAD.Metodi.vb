@@ -60,7 +60,7 @@ Partial Public Class FRMCRLEAD
                     ' Fields are ';'-terminated: 9-digit activity number, 9-digit e-mail activity
                     ' number, nine zeros, ddMMyyyy date, HHmm time. For activity 123 it starts
                     ' "000000123;000000000;000000000;".
-                    oParams.strParam = lNumeroAttivita.ToString("000000000") + ";" + iNumeroAttivitaCrmDaEmail.ToString().PadLeft(9, "0"c) + ";" + "".ToString().PadLeft(9, "0"c) + ";" + strData + ";" + strOrario + ";"
+                    oParams.strParam = lNumeroAttivita.ToString("000000000") + ";" + iNumeroAttivitaCrmDaEmail.ToString().PadLeft(9, "0"c) + ";" + "".PadLeft(9, "0"c) + ";" + strData + ";" + strOrario + ";"
                     ' The activity form opens before the mail client starts, so the activity is
                     ' logged even if no mail is then sent.
                     oMenu.RunChild("SytaVan", "FRMCRCRAC", oApp.Tr(Me, 128989741303364215, "Gestione Attività"), strDitta, "", "BNCRCRAC", oParams, "", False, True)

@@ -172,7 +172,7 @@ Partial Public Class FRMCRLEAD
 
 
                     ' As above, the porto lookup runs even when the code is blank.
-                    bCtrl = (Not Trim(NTSCStr(edPortoConto.Text)) = "") And _
+                    bCtrl = (Not Trim(edPortoConto.Text) = "") And _
                             oMenu.ValCodiceDb(edPortoConto.Text, DittaCorrente, "TABPORT", "S", strErrore)
                     If bCtrl = True Then
                         lbXxPortoConto.Text = strErrore
@@ -207,7 +207,7 @@ Partial Public Class FRMCRLEAD
 
 
             ' For example, conto 1001 gives "APRI;C;1001".
-            strParam = "APRI;C;" & NTSCStr(edLe_conto.Text)
+            strParam = "APRI;C;" & edLe_conto.Text
 
             oMenu.RunChild("SytaVan", "FRM__CLIE", "", DittaCorrente, "", "BN__CLIE", Nothing, strParam, True, False)
 

@@ -119,7 +119,7 @@ Partial Public Class FRMCRLEAD_T
             Call InitControls()
             Call CaricaCombo()
             bUsaMailIntegrata = CBool(oMenu.GetSettingBus("OPZIONI", ".", ".", "UsaEmailIntegrata", "0", "", "0"))
-            strCreaAttivitàInvioEmail = NTSCStr(oMenu.GetSettingBus("OPZIONI", ".", ".", "CreaAttivitàInvioEmail", "P", "", "P"))
+            strCreaAttivitàInvioEmail = oMenu.GetSettingBus("OPZIONI", ".", ".", "CreaAttivitàInvioEmail", "P", "", "P")
             If bUsaMailIntegrata Then
                 tlbEmailScambiate.Enabled = True
                 tlbEmailScambiate.Visible = True
@@ -300,8 +300,8 @@ Partial Public Class FRMCRLEAD_T
             If edLe_citta.ContainsFocus Or edLe_cap.ContainsFocus Then
                 NTSZOOM.strIn = ""
                 NTSZOOM.ZoomStrIn("ZOOMCOMUNI", DittaCorrente, myParam)
-                If NTSZOOM.strIn.ToString.Trim = "" Then Exit Sub
-                If Not oMenu.ValCodiceDb(NTSZOOM.strIn.ToString, DittaCorrente, "COMUNI", "S", strReturnValue, dtRet, "", "", "") Then
+                If NTSZOOM.strIn.Trim = "" Then Exit Sub
+                If Not oMenu.ValCodiceDb(NTSZOOM.strIn, DittaCorrente, "COMUNI", "S", strReturnValue, dtRet, "", "", "") Then
                     oApp.MsgBoxErr(oApp.Tr(Me, 129313465215323626, "Codice comune inesistente"))
                 Else
                     edLe_cap.NTSTextDB = NTSCStr(dtRet.Rows(0)("co_cap"))
@@ -310,9 +310,9 @@ Partial Public Class FRMCRLEAD_T
                 End If
             ElseIf edLe_codstco.Focused Then
                 myParam.strTipo = "L"
-                NTSZOOM.strIn = NTSCStr(edLe_codstco.Text)
+                NTSZOOM.strIn = edLe_codstco.Text
                 NTSZOOM.ZoomStrIn("ZOOMTABSTCO", DittaCorrente, myParam)
-                If NTSZOOM.strIn <> NTSCStr(edLe_codstco.Text) Then
+                If NTSZOOM.strIn <> edLe_codstco.Text Then
                     edLe_codstco.NTSTextDB = NTSZOOM.strIn
                 End If
             Else
@@ -334,7 +334,7 @@ Partial Public Class FRMCRLEAD_T
             oCallPar.strPar1 = "L"
             oCallPar.dPar1 = 0
             oCallPar.ctlPar1 = dsAnaext.Tables("ANAEXT")
-            oCallPar.bPar1 = If(NTSCInt(edLe_conto.Text) = 0, False, True)
+            oCallPar.bPar1 = NTSCInt(edLe_conto.Text) <> 0
             oMenu.RunChild("SytaVan", "FRM__ANEX", "", DittaCorrente, "", "BN__ANEX", oCallPar, "", True, True)
             bEntratoInAnaext = True
             oCleLead.bHasChanges = True
@@ -530,7 +530,7 @@ Partial Public Class FRMCRLEAD_T
                     strOrario = Now.ToString("HHmm")
                     lNumeroAttivita = oCleLead.LegNuma("C7", " ", 0)
                     lNumeroAttivita = oCleLead.AggNuma("C7", " ", 0, lNumeroAttivita)
-                    oParams.strParam = lNumeroAttivita.ToString("000000000") + ";" + iNumeroAttivitaCrmDaEmail.ToString().PadLeft(9, "0"c) + ";" + "".ToString().PadLeft(9, "0"c) + ";" + strData + ";" + strOrario + ";"
+                    oParams.strParam = lNumeroAttivita.ToString("000000000") + ";" + iNumeroAttivitaCrmDaEmail.ToString().PadLeft(9, "0"c) + ";" + "".PadLeft(9, "0"c) + ";" + strData + ";" + strOrario + ";"
                     oMenu.RunChild("SytaVan", "FRMCRCRAC", oApp.Tr(Me, 128989741303364215, "Gestione Attività"), strDitta, "", "BNCRCRAC", oParams, "", False, True)
                 End If
 
@@ -1436,7 +1436,7 @@ Partial Public Class FRMCRLEAD_T
                         lbXxPagaConto.Text = ""
                     End If
 
-                    bCtrl = (Not Trim(NTSCStr(edPortoConto.Text)) = "") And _
+                    bCtrl = (Not Trim(edPortoConto.Text) = "") And _
                             oMenu.ValCodiceDb(edPortoConto.Text, DittaCorrente, "TABPORT", "S", strErrore)
                     If bCtrl = True Then
                         lbXxPortoConto.Text = strErrore
@@ -1468,7 +1468,7 @@ Partial Public Class FRMCRLEAD_T
 
             If NTSCInt(edLe_conto.Text) = 0 Then Exit Sub
 
-            strParam = "APRI;C;" & NTSCStr(edLe_conto.Text)
+            strParam = "APRI;C;" & edLe_conto.Text
 
             oMenu.RunChild("SytaVan", "FRM__CLIE", "", DittaCorrente, "", "BN__CLIE", Nothing, strParam, True, False)
 

@@ -106,7 +106,7 @@ Partial Public Class FRMCRORGA
         Try
             ' lProgr = 0 opens a new contact; any other value opens that existing ID. lProgr,
             ' lConto, lCoddest and lCodlead must be set before the form is first activated.
-            Me.Apri(IIf(Me.lProgr = 0, True, False))
+            Me.Apri(Me.lProgr = 0)
             Me.AbilitaDisabilitaControlli()
         Catch ex As Exception
             Dim strError As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
@@ -162,7 +162,7 @@ Partial Public Class FRMCRORGA
             Me.dsOrga.Tables("ORGANIG").Rows(0)("og_progr") = Me.lProgr
             ' og_tipork is "L" when no account is given and "I" otherwise. For example, lConto = 0
             ' gives "L" and lConto = 1234 gives "I".
-            Me.dsOrga.Tables("ORGANIG").Rows(0)("og_tipork") = CObj(IIf(Me.lConto = 0, "L", "I"))
+            Me.dsOrga.Tables("ORGANIG").Rows(0)("og_tipork") = IIf(Me.lConto = 0, "L", "I")
             Me.dsOrga.Tables("ORGANIG").Rows(0)("og_conto") = Me.lConto
             Me.dsOrga.Tables("ORGANIG").Rows(0)("og_coddest") = Me.lCoddest
             Me.dsOrga.Tables("ORGANIG").Rows(0)("og_codlead") = Me.lCodlead
@@ -302,7 +302,7 @@ Partial Public Class FRMCRORGA
         Try
             bUsaEmailIntegrata = CBool(Me.oMenu.GetSettingBus("OPZIONI", ".", ".", "UsaEmailIntegrata", "0", "", "0"))
             ' Only "P" or "S" lead to an activity being created; any other value skips it.
-            strCreaAttivitàInvioEmail = CLN__STD.NTSCStr(Me.oMenu.GetSettingBus("OPZIONI", ".", ".", "CreaAttivitàInvioEmail", "P", "", "P"))
+            strCreaAttivitàInvioEmail = Me.oMenu.GetSettingBus("OPZIONI", ".", ".", "CreaAttivitàInvioEmail", "P", "", "P")
 
             If bUsaEmailIntegrata = True Then
                 cCldp.bPar1 = True
@@ -324,8 +324,8 @@ Partial Public Class FRMCRORGA
                     If strCreaAttivitàInvioEmail = "P" Or strCreaAttivitàInvioEmail = "S" Then
                         If strAzienda = "" Then strAzienda = Me.DittaCorrente
 
-                        strData = CDate(Now).ToString("ddMMyyyy")
-                        strOrario = CDate(Now).ToString("HHmm")
+                        strData = Now.ToString("ddMMyyyy")
+                        strOrario = Now.ToString("HHmm")
 
                         lId = Me.oCleLead.LegNuma("C7", " ", 0)
                         lId = Me.oCleLead.AggNuma("C7", " ", 0, lId)
@@ -333,7 +333,7 @@ Partial Public Class FRMCRORGA
                         ' The fields are the activity ID, the e-mail activity number and zeros, each padded
                         ' to nine digits, then the date and time. For example, lId 42 gives
                         ' "000000042;000000000;000000000;ddMMyyyy;HHmm;".
-                        cCldp.strParam = lId.ToString("000000000") & ";" & iNumeroAttivitaCrmDaEmail.ToString.PadLeft(9, "0"c) & ";" & "".ToString.PadLeft(9, "0"c) & ";" & strData & ";" & strOrario & ";"
+                        cCldp.strParam = lId.ToString("000000000") & ";" & iNumeroAttivitaCrmDaEmail.ToString.PadLeft(9, "0"c) & ";" & "".PadLeft(9, "0"c) & ";" & strData & ";" & strOrario & ";"
 
                         Me.oMenu.RunChild("SytaVan", "FRMCRCRAC", Me.oApp.Tr(Me, 128989741303364215, "Gestione Attività"), strAzienda, "", "BNCRCRAC", cCldp, "", False, True)
                     End If
