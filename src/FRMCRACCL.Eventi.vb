@@ -149,12 +149,11 @@ Partial Public Class FRMCRACCL
    Public Overridable Sub tlbZoom_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) _
       Handles tlbZoom.ItemClick
       '------------------------------------------------------------
-      Dim InfoErr As String = ""
       Try
          NTSCallStandardZoom()
 
       Catch ex As Exception
-         InfoErr = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+         GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
       End Try
       '-----------------------------------------------------------
    End Sub

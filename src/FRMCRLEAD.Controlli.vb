@@ -269,7 +269,7 @@ Partial Public Class FRMCRLEAD
         Catch Err As Exception
             ' Errors are handed to GestError and not rethrown. A failure part way through leaves
             ' the settings made before it in place.
-            Dim strErr As String = CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 #End Region 'AbilitaDisabilitaControlli
@@ -376,7 +376,7 @@ Partial Public Class FRMCRLEAD
             ' dcLead supplies the data for every field named above.
             NTSFormAddDataBinding(dcLead, Me)
         Catch Err As Exception
-            Dim strErr As String = CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 #End Region 'BindControls
@@ -433,7 +433,7 @@ Partial Public Class FRMCRLEAD
 
 
         Catch Err As Exception
-            Dim strErr As String = CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 #End Region 'CaricaCombo
@@ -464,7 +464,7 @@ Partial Public Class FRMCRLEAD
                 myevent = Strings.Left(eventi(index), 10)
             Next
         Catch Err As Exception
-            Dim strErr As String = CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 #End Region
@@ -535,7 +535,7 @@ Partial Public Class FRMCRLEAD
             End If
 
         Catch Err As Exception
-            Dim strErr As String = CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
     End Sub
@@ -581,7 +581,7 @@ Partial Public Class FRMCRLEAD
                 End If
             Next
         Catch Err As Exception
-            Dim strErr As String = CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 End Class

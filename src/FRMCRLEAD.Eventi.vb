@@ -89,7 +89,7 @@ Partial Public Class FRMCRLEAD
             edLe_notelead.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000050, "Note lead"), 0, True)
             NTSScriptExec("InitControls", Me, Nothing)
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
         InitControlsBeginEndInit(Me, True)
     End Sub
@@ -155,7 +155,7 @@ Partial Public Class FRMCRLEAD
             End If
             '
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -176,7 +176,7 @@ Partial Public Class FRMCRLEAD
                 End If
             End If
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -198,7 +198,7 @@ Partial Public Class FRMCRLEAD
                 End If
             End If
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -219,7 +219,7 @@ Partial Public Class FRMCRLEAD
             If Not Apri(True, True, False) Then Exit Sub
             Call GctlApplicaDefaultValue(False)
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -228,7 +228,7 @@ Partial Public Class FRMCRLEAD
             oCleLead.bNew = False
             If Not Apri(False, True, False) Then Exit Sub
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -239,7 +239,7 @@ Partial Public Class FRMCRLEAD
             edLe_codlead.TextInt = -1
             If Not Apri(False, False, False) Then Exit Sub
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -247,7 +247,7 @@ Partial Public Class FRMCRLEAD
         Try
             Call Salva(False)
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -286,7 +286,7 @@ Partial Public Class FRMCRLEAD
             If bFocused Then
                 Call NTSFormAddDataBinding(dcLead, Me)
             End If
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -311,7 +311,7 @@ Partial Public Class FRMCRLEAD
             If bFocused Then
                 Call NTSFormAddDataBinding(dcLead, Me)
             End If
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         Finally
             Me.Cursor = Cursors.Default
         End Try
@@ -367,7 +367,7 @@ Partial Public Class FRMCRLEAD
             cFind.Focus()
             '
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -390,7 +390,7 @@ Partial Public Class FRMCRLEAD
             ' window, so a later restore asks for confirmation.
             oCleLead.bHasChanges = True
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -410,7 +410,7 @@ Partial Public Class FRMCRLEAD
                            "", "", Nothing, strParam, True, True)
             '
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -436,7 +436,7 @@ Partial Public Class FRMCRLEAD
                            "", "", Nothing, strParam, True, True)
             '
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -470,7 +470,7 @@ Partial Public Class FRMCRLEAD
             End If
             '
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -523,7 +523,7 @@ Partial Public Class FRMCRLEAD
             End If
             '
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -537,7 +537,7 @@ Partial Public Class FRMCRLEAD
             dsOrga.Clear()
             If Not Apri(False, False, True) Then Exit Sub
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -551,7 +551,7 @@ Partial Public Class FRMCRLEAD
             dsOrga.Clear()
             If Not Apri(False, False, True) Then Exit Sub
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -560,7 +560,7 @@ Partial Public Class FRMCRLEAD
             ' 1 sends the record to the printer, while 0 shows it on screen.
             Call Stampa(1)
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -568,7 +568,7 @@ Partial Public Class FRMCRLEAD
         Try
             Call Stampa(0)
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -576,7 +576,7 @@ Partial Public Class FRMCRLEAD
         Try
             oMenu.ReportImposta(Me)
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 

@@ -17,10 +17,8 @@ Partial Public Class FRMCRLEAD
         ' Stays 0 in this method, so both the integrated mail form and the activity string always
         ' receive 0 as this number.
         Dim iNumeroAttivitaCrmDaEmail As Integer = 0
-        Dim dt As New DataTable
         Dim oParams As New CLE__CLDP
         Dim strEmailAddress As String
-        Dim strOggetto As String = ""
         Dim strData As String = "01011900"
         Dim strOrario As String = "0000"
         Dim strDitta As String = ""
@@ -77,7 +75,7 @@ Partial Public Class FRMCRLEAD
             End If
         Catch ex As Exception
             ' Errors are logged and shown through GestError and are not rethrown to the toolbar.
-            Dim strErr As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
             Exit Sub
         End Try
     End Sub
@@ -89,7 +87,7 @@ Partial Public Class FRMCRLEAD
             oParams.strPar1 = Me.edLe_codlead.Text
             oMenu.RunChild("SytaVan", "FRMEMCMAI", oApp.Tr(Me, 129048283640958247, "Console e-mail"), DittaCorrente, "", "BNEMCMAI", oParams, "", False, False)
         Catch ex As Exception
-            Dim strErr As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
             Exit Sub
         End Try
     End Sub
@@ -113,7 +111,7 @@ Partial Public Class FRMCRLEAD
             End If
 
         Catch ex As Exception
-            Dim strErr As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
             Exit Sub
         End Try
 
@@ -128,7 +126,7 @@ Partial Public Class FRMCRLEAD
             oParams.dPar1 = NTSCInt(Me.edLe_codlead.Text)
             oMenu.RunChild("SytaVan", "FRM__SKYP", "", DittaCorrente, "", "BN__SKYP", oParams, "", False, True)
         Catch ex As Exception
-            Dim strErr As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
             Exit Sub
         End Try
     End Sub
@@ -150,7 +148,7 @@ Partial Public Class FRMCRLEAD
             wndChild.InitEntity(oCleLead)
             wndChild.ShowDialog()
         Catch ex As Exception
-            Dim strErr As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
             Exit Sub
         Finally
             If wndChild Is Nothing = False Then
@@ -271,7 +269,7 @@ Partial Public Class FRMCRLEAD
             Me.edLe_descr1.Focus()
             Apri = True
         Catch ex As Exception
-            Dim strErr As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
             ' Exiting here returns False. Finally still disposes the picker and restores the
             ' cursor, as it does on every early exit.
             Exit Function
@@ -297,7 +295,7 @@ Partial Public Class FRMCRLEAD
             '----
             Return True
         Catch ex As Exception
-            Dim strErr As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
             Exit Function
         End Try
     End Function
@@ -342,7 +340,7 @@ Partial Public Class FRMCRLEAD
             '----
             Salva = True
         Catch ex As Exception
-            Dim strErr As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
             Exit Function
         End Try
     End Function
@@ -412,10 +410,9 @@ Partial Public Class FRMCRLEAD
             Me.GctlSetVisEnab(Me.tlbStampaVideo, False)
             Me.GctlSetVisEnab(Me.edLe_inlavoraz, False)
         Catch ex As Exception
-            Dim strMsg As String
             ' An error here leaves the controls already processed disabled and the rest unchanged.
             ' Nothing is rethrown.
-            strMsg = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 

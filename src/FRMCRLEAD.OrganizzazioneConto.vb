@@ -190,8 +190,7 @@ Partial Public Class FRMCRLEAD
             End If
 
         Catch ex As Exception
-            Dim errMsg As String
-            errMsg = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
 
     End Sub
@@ -199,7 +198,6 @@ Partial Public Class FRMCRLEAD
     Public Overridable Sub cmdConto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdConto.Click
 
         Dim strParam As String = ""
-        Dim ErrMsg As String
 
         Try
 
@@ -213,14 +211,13 @@ Partial Public Class FRMCRLEAD
 
         Catch Err As Exception
 
-            ErrMsg = GestError(Err, Me)
+            GestError(Err, Me)
 
         End Try
 
     End Sub
 
     Public Overridable Sub NumeroPost()
-        Dim ErrMsg As String
         Try
             ' The panel stays hidden unless the user's SocialUser is "I".
             ceColl.Visible = False
@@ -236,7 +233,7 @@ Partial Public Class FRMCRLEAD
                 ceColl.NTSSetParam(oMenu, "", "BNCRLEAD", cPar)
             End If
         Catch Err As Exception
-            ErrMsg = GestError(Err, Me)
+            GestError(Err, Me)
         End Try
     End Sub
 

@@ -108,7 +108,7 @@ Partial Public Class FRMCRLEAD_T
             edLe_notelead.NTSSetParam(oMenu, oApp.Tr(Me, 128892600000000050, "Note lead"), 0, True)
             NTSScriptExec("InitControls", Me, Nothing)
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
         InitControlsBeginEndInit(Me, True)
     End Sub
@@ -154,7 +154,7 @@ Partial Public Class FRMCRLEAD_T
                 Exit Sub
             End If
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -171,7 +171,7 @@ Partial Public Class FRMCRLEAD_T
                 End If
             End If
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -187,7 +187,7 @@ Partial Public Class FRMCRLEAD_T
                 End If
             End If
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -205,7 +205,7 @@ Partial Public Class FRMCRLEAD_T
             If Not Apri(True, True, False) Then Exit Sub
             Call GctlApplicaDefaultValue(False)
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -214,7 +214,7 @@ Partial Public Class FRMCRLEAD_T
             oCleLead.bNew = False
             If Not Apri(False, True, False) Then Exit Sub
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -224,7 +224,7 @@ Partial Public Class FRMCRLEAD_T
             edLe_codlead.TextInt = -1
             If Not Apri(False, False, False) Then Exit Sub
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -232,7 +232,7 @@ Partial Public Class FRMCRLEAD_T
         Try
             Call Salva(False)
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -262,7 +262,7 @@ Partial Public Class FRMCRLEAD_T
             If bFocused Then
                 Call NTSFormAddDataBinding(dcLead, Me)
             End If
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -282,7 +282,7 @@ Partial Public Class FRMCRLEAD_T
             If bFocused Then
                 Call NTSFormAddDataBinding(dcLead, Me)
             End If
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         Finally
             Me.Cursor = Cursors.Default
         End Try
@@ -321,7 +321,7 @@ Partial Public Class FRMCRLEAD_T
             End If
             cFind.Focus()
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -339,7 +339,7 @@ Partial Public Class FRMCRLEAD_T
             bEntratoInAnaext = True
             oCleLead.bHasChanges = True
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -354,7 +354,7 @@ Partial Public Class FRMCRLEAD_T
             oMenu.RunChild("BS__AOLE", "CLS__AOLE", oApp.Tr(Me, 128931732085634675, "Oggetti associati"), DittaCorrente, _
                            "", "", Nothing, strParam, True, True)
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -371,7 +371,7 @@ Partial Public Class FRMCRLEAD_T
             oMenu.RunChild("BSCSSTAA", "CLSCSSTAA", oApp.Tr(Me, 128931745862145500, "Stampa/visualizzazione Chiamate/Attività/Contratti/Matricole"), DittaCorrente, _
                            "", "", Nothing, strParam, True, True)
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -393,7 +393,7 @@ Partial Public Class FRMCRLEAD_T
                 Call NTSProcessStart(strSitoWeb, "")
             End If
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -431,7 +431,7 @@ Partial Public Class FRMCRLEAD_T
                 Call NTSProcessStart("http://maps.google.it/maps?q=" & strAddress, "")
             End If
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -442,7 +442,7 @@ Partial Public Class FRMCRLEAD_T
             dsOrga.Clear()
             If Not Apri(False, False, True) Then Exit Sub
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -455,7 +455,7 @@ Partial Public Class FRMCRLEAD_T
             dsOrga.Clear()
             If Not Apri(False, False, True) Then Exit Sub
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -463,7 +463,7 @@ Partial Public Class FRMCRLEAD_T
         Try
             Call Stampa(1)
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -471,7 +471,7 @@ Partial Public Class FRMCRLEAD_T
         Try
             Call Stampa(0)
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -479,7 +479,7 @@ Partial Public Class FRMCRLEAD_T
         Try
             oMenu.ReportImposta(Me)
         Catch ex As Exception
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -497,10 +497,8 @@ Partial Public Class FRMCRLEAD_T
 
     Public Overridable Sub tlbEmail_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbEmail.ItemClick
         Dim iNumeroAttivitaCrmDaEmail As Integer = 0
-        Dim dt As New DataTable
         Dim oParams As New CLE__CLDP
         Dim strEmailAddress As String
-        Dim strOggetto As String = ""
         Dim strData As String = "01011900"
         Dim strOrario As String = "0000"
         Dim strDitta As String = ""
@@ -542,7 +540,7 @@ Partial Public Class FRMCRLEAD_T
                 End If
             End If
         Catch ex As Exception
-            Dim strErr As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
             Exit Sub
         End Try
     End Sub
@@ -554,7 +552,7 @@ Partial Public Class FRMCRLEAD_T
             oParams.strPar1 = Me.edLe_codlead.Text
             oMenu.RunChild("SytaVan", "FRMEMCMAI", oApp.Tr(Me, 129048283640958247, "Console e-mail"), DittaCorrente, "", "BNEMCMAI", oParams, "", False, False)
         Catch ex As Exception
-            Dim strErr As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
             Exit Sub
         End Try
     End Sub
@@ -574,7 +572,7 @@ Partial Public Class FRMCRLEAD_T
             End If
 
         Catch ex As Exception
-            Dim strErr As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
             Exit Sub
         End Try
 
@@ -588,7 +586,7 @@ Partial Public Class FRMCRLEAD_T
             oParams.dPar1 = NTSCInt(Me.edLe_codlead.Text)
             oMenu.RunChild("SytaVan", "FRM__SKYP", "", DittaCorrente, "", "BN__SKYP", oParams, "", False, True)
         Catch ex As Exception
-            Dim strErr As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
             Exit Sub
         End Try
     End Sub
@@ -604,7 +602,7 @@ Partial Public Class FRMCRLEAD_T
             wndChild.InitEntity(oCleLead)
             wndChild.ShowDialog()
         Catch ex As Exception
-            Dim strErr As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
             Exit Sub
         Finally
             If wndChild Is Nothing = False Then
@@ -696,7 +694,7 @@ Partial Public Class FRMCRLEAD_T
             Me.edLe_descr1.Focus()
             Apri = True
         Catch ex As Exception
-            Dim strErr As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
             Exit Function
         Finally
             If Not wndChild Is Nothing Then wndChild.Dispose()
@@ -735,7 +733,7 @@ Partial Public Class FRMCRLEAD_T
             oCleLead.bNew = False
             Salva = True
         Catch ex As Exception
-            Dim strErr As String = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
             Exit Function
         End Try
     End Function
@@ -801,8 +799,7 @@ Partial Public Class FRMCRLEAD_T
             Me.GctlSetVisEnab(Me.tlbStampaVideo, False)
             Me.GctlSetVisEnab(Me.edLe_inlavoraz, False)
         Catch ex As Exception
-            Dim strMsg As String
-            strMsg = GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -1042,7 +1039,7 @@ Partial Public Class FRMCRLEAD_T
             End If
 
         Catch Err As Exception
-            Dim strErr As String = CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -1140,7 +1137,7 @@ Partial Public Class FRMCRLEAD_T
 
             NTSFormAddDataBinding(dcLead, Me)
         Catch Err As Exception
-            Dim strErr As String = CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -1189,7 +1186,7 @@ Partial Public Class FRMCRLEAD_T
             cbLe_status.DisplayMember = "val"
 
         Catch Err As Exception
-            Dim strErr As String = CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -1214,7 +1211,7 @@ Partial Public Class FRMCRLEAD_T
                 myevent = Strings.Left(eventi(index), 10)
             Next
         Catch Err As Exception
-            Dim strErr As String = CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -1275,7 +1272,7 @@ Partial Public Class FRMCRLEAD_T
             End If
 
         Catch Err As Exception
-            Dim strErr As String = CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
     End Sub
@@ -1306,7 +1303,7 @@ Partial Public Class FRMCRLEAD_T
                 End If
             Next
         Catch Err As Exception
-            Dim strErr As String = CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -1453,8 +1450,7 @@ Partial Public Class FRMCRLEAD_T
             End If
 
         Catch ex As Exception
-            Dim errMsg As String
-            errMsg = GestError(ex, Me)
+            GestError(ex, Me)
         End Try
 
     End Sub
@@ -1462,7 +1458,6 @@ Partial Public Class FRMCRLEAD_T
     Public Overridable Sub cmdConto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdConto.Click
 
         Dim strParam As String = ""
-        Dim ErrMsg As String
 
         Try
 
@@ -1474,7 +1469,7 @@ Partial Public Class FRMCRLEAD_T
 
         Catch Err As Exception
 
-            ErrMsg = GestError(Err, Me)
+            GestError(Err, Me)
 
         End Try
 

@@ -39,7 +39,7 @@ Partial Public Class FRMCRLEAD_T
         Catch ex As Exception
             ' With no lead selected, Position is -1 and the row lookup throws; this is only
             ' logged.
-            Dim vResult As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 

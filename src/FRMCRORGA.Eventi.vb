@@ -56,7 +56,7 @@ Partial Public Class FRMCRORGA
             ' The script hook runs after all built-in parameters are set, so it can override them.
             Me.NTSScriptExec("InitControls", Me, Nothing)
         Catch ex As Exception
-            Dim strError As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
         ' This line is outside the Try, so the end-init call runs even when setup throws.
         Me.InitControlsBeginEndInit(Me, True)
@@ -98,7 +98,7 @@ Partial Public Class FRMCRORGA
             Me.oCleLead.bGestTabcont = CBool(Me.oMenu.GetSettingBus("OPZIONI", ".", ".", "GestTabcont", "0", " ", "0"))
             Me.GctlSetRoules()
         Catch ex As Exception
-            Dim strError As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -109,7 +109,7 @@ Partial Public Class FRMCRORGA
             Me.Apri(Me.lProgr = 0)
             Me.AbilitaDisabilitaControlli()
         Catch ex As Exception
-            Dim strError As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -122,7 +122,7 @@ Partial Public Class FRMCRORGA
                 e.Cancel = True
             End If
         Catch ex As Exception
-            Dim strError As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -184,7 +184,7 @@ Partial Public Class FRMCRORGA
 
             Me.edOg_sede.Focus()
         Catch ex As Exception
-            Dim strError As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -193,7 +193,7 @@ Partial Public Class FRMCRORGA
             Me.Salva(False)
             Me.GctlSetVisEnab(Me.tlbCancella, False)
         Catch ex As Exception
-            Dim strError As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -227,7 +227,7 @@ Partial Public Class FRMCRORGA
             If bErrore Then
                 Me.NTSFormAddDataBinding(dcOrga, Me)
             End If
-            Dim strError As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -259,7 +259,7 @@ Partial Public Class FRMCRORGA
             If bErrore Then
                 Me.NTSFormAddDataBinding(dcOrga, Me)
             End If
-            Dim strError As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -278,16 +278,14 @@ Partial Public Class FRMCRORGA
             cFind.Focus()
 
         Catch ex As Exception
-            Dim strError As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
     Public Overridable Sub tlbEmail_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbEmail.ItemClick
         Dim iNumeroAttivitaCrmDaEmail As Integer = 0
-        Dim dtAppoggio As New DataTable
         Dim bUsaEmailIntegrata As Boolean
         Dim strCreaAttivitàInvioEmail, strData As String
-        Dim strUtentiAssegnatari As String = ""
         Dim cCldp As New CLE__CLDP
         ' These placeholders are replaced by the current date and time only when an activity is
         ' created.
@@ -354,7 +352,7 @@ Partial Public Class FRMCRORGA
 
 
         Catch ex As Exception
-            Dim strError As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -406,7 +404,7 @@ Partial Public Class FRMCRORGA
                 Me.GctlSetVisEnab(Me.cbOg_usaem, False)
             End If
         Catch ex As Exception
-            Dim strError As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 #End Region
@@ -418,7 +416,6 @@ Partial Public Class FRMCRORGA
     ''' is logged (default return value).
     ''' </summary>
     Public Overridable Function Apri(ByVal bNew As Boolean) As Boolean
-        Dim i As Integer = 0
         Try
             Me.bNuovo = bNew
             If bNew Then
@@ -465,7 +462,7 @@ Partial Public Class FRMCRORGA
             Me.edOg_sede.Focus()
             Return True
         Catch ex As Exception
-            Dim strError As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         Finally
             Me.Cursor = System.Windows.Forms.Cursors.Default
         End Try
@@ -499,7 +496,7 @@ Partial Public Class FRMCRORGA
             Return True
 
         Catch ex As Exception
-            Dim strError As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Function
 #End Region

@@ -50,7 +50,7 @@ Partial Public Class FRMCRORGA
         Catch ex As Exception
             ' Errors are logged and shown through GestError and not rethrown, so the caller
             ' carries on after a failure.
-            Dim Msg As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -98,7 +98,7 @@ Partial Public Class FRMCRORGA
             Me.NTSFormAddDataBinding(dcOrga, Me)
 
         Catch ex As Exception
-            Dim Msg As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -140,7 +140,7 @@ Partial Public Class FRMCRORGA
             cbOg_sesso.DisplayMember = "val"
 
         Catch ex As Exception
-            Dim Msg As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -162,7 +162,7 @@ Partial Public Class FRMCRORGA
                 Dim sEvento As String = sStr(mycont).Substring(0, 10)
             Next
         Catch ex As Exception
-            Dim Msg As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -186,7 +186,7 @@ Partial Public Class FRMCRORGA
                 oApp.MsgBoxErr(oApp.Tr(Me, 129375725652977265, "Funzionalità disponibile attivando l'opzione di registro 'OPZIONI\AttivaRuoliMultipli'"))
             End If
         Catch ex As Exception
-            Dim Msg As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
