@@ -476,9 +476,9 @@ Partial Public Class FRMCRLEAD
             ' only narrows on top of that reset.
             AbilitaControlli()
 
-            ' State 0 clears bNew, hides the tabs, disables the toolbar and hides the acclead
-            ' controls.
-            If nStato = 0 Then
+            ' No record open (gOpNessuna) clears bNew, hides the tabs, disables the toolbar and
+            ' hides the acclead controls.
+            If nStato = gOpNessuna Then
                 oCleLead.bNew = False
 
                 tsLead.Visible = False

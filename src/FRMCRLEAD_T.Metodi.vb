@@ -1219,7 +1219,7 @@ Partial Public Class FRMCRLEAD_T
         Try
             AbilitaControlli()
 
-            If nStato = 0 Then
+            If nStato = gOpNessuna Then
                 oCleLead.bNew = False
 
                 tsLead.Visible = False
