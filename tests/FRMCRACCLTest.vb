@@ -33,7 +33,7 @@ Public Class FRMCRACCLTest
     End Sub
 
     <Fact>
-    Public Sub L23_A1_LaGrigliaMostraGliOperatoriConVisibilitaEModifica()
+    Public Sub LaGrigliaMostraGliOperatoriConVisibilitaEModifica()
         Esegui(Sub()
                    ConGliOperatori(New AppDiProva, Sub(w)
                                                        Assert.Equal(2, w.grAccl.Grid.Rows.Count)
@@ -49,7 +49,7 @@ Public Class FRMCRACCLTest
     End Sub
 
     <Fact>
-    Public Sub A2_A3_A6_NuovoOperatoreDalloZoomSalvato()
+    Public Sub NuovoOperatoreDalloZoomSalvato()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    ConGliOperatori(oApp, Sub(w)
@@ -74,7 +74,7 @@ Public Class FRMCRACCLTest
     End Sub
 
     <Fact>
-    Public Sub A3_UnaRigaSenzaOperatoreNonSiSalva()
+    Public Sub UnaRigaSenzaOperatoreNonSiSalva()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    ConGliOperatori(oApp, Sub(w)
@@ -88,7 +88,7 @@ Public Class FRMCRACCLTest
     End Sub
 
     <Fact>
-    Public Sub A3_A5_NoRipristinaLaRigaAnnullaVIResta_RipristinaLaRiporta()
+    Public Sub NoRipristinaLaRigaAnnullaVIResta_RipristinaLaRiporta()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    ConGliOperatori(oApp, Sub(w)
@@ -108,7 +108,7 @@ Public Class FRMCRACCLTest
     End Sub
 
     <Fact>
-    Public Sub A4_CancellaUnaRigaMaMaiLUltima()
+    Public Sub CancellaUnaRigaMaMaiLUltima()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    ConGliOperatori(oApp, Sub(w)
@@ -124,7 +124,7 @@ Public Class FRMCRACCLTest
     End Sub
 
     <Fact>
-    Public Sub A4_LaRigaCancellataLasciaIlPostoAllaSeguente()
+    Public Sub LaRigaCancellataLasciaIlPostoAllaSeguente()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    ConGliOperatori(oApp, Sub(w)
@@ -144,7 +144,7 @@ Public Class FRMCRACCLTest
     End Sub
 
     <Fact>
-    Public Sub A8_EsciSalvaIlPendente_ResteAppertaSeNonPuo()
+    Public Sub EsciSalvaIlPendente_RestaApertaSeNonPuo()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim bAperta As Boolean
@@ -165,7 +165,7 @@ Public Class FRMCRACCLTest
     End Sub
 
     <Fact>
-    Public Sub A3_A4_A5_A8_NessunErroreDopoSalvaRipristinaCancellaEdEsci()
+    Public Sub NessunErroreDopoSalvaRipristinaCancellaEdEsci()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    ConGliOperatori(oApp, Sub(w)
@@ -186,7 +186,7 @@ Public Class FRMCRACCLTest
     End Sub
 
     <Fact>
-    Public Sub A3_LasciareUnaRigaCambiataLaSalva_SenzaOperatoreRestaSullaRiga()
+    Public Sub LasciareUnaRigaCambiataLaSalva_SenzaOperatoreRestaSullaRiga()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    ConGliOperatori(oApp, Sub(w)
@@ -204,7 +204,7 @@ Public Class FRMCRACCLTest
     End Sub
 
     <Fact>
-    Public Sub A8_EsciChiedeESalvaLaCellaInModifica()
+    Public Sub EsciChiedeESalvaLaCellaInModifica()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim bAperta As Boolean
@@ -223,7 +223,7 @@ Public Class FRMCRACCLTest
     End Sub
 
     <Fact>
-    Public Sub A7_LaGuidaDegliOperatori()
+    Public Sub LaGuidaDegliOperatori()
         Esegui(Sub()
                    Dim strGuida As String = ""
                    ConGliOperatori(New AppDiProva, Sub(w)
@@ -234,7 +234,7 @@ Public Class FRMCRACCLTest
     End Sub
 
     <Fact>
-    Public Sub A_SenzaDirittiDiModificaTuttoESpentoTranneGuidaEdEsci()
+    Public Sub SenzaDirittiDiModificaTuttoESpentoTranneGuidaEdEsci()
         Esegui(Sub()
                    ConGliOperatori(New AppDiProva, Sub(w)
                                                        Assert.False(w.tlbNuovo.Enabled)

@@ -6,7 +6,7 @@ Public Class FRMCRLEADAzioniTest
     End Sub
 
     <Fact>
-    Public Sub L9_LeEstensioniSiModificanoESiSalvanoColLead()
+    Public Sub LeEstensioniSiModificanoESiSalvanoColLead()
         Esegui(Sub()
                    Opzione("BS--CLIE", "OPZIONI", "GestAnaExt", "1")
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
@@ -31,7 +31,7 @@ Public Class FRMCRLEADAzioniTest
     End Sub
 
     <Fact>
-    Public Sub L9_SenzaLOpzioneLeEstensioniSonoSpente()
+    Public Sub SenzaLOpzioneLeEstensioniSonoSpente()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    Assert.False(wnd.tlbEstensioni.Enabled)
@@ -40,7 +40,7 @@ Public Class FRMCRLEADAzioniTest
     End Sub
 
     <Fact>
-    Public Sub L10_L11_OggettiEDatiAssistenzaColLead_RifiutatiSuUnLeadNuovo()
+    Public Sub OggettiEDatiAssistenzaColLead_RifiutatiSuUnLeadNuovo()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(oApp)
@@ -56,7 +56,7 @@ Public Class FRMCRLEADAzioniTest
     End Sub
 
     <Fact>
-    Public Sub L13_RuoliCollegatiDelContattoSoloConLOpzione()
+    Public Sub RuoliCollegatiDelContattoSoloConLOpzione()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(oApp)
@@ -68,7 +68,7 @@ Public Class FRMCRLEADAzioniTest
     End Sub
 
     <Fact>
-    Public Sub L14_IlSitoWebSiApreConHttp()
+    Public Sub IlSitoWebSiApreConHttp()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(oApp)
@@ -81,7 +81,7 @@ Public Class FRMCRLEADAzioniTest
     End Sub
 
     <Fact>
-    Public Sub L15_EmailAlLeadConAttivitaEAlContattoDellaGriglia()
+    Public Sub EmailAlLeadConAttivitaEAlContattoDellaGriglia()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    Assert.Equal("mailto:info@beta.example", IndirizzoAperto(Sub() wnd.tlbEmail.PerformClick()))
@@ -99,7 +99,7 @@ Public Class FRMCRLEADAzioniTest
     End Sub
 
     <Fact>
-    Public Sub L15_L16_ConLaMailIntegrataSiComponeESiVedonoLeEmailScambiate()
+    Public Sub ConLaMailIntegrataSiComponeESiVedonoLeEmailScambiate()
         Esegui(Sub()
                    Opzione("OPZIONI", ".", "UsaEmailIntegrata", "1")
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
@@ -114,7 +114,7 @@ Public Class FRMCRLEADAzioniTest
     End Sub
 
     <Fact>
-    Public Sub L17_LaMappaDaCoordinateODaCittaStatoEIndirizzo()
+    Public Sub LaMappaDaCoordinateODaCittaStatoEIndirizzo()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(oApp)
@@ -132,7 +132,7 @@ Public Class FRMCRLEADAzioniTest
     End Sub
 
     <Fact>
-    Public Sub L18_SkypeDelLeadSalvato()
+    Public Sub SkypeDelLeadSalvato()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    wnd.tlbSkype.PerformClick()
@@ -143,7 +143,7 @@ Public Class FRMCRLEADAzioniTest
     End Sub
 
     <Fact>
-    Public Sub L19_StampaEStampaAVideoDelLead()
+    Public Sub StampaEStampaAVideoDelLead()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    NTSReportEngine.CartellaStampa = IO.Path.GetTempPath()
@@ -163,7 +163,7 @@ Public Class FRMCRLEADAzioniTest
     End Sub
 
     <Fact>
-    Public Sub L20_ImpostaStampanteMostraLaScelta()
+    Public Sub ImpostaStampanteMostraLaScelta()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD = ApriFinestra(New AppDiProva)
                    Dim dlg As Form = DialogoChiuso(wnd, Sub() wnd.tlbImpostaStampante.PerformClick())
@@ -173,7 +173,7 @@ Public Class FRMCRLEADAzioniTest
     End Sub
 
     <Fact>
-    Public Sub L21_LaGuidaDellaFinestra()
+    Public Sub LaGuidaDellaFinestra()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    Assert.Equal("Guida di FRMCRLEAD: GESTIONE LEADS", ArgomentoDellaGuida(Sub() wnd.tlbGuida.PerformClick()))
@@ -181,7 +181,7 @@ Public Class FRMCRLEADAzioniTest
     End Sub
 
     <Fact>
-    Public Sub L24_IlBottoneContoApreIlCliente()
+    Public Sub IlBottoneContoApreIlCliente()
         Esegui(Sub()
                    Opzione("BSCRLEAD", "OPZIONI", "VisLeadConto", "1")
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva, 1001)

@@ -13,7 +13,7 @@ Public Class FRMCRLEADCampiTest
     End Sub
 
     <Fact>
-    Public Sub L8_ZoomDelComuneRiempieCapCittaEProvincia()
+    Public Sub ZoomDelComuneRiempieCapCittaEProvincia()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    wnd.edLe_citta.Focus()
@@ -26,7 +26,7 @@ Public Class FRMCRLEADCampiTest
     End Sub
 
     <Fact>
-    Public Sub L8_ZoomDelloStatusCommercialeOffreQuelliDeiLead()
+    Public Sub ZoomDelloStatusCommercialeOffreQuelliDeiLead()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    wnd.tsLead.SelectedTabPageIndex = 1
@@ -52,7 +52,7 @@ Public Class FRMCRLEADCampiTest
     End Sub
 
     <Fact>
-    Public Sub L8_ZoomStandardDiUnCampoCodificato()
+    Public Sub ZoomStandardDiUnCampoCodificato()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    wnd.tsLead.SelectedTabPageIndex = 1
@@ -110,7 +110,7 @@ Public Class FRMCRLEADCampiTest
     End Sub
 
     <Fact>
-    Public Sub L24_L26_UnLeadCollegatoAUnContoMostraPagamentoEPortoEBloccaLAnagrafica()
+    Public Sub UnLeadCollegatoAUnContoMostraPagamentoEPortoEBloccaLAnagrafica()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva, 1001)
                    Assert.Equal("2", wnd.edPagaConto.Text)
@@ -126,7 +126,7 @@ Public Class FRMCRLEADCampiTest
     End Sub
 
     <Fact>
-    Public Sub L25_NuovoDaOrganizzazioneSalvatoAllaChiusuraRestituisceIlCodice()
+    Public Sub NuovoDaOrganizzazioneSalvatoAllaChiusuraRestituisceIlCodice()
         Esegui(Sub()
                    Dim dt As New DataTable
                    dt.Columns.Add("og_descont")
@@ -146,7 +146,7 @@ Public Class FRMCRLEADCampiTest
     End Sub
 
     <Fact>
-    Public Sub L25_UnCodiceDiNoveCifreApreIlLead()
+    Public Sub UnCodiceDiNoveCifreApreIlLead()
         Esegui(Sub()
                    FRMCRLEADTest.LeadDiProva(7, "Beta Spa")
                    Dim wnd As FRMCRLEAD = ApriFinestra(New AppDiProva, "FRMCRLEAD", "000000007;X")
@@ -155,7 +155,7 @@ Public Class FRMCRLEADCampiTest
     End Sub
 
     <Fact>
-    Public Sub L26_DirittiDellOperatoreCrmSulLead()
+    Public Sub DirittiDellOperatoreCrmSulLead()
         Esegui(Sub()
                    FRMCRLEADTest.LeadDiProva(7, "Beta Spa")
                    Sql("INSERT INTO acclead VALUES ('PROVA', 7, 'Rossi', 'S', 'N')")
@@ -175,7 +175,7 @@ Public Class FRMCRLEADCampiTest
     End Sub
 
     <Fact>
-    Public Sub L26_SenzaDirittiDiModificaIlLeadESoloInLettura()
+    Public Sub SenzaDirittiDiModificaIlLeadESoloInLettura()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD = FRMCRLEADTest.LeadAperto(New AppDiProva)
                    wnd.oCleLead.bAccmod = False
@@ -187,7 +187,7 @@ Public Class FRMCRLEADCampiTest
     End Sub
 
     <Fact>
-    Public Sub L27_IlPannelloPostContaIPostDelLeadPerUnUtenteSocial()
+    Public Sub IlPannelloPostContaIPostDelLeadPerUnUtenteSocial()
         Esegui(Sub()
                    Sql("INSERT INTO socpost (codditt, spd_tipo, spd_int1, spd_testo) VALUES ('PROVA', 'L', 7, 'uno'), ('PROVA', 'L', 7, 'due'), ('PROVA', 'L', 8, 'altro')")
                    Dim oApp As New AppDiProva

@@ -2,7 +2,7 @@
 Public Class FRMCRLEADTest
 
     <Fact>
-    Public Sub L1_SiApreConNuovoEApriEIDatiNascosti()
+    Public Sub SiApreConNuovoEApriEIDatiNascosti()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD = ApriFinestra(New AppDiProva)
                    Assert.True(wnd.tlbNuovo.Enabled)
@@ -13,7 +13,7 @@ Public Class FRMCRLEADTest
     End Sub
 
     <Fact>
-    Public Sub L2_L5_NuovoLeadSalvatoColCodiceDelContatoreEIlSuoOperatore()
+    Public Sub NuovoLeadSalvatoColCodiceDelContatoreEIlSuoOperatore()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
@@ -34,7 +34,7 @@ Public Class FRMCRLEADTest
     End Sub
 
     <Fact>
-    Public Sub L5_SalvaRifiutaUnCampoObbligatorioVuotoNominandolo()
+    Public Sub SalvaRifiutaUnCampoObbligatorioVuotoNominandolo()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
@@ -70,7 +70,7 @@ Public Class FRMCRLEADTest
     End Sub
 
     <Fact>
-    Public Sub L3_D1_ApriTramiteLaSelezioneMostraIlLead()
+    Public Sub ApriTramiteLaSelezioneMostraIlLead()
         Esegui(Sub()
                    LeadDiProva(7, "Beta Spa")
                    Dim oApp As New AppDiProva
@@ -90,7 +90,7 @@ Public Class FRMCRLEADTest
     End Sub
 
     <Fact>
-    Public Sub D1_D2_D3_LaSelezioneRifiutaCodiciSconosciutiONonPositivi()
+    Public Sub LaSelezioneRifiutaCodiciSconosciutiONonPositivi()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD = ApriFinestra(oApp)
@@ -113,7 +113,7 @@ Public Class FRMCRLEADTest
     End Sub
 
     <Fact>
-    Public Sub L3_UnCodiceSconosciutoDatoAllaFinestraELeadInesistente()
+    Public Sub UnCodiceSconosciutoDatoAllaFinestraELeadInesistente()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    ApriFinestra(oApp, "FRMCRLEAD", "APRI;99")
@@ -122,7 +122,7 @@ Public Class FRMCRLEADTest
     End Sub
 
     <Fact>
-    Public Sub L4_ApriLeadFittizio()
+    Public Sub ApriLeadFittizio()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD = ApriFinestra(New AppDiProva)
                    wnd.tlbApriFittizio.PerformClick()
@@ -132,7 +132,7 @@ Public Class FRMCRLEADTest
     End Sub
 
     <Fact>
-    Public Sub L6_RipristinaChiedeEScartaLeModifiche()
+    Public Sub RipristinaChiedeEScartaLeModifiche()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD = LeadAperto(oApp)
@@ -146,7 +146,7 @@ Public Class FRMCRLEADTest
     End Sub
 
     <Fact>
-    Public Sub L7_CancellaChiedeEEliminaIlLeadEISuoiContatti()
+    Public Sub CancellaChiedeEEliminaIlLeadEISuoiContatti()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD = LeadAperto(oApp)
@@ -158,7 +158,7 @@ Public Class FRMCRLEADTest
     End Sub
 
     <Fact>
-    Public Sub L7_CancellaRifiutaUnLeadCollegatoAUnConto()
+    Public Sub CancellaRifiutaUnLeadCollegatoAUnConto()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD = LeadAperto(oApp, 1001)
@@ -169,7 +169,7 @@ Public Class FRMCRLEADTest
     End Sub
 
     <Fact>
-    Public Sub D1_L5_OgniMessaggioDellEntitaSiVedeUnaVoltaSola()
+    Public Sub OgniMessaggioDellEntitaSiVedeUnaVoltaSola()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD = LeadAperto(oApp)
@@ -187,7 +187,7 @@ Public Class FRMCRLEADTest
     End Sub
 
     <Fact>
-    Public Sub L22_EsciSalvaEChiude()
+    Public Sub EsciSalvaEChiude()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD = LeadAperto(oApp)

@@ -6,7 +6,7 @@ Public Class FRMCRLEAD_TTest
     End Function
 
     <Fact>
-    Public Sub T1_NuovoSalvaRipristinaFittizioEdEsci()
+    Public Sub NuovoSalvaRipristinaFittizioEdEsci()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD_T = ApriFinestra(oApp, "FRMCRLEAD_T")
@@ -27,7 +27,7 @@ Public Class FRMCRLEAD_TTest
     End Sub
 
     <Fact>
-    Public Sub T1_ApriZoomContoECancellaRifiutata()
+    Public Sub ApriZoomContoECancellaRifiutata()
         Esegui(Sub()
                    Sql("INSERT INTO registro VALUES ('BSCRLEAD', 'OPZIONI', '.', 'VisLeadConto', '1')")
                    Dim oApp As New AppDiProva
@@ -50,7 +50,7 @@ Public Class FRMCRLEAD_TTest
     End Sub
 
     <Fact>
-    Public Sub T1_ContattiDaiBottoniDellaScheda()
+    Public Sub ContattiDaiBottoniDellaScheda()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD_T = LeadAperto(oApp)
@@ -78,7 +78,7 @@ Public Class FRMCRLEAD_TTest
     End Sub
 
     <Fact>
-    Public Sub T1_EstensioniOggettiAssistenzaWebEmailMappaSkype()
+    Public Sub EstensioniOggettiAssistenzaWebEmailMappaSkype()
         Esegui(Sub()
                    Sql("INSERT INTO registro VALUES ('BS--CLIE', 'OPZIONI', '.', 'GestAnaExt', '1')")
                    Dim wnd As FRMCRLEAD_T = LeadAperto(New AppDiProva)
@@ -94,7 +94,7 @@ Public Class FRMCRLEAD_TTest
     End Sub
 
     <Fact>
-    Public Sub T1_EmailScambiateConLaMailIntegrata()
+    Public Sub EmailScambiateConLaMailIntegrata()
         Esegui(Sub()
                    Sql("INSERT INTO registro VALUES ('OPZIONI', '.', '.', 'UsaEmailIntegrata', '1')")
                    Dim wnd As FRMCRLEAD_T = LeadAperto(New AppDiProva)
@@ -104,7 +104,7 @@ Public Class FRMCRLEAD_TTest
     End Sub
 
     <Fact>
-    Public Sub T1_EmailDalMenuStrumentiAlContattoDellaGriglia()
+    Public Sub EmailDalMenuStrumentiAlContattoDellaGriglia()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD_T = LeadAperto(New AppDiProva)
                    wnd.tsLead.SelectedTab = wnd.tsPage4
@@ -120,7 +120,7 @@ Public Class FRMCRLEAD_TTest
     End Sub
 
     <Fact>
-    Public Sub T1_StampaAnteprimaStampanteGuidaEOperatori()
+    Public Sub StampaAnteprimaStampanteGuidaEOperatori()
         Esegui(Sub()
                    Dim wnd As FRMCRLEAD_T = LeadAperto(New AppDiProva)
                    NTSReportEngine.CartellaStampa = IO.Path.GetTempPath()

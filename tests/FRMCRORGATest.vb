@@ -9,7 +9,7 @@ Public Class FRMCRORGATest
     End Function
 
     <Fact>
-    Public Sub L12_C1_C3_NuovoContattoSalvatoCompareNellaGriglia()
+    Public Sub NuovoContattoSalvatoCompareNellaGriglia()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Dim wnd As FRMCRLEAD = ConIlContatto(oApp, Sub(l) l.tlbNuovoContatto.PerformClick(),
@@ -27,7 +27,7 @@ Public Class FRMCRORGATest
     End Sub
 
     <Fact>
-    Public Sub L12_C2_C11_ApriContattoDalDoppioClicEsciSalva()
+    Public Sub ApriContattoDalDoppioClicEsciSalva()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    ConIlContatto(oApp, Sub(l) l.grvOrga_DoubleClick(l.grvOrga, EventArgs.Empty),
@@ -41,7 +41,7 @@ Public Class FRMCRORGATest
     End Sub
 
     <Fact>
-    Public Sub C4_SalvaENuovoPassaAlContattoSuccessivo()
+    Public Sub SalvaENuovoPassaAlContattoSuccessivo()
         Esegui(Sub()
                    Dim strProgr As String = ""
                    ConIlContatto(New AppDiProva, Sub(l) l.tlbNuovoContatto.PerformClick(),
@@ -58,7 +58,7 @@ Public Class FRMCRORGATest
     End Sub
 
     <Fact>
-    Public Sub C5_C6_RipristinaScartaECancellaEliminaIlContattoDellUltimaRiga()
+    Public Sub RipristinaScartaECancellaEliminaIlContattoDellUltimaRiga()
         Esegui(Sub()
                    Dim oApp As New AppDiProva
                    Sql("INSERT INTO organig (codditt, og_progr, og_codlead, og_descont) VALUES ('PROVA', 71, 7, 'Bruni')")
@@ -82,7 +82,7 @@ Public Class FRMCRORGATest
     End Sub
 
     <Fact>
-    Public Sub C7_C12_ZoomDelloStatoEUnaRisorsaBloccaIDatiPersonali()
+    Public Sub ZoomDelloStatoEUnaRisorsaBloccaIDatiPersonali()
         Esegui(Sub()
                    Sql("INSERT INTO registro VALUES ('OPZIONI', '.', '.', 'GestTabcont', '1')")
                    ConIlContatto(New AppDiProva, Sub(l) l.tlbApriContatto.PerformClick(),
@@ -109,7 +109,7 @@ Public Class FRMCRORGATest
     End Sub
 
     <Fact>
-    Public Sub C8_C9_C10_EmailRuoliEGuidaDelContatto()
+    Public Sub EmailRuoliEGuidaDelContatto()
         Esegui(Sub()
                    Sql("INSERT INTO registro VALUES ('OPZIONI', '.', '.', 'AttivaRuoliMultipli', '1')")
                    Dim strIndirizzo As String = "", strRuoli As String = "", strGuida As String = ""
