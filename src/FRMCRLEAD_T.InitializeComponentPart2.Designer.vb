@@ -1,5 +1,5 @@
 Partial Class FRMCRLEAD_T
-    Inherits SytaVan.FRM__Chil
+    Inherits SytaVan.FRM__CHIL
 
     Private Sub InitializeComponentPart2()
         Me.edLe_codstco.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.Black

@@ -136,13 +136,13 @@ Namespace DevExpress.XtraGrid
         Friend Sub Lega(ByVal value As Object)
             Dim cm As CurrencyManager = If(value Is Nothing OrElse BindingContext Is Nothing, Nothing, TryCast(BindingContext(value), CurrencyManager))
             If cm IsNot Nothing AndAlso value IsNot DataSource Then
-                RemoveHandler cm.ListChanged, AddressOf Gestore_ListaCambiata
-                AddHandler cm.ListChanged, AddressOf Gestore_ListaCambiata
+                RemoveHandler cm.ListChanged, AddressOf ListaLegata_ListChanged
+                AddHandler cm.ListChanged, AddressOf ListaLegata_ListChanged
             End If
             DataSource = value
         End Sub
 
-        Private Sub Gestore_ListaCambiata(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+        Private Sub ListaLegata_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
             Dim cm As CurrencyManager = CType(sender, CurrencyManager)
             If cm.Position >= cm.Count Then Posiziona(cm, cm.Count - 1)
             If e.ListChangedType = ListChangedType.ItemDeleted AndAlso cm Is Gestore Then nPosizioneTenuta = cm.Position
