@@ -346,8 +346,8 @@ Partial Public Class FRMCRLEAD
     End Function
 
     ''' <summary>
-    ''' Locks every lead field and most toolbar commands. edLe_codlead, edLe_conto, edLe_acclead and
-    ''' the contacts grid are not in this list.
+    ''' Gives every lead field and most toolbar commands back their normal state, enabled.
+    ''' edLe_codlead, edLe_conto, edLe_acclead and the contacts grid are not in this list.
     ''' </summary>
     Public Overridable Sub AbilitaControlli()
         Try
@@ -410,7 +410,7 @@ Partial Public Class FRMCRLEAD
             Me.GctlSetVisEnab(Me.tlbStampaVideo, False)
             Me.GctlSetVisEnab(Me.edLe_inlavoraz, False)
         Catch ex As Exception
-            ' An error here leaves the controls already processed disabled and the rest unchanged.
+            ' An error here leaves the controls already processed enabled and the rest unchanged.
             ' Nothing is rethrown.
             GestError(ex, Me, , oApp.InfoError, oApp.ErrorLogFile, True)
         End Try

@@ -88,9 +88,8 @@ Partial Public Class FRMCRLEAD
     Public WithEvents lbLe_acclead As SytaVan.NTSLabel
     Public WithEvents cmdAcclead As SytaVan.NTSButton
     ''' <summary>
-    ''' From here on the type names are written without the SytaVan prefix. The Namespace SytaVan
-    ''' block around the class makes them resolve to the same types as the fully qualified fields
-    ''' above.
+    ''' From here on the type names are written without the SytaVan prefix. The root namespace
+    ''' SytaVan makes them resolve to the same types as the fully qualified fields above.
     ''' </summary>
     Public WithEvents tlbGoogleMaps As NTSBarMenuItem
     Public WithEvents tlbEmail As NTSBarButtonItem
